@@ -1,0 +1,2 @@
+Partial Class DsCaixaDiario
+End Class

@@ -1,0 +1,6 @@
+Partial Class DsEstoqueProdutoJuntos
+    Partial Class VwEstoqueProdutosJuntosDataTable
+
+    End Class
+
+End Class

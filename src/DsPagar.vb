@@ -1,0 +1,5 @@
+Partial Public Class DsPagar
+    Partial Class TbContasPagarDataTable
+
+    End Class
+End Class

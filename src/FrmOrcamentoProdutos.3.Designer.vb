@@ -1,0 +1,57 @@
+Partial Class FrmOrcamentoProdutos
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents txtPreçoGv As System.Windows.Forms.TextBox
+    Friend WithEvents txtQtdGv As System.Windows.Forms.TextBox
+    Friend WithEvents txtProdutoGv As System.Windows.Forms.TextBox
+    Friend WithEvents InserirQuantidadeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents gvRetorno As System.Windows.Forms.DataGridView
+    Friend WithEvents NovoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents PDV As System.Windows.Forms.DataGridView
+    Friend WithEvents txtItens As System.Windows.Forms.TextBox
+    Friend WithEvents txtItensNovos As System.Windows.Forms.TextBox
+    Friend WithEvents FocusProdutoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents txtCodBar As System.Windows.Forms.TextBox
+    Friend WithEvents Produto As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Qtd As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Uni As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Preço As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CodBar As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Codd As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents txtBarCodRet As System.Windows.Forms.TextBox
+    Friend WithEvents CadastrarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Consulta10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents ImprimirToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents gvClientes As System.Windows.Forms.DataGridView
+    Friend WithEvents txtMensalista As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents lblCpf As System.Windows.Forms.Label
+    Friend WithEvents ClienteMensalitaaltMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ResetTelaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuStrip2 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ResetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lstValida As System.Windows.Forms.ListBox
+    Friend WithEvents AlteraClienteAbertoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStrip2 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel6 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents txtcaminhoimpressora As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel7 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents txtStatusCatIMP As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents VendedorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cboatentendente As System.Windows.Forms.ComboBox
+    Friend WithEvents SatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,52 @@
+Partial Class MDIprincipal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+    Friend WithEvents BackupToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As ToolStripSeparator
+    Friend WithEvents SairToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CaixaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents IniciarCaixaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MensalistaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RetiradaToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents RestaurarJanelaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FechaCaixaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VersãoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SuporteToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SitePeldavioToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents BlogPeldavioToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents IpExternoToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents Timer2 As Timer
+    Friend WithEvents ManutençãoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ReposiçãoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MudarPagamentoCaixaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents gv2 As DataGridView
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents EstoqueOnlineToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Timer3 As Timer
+    Friend WithEvents EstoqueInicialToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents lblRespNome As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents lblRespNomeCaixa As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents lblReferenciaCaixa As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents FaturaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CadastrarToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents ExcluiLançamentoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OrdemServiçoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CadastrarToolStripMenuItem14 As ToolStripMenuItem
+    Friend WithEvents ConsultaToolStripMenuItem4 As ToolStripMenuItem
+    Friend WithEvents OrçamentoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CadastrarToolStripMenuItem15 As ToolStripMenuItem
+    Friend WithEvents ConsultarToolStripMenuItem5 As ToolStripMenuItem
+    Friend WithEvents SaidaDeEquipeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CadastrarToolStripMenuItem13 As ToolStripMenuItem
+    Friend WithEvents ConsultaFechadasToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents lblIdCliente As ToolStripStatusLabel
+    Friend WithEvents PopapiToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents txtIcms As ToolStripStatusLabel
+End Class

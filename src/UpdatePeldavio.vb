@@ -1,0 +1,77 @@
+Imports System.IO
+Imports System.Data.OleDb
+Imports System.Security.Cryptography
+Module UpdatePeldavio
+    Sub Main()
+
+        KillProcesses()
+
+        System.Threading.Thread.Sleep(2000)
+
+        Operacao()
+
+    End Sub
+
+    Sub Operacao()
+        Console.WriteLine("Iniciando Update .....")
+        Console.WriteLine("BAIXANDO ARQUIVOS AGUARDE .....")
+        If IO.File.Exists("WelroRen.exe") Then
+            IO.File.Copy("WelroRen.exe", "BackupExe.exe")
+            IO.File.Delete("WelroRen.exe")
+            Try
+                My.Computer.Network.DownloadFile("http://www.peldavio.example/Updater/WelroRen/WelroRen.zip", "WelroRen.exe")
+                Console.WriteLine("*********************************************************")
+                Console.WriteLine("*********************************************************")
+                Console.WriteLine("**************** Arquivo Baixado com Sucesso  ***********")
+                Console.WriteLine("#########################################################")
+                Console.WriteLine("########                                             ####")
+                Console.WriteLine("########               Sistema Peldavio               ####")
+                Console.WriteLine("########                                             ####")
+                Console.WriteLine("#########################################################")
+                Console.WriteLine("*********************************************************")
+                Console.WriteLine("*********************************************************")
+                Console.WriteLine("*********************************************************")
+                Console.WriteLine("***************        www.peldavio.example          *****")
+                Console.WriteLine("****  Nossa empresa Desenvolve Games para toda familia **")
+                Console.WriteLine("***************       Indique para seus amigos      *****")
+                Console.WriteLine("***************       Nosso Centro de pesquisa      *****")
+                Console.WriteLine("*********************************************************")
+                Console.WriteLine("** Dedico este Programa a minha Esposa e Filhos  ********")
+                Console.WriteLine("*********************************************************")
+
+                Console.Beep()
+                Console.Beep()
+                IO.File.Delete("BackupExe.exe")
+                IO.File.Delete("versao.txt")
+                MsgBox("Atualização Realizada com Sucesso", MsgBoxStyle.Exclamation, "Atulização Peldavio")
+                System.Diagnostics.Process.Start("WelroRen.exe")
+
+            Catch ex As Exception
+                Console.WriteLine(ex.Message)
+            End Try
+
+        End If
+    End Sub
+
+    Public Sub KillProcesses()
+        Dim myproc() As Process = Process.GetProcessesByName("WelroRen")
+        Try
+            For Each proc As Process In myproc
+                proc.Kill()
+            Next
+        Catch
+
+        Finally
+
+            For Each proc As Process In myproc
+
+                Try
+                    proc.Dispose()
+                Catch
+
+                End Try
+
+            Next
+        End Try
+    End Sub
+End Module
