@@ -192,9 +192,9 @@ Partial Public Class Configuracoes
             cn = Nothing
         End Try
     End Function
-    Public Function BuscaFuncionario(ByVal IdAdmin As String) As DsFuncionarioRetirada
+    Public Function BuscaFuncionario(ByVal IdAdmin As String) As DsFuncionarios
 
-        Dim ds As New DsFuncionarioRetirada
+        Dim ds As New DsFuncionarios
         Dim cn As New SqlConnection(Dados)
         cn.Open()
         Try
@@ -236,9 +236,9 @@ Partial Public Class Configuracoes
             cn = Nothing
         End Try
     End Function
-    Public Function BuscaPagamentos(ByVal IdAdmin As String) As DataSet13
+    Public Function BuscaPagamentos(ByVal IdAdmin As String) As DsPagamento
 
-        Dim ds As New DataSet13
+        Dim ds As New DsPagamento
         Dim cn As New SqlConnection(Dados)
         cn.Open()
         Try
@@ -282,8 +282,8 @@ Partial Public Class Configuracoes
         End Try
     End Function
 
-    Public Function BuscaCliente(ByVal IdAdmin As String) As DsHelpBuscaClientes
-        Dim ds As New DsHelpBuscaClientes
+    Public Function BuscaCliente(ByVal IdAdmin As String) As dsClienteNovo
+        Dim ds As New dsClienteNovo
         Dim cn As New SqlConnection(Dados)
         cn.Open()
         Try

@@ -75,8 +75,8 @@ Partial Public Class Configuracoes
             cn = Nothing
         End Try
     End Function
-    Public Function BuscaSaldoMensalista(ByVal IdAdmin As String) As DsSaldoMensalistaNovo
-        Dim ds As New DsSaldoMensalistaNovo
+    Public Function BuscaSaldoMensalista(ByVal IdAdmin As String) As DsSaldoMensalista
+        Dim ds As New DsSaldoMensalista
         Dim cn As New SqlConnection(dados)
         cn.Open()
         Try
@@ -95,8 +95,8 @@ Partial Public Class Configuracoes
         End Try
     End Function
 
-    Public Function BuscaSaldoMensalistaNome(ByVal NomeCliente As String, ByVal IdAdmin As String) As DsSaldoMensalistaNovo
-        Dim ds As New DsSaldoMensalistaNovo
+    Public Function BuscaSaldoMensalistaNome(ByVal NomeCliente As String, ByVal IdAdmin As String) As DsSaldoMensalista
+        Dim ds As New DsSaldoMensalista
         Dim cn As New SqlConnection(dados)
         cn.Open()
         Try

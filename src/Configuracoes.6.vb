@@ -665,9 +665,9 @@ Partial Public Class Configuracoes
     End Function
 #End Region
 #Region "Busca para help cliente"
-    Public Function HelpBuscaClientes(ByVal IdAdmin As String) As DsHelpBuscaClientes
+    Public Function HelpBuscaClientes(ByVal IdAdmin As String) As dsClienteNovo
 
-        Dim ds As New DsHelpBuscaClientes
+        Dim ds As New dsClienteNovo
         Dim conn As New SqlConnection(dados)
 
         conn.Open()

@@ -1,8 +1,8 @@
 Imports System.Data.SqlClient
 Partial Public Class Configuracoes
 
-    Function HelpBuscaClientesPORNOME(ByVal NOME As String, ByVal IdAdmin As String) As DsHelpBuscaClientes
-        Dim produto As New DsHelpBuscaClientes
+    Function HelpBuscaClientesPORNOME(ByVal NOME As String, ByVal IdAdmin As String) As dsClienteNovo
+        Dim produto As New dsClienteNovo
         Dim sqlConn As New SqlConnection(dados)
         ' Open is called before the Try, so a failed connection throws to the caller. Any error
         ' after that is swallowed, and the caller gets Nothing.
@@ -412,8 +412,8 @@ Partial Public Class Configuracoes
         End Try
 
     End Function
-    Function BuscaVendedor(ByVal IdAdmin As String) As DsFuncionarioRetirada
-        Dim itens As New DsFuncionarioRetirada
+    Function BuscaVendedor(ByVal IdAdmin As String) As DsFuncionarios
+        Dim itens As New DsFuncionarios
         Dim sqlConn As New SqlConnection(dados)
         sqlConn.Open()
         Try
@@ -501,8 +501,8 @@ Partial Public Class Configuracoes
             End Try
         End With
     End Function
-    Function BuscasProdutoCaixaCancelar(ByVal idSessao As String, ByVal IdAdmin As String) As dsMovimentoCaixaAberto
-        Dim produto As New dsMovimentoCaixaAberto
+    Function BuscasProdutoCaixaCancelar(ByVal idSessao As String, ByVal IdAdmin As String) As DsCancelaVendaMovimentoCaixa
+        Dim produto As New DsCancelaVendaMovimentoCaixa
         Dim sqlConn As New SqlConnection(dados)
         sqlConn.Open()
         With sqlConn

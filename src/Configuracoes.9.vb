@@ -304,8 +304,8 @@ Partial Public Class Configuracoes
         End Try
     End Function
 
-    Function NovoReposicaoEstoque(Produto As String, loja As String, IdAdmin As String) As DsCompraProdutoNovo
-        Dim ds As New DsCompraProdutoNovo
+    Function NovoReposicaoEstoque(Produto As String, loja As String, IdAdmin As String) As dsProdutos
+        Dim ds As New dsProdutos
         Dim conn As New SqlConnection(dados)
         conn.Open()
         Try
@@ -443,8 +443,8 @@ Partial Public Class Configuracoes
     ''' The result comes back through the gQuantidadeReal... fields. Only the first stock row for
     ''' IdProduto is read. If none matches, the fields keep their old values.
     ''' </summary>
-    Function NovoReposicaoEstoqueReal(IdProduto As String, loja As String, IdAdmin As String) As DsEstoqueNovoComprawwww
-        Dim ds As New DsEstoqueNovoComprawwww
+    Function NovoReposicaoEstoqueReal(IdProduto As String, loja As String, IdAdmin As String) As DsCompraEstoqueNovo
+        Dim ds As New DsCompraEstoqueNovo
         Dim conn As New SqlConnection(dados)
         conn.Open()
         Try

@@ -30,7 +30,7 @@ Public Class FrmEnvelope
         Dim Ra As String
         ' Only clients for the admin id shown on the main form are listed.
         Ra = MDIprincipal.lblIdAdmin.Text()
-        gvCliente.DataSource = cr.BuscaCliente(Ra).WelroRenTbCliente
+        gvCliente.DataSource = cr.ModuloConsultaClienteSimples(Ra).WelroRenTbCliente
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -43,7 +43,7 @@ Public Class FrmEnvelope
                 Strbairro = row.Cells(7).Value
                 ' These indexes follow the column order of the bound table, so any change to that
                 ' table's columns shifts them.
-                Strcep = row.Cells(13).Value
+                Strcep = row.Cells(14).Value
                 Strcidade = row.Cells(8).Value
                 Struf = row.Cells(9).Value
                 Try

@@ -18,11 +18,12 @@ Public Class FrmSaidaEquipe
             Dim usuario As String = MDIprincipal.lblIdAdmin.Text
             Dim crr As New Configuracoes
             With gv
-                ' Of the 19 columns, only column 1, the order number, stays visible.
+                ' Of the 18 columns (in the SELECT's order), only column 17, the order number, stays visible.
                 .DataSource = crr.BuscaOrdemServiçoGeral(usuario).WelroRentbReciboImpresso
                 .Columns(0).Visible = False
-                .Columns(1).Width = "140"
-                .Columns(1).HeaderText = "N. Ordem Serv."
+                .Columns(17).Width = "140"
+                .Columns(17).HeaderText = "N. Ordem Serv."
+                .Columns(1).Visible = False
                 .Columns(2).Visible = False
                 .Columns(3).Visible = False
                 .Columns(4).Visible = False
@@ -38,8 +39,6 @@ Public Class FrmSaidaEquipe
                 .Columns(14).Visible = False
                 .Columns(15).Visible = False
                 .Columns(16).Visible = False
-                .Columns(17).Visible = False
-                .Columns(18).Visible = False
             End With
         Catch ex As Exception
         End Try
@@ -59,14 +58,14 @@ Public Class FrmSaidaEquipe
 
     Sub CarregaDados()
         ' These cell positions must match the column order that carregagrid binds; any change to
-        ' that result reorders the fields loaded here. Cell 6 is not used.
-        txtCliente.Text = gv.CurrentRow.Cells(2).Value.ToString
-        txtenderecojunto.Text = gv.CurrentRow.Cells(3).Value.ToString
-        txtbairro.Text = gv.CurrentRow.Cells(4).Value.ToString
-        txtcidade.Text = gv.CurrentRow.Cells(5).Value.ToString
-        txtuf.Text = gv.CurrentRow.Cells(7).Value.ToString
+        ' that result reorders the fields loaded here. Cell 5 (CEP) is not used.
+        txtCliente.Text = gv.CurrentRow.Cells(1).Value.ToString
+        txtenderecojunto.Text = gv.CurrentRow.Cells(2).Value.ToString
+        txtbairro.Text = gv.CurrentRow.Cells(3).Value.ToString
+        txtcidade.Text = gv.CurrentRow.Cells(4).Value.ToString
+        txtuf.Text = gv.CurrentRow.Cells(6).Value.ToString
         txttituloServiço.Text = gv.CurrentRow.Cells(16).Value.ToString
-        txtnos.Text = gv.CurrentRow.Cells(1).Value.ToString
+        txtnos.Text = gv.CurrentRow.Cells(17).Value.ToString
 
     End Sub
 

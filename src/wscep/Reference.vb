@@ -119,6 +119,9 @@ Namespace wscep
         End Function
     End Class
     
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0")>  _
+    Public Delegate Sub cepCompletedEventHandler(ByVal sender As Object, ByVal e As cepCompletedEventArgs)
+    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2046.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _

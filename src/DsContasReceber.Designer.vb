@@ -1,0 +1,18 @@
+' Receivables by period and their origins (Configuracoes BuscaContasaReceber…).
+' Filled only by Configuracoes through SqlDataAdapter.Fill, which adds the columns in SELECT order.
+Partial Public Class DsContasReceber
+    Inherits Global.System.Data.DataSet
+
+    Public Sub New()
+        Me.Tables.Add(Me.WelroRenTbReceber)
+    End Sub
+
+    Public ReadOnly Property WelroRenTbReceber As New WelroRenTbReceberDataTable
+
+    Public Class WelroRenTbReceberDataTable
+        Inherits Global.System.Data.DataTable
+        Public Sub New()
+            MyBase.New("WelroRenTbReceber")
+        End Sub
+    End Class
+End Class

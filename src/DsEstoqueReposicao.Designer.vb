@@ -1,0 +1,18 @@
+' Stock by product and category (Configuracoes CarregaESTOQUELojaExterna…, NovoRelatorio…).
+' Filled only by Configuracoes through SqlDataAdapter.Fill, which adds the columns in SELECT order.
+Partial Public Class DsEstoqueReposicao
+    Inherits Global.System.Data.DataSet
+
+    Public Sub New()
+        Me.Tables.Add(Me.WelroRenVwEstoqueProdutosJuntos)
+    End Sub
+
+    Public ReadOnly Property WelroRenVwEstoqueProdutosJuntos As New WelroRenVwEstoqueProdutosJuntosDataTable
+
+    Public Class WelroRenVwEstoqueProdutosJuntosDataTable
+        Inherits Global.System.Data.DataTable
+        Public Sub New()
+            MyBase.New("WelroRenVwEstoqueProdutosJuntos")
+        End Sub
+    End Class
+End Class

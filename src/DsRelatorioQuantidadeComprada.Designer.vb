@@ -1,0 +1,18 @@
+' Goods bought in a period (Configuracoes RelatorioBuscaMercadoriaCadastrada…).
+' Filled only by Configuracoes through SqlDataAdapter.Fill, which adds the columns in SELECT order.
+Partial Public Class DsRelatorioQuantidadeComprada
+    Inherits Global.System.Data.DataSet
+
+    Public Sub New()
+        Me.Tables.Add(Me.WelroRenTbHistoricoCompraProduto)
+    End Sub
+
+    Public ReadOnly Property WelroRenTbHistoricoCompraProduto As New WelroRenTbHistoricoCompraProdutoDataTable
+
+    Public Class WelroRenTbHistoricoCompraProdutoDataTable
+        Inherits Global.System.Data.DataTable
+        Public Sub New()
+            MyBase.New("WelroRenTbHistoricoCompraProduto")
+        End Sub
+    End Class
+End Class

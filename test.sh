@@ -1,0 +1,16 @@
+#!/bin/bash
+# Builds WelroRen.exe, UpdatePeldavio.exe, the stand-ins and the tests, then runs the tests under Mono
+# against the SQL Server stand-in on a fresh database.
+set -euo pipefail
+cd "$(dirname "$0")"
+dotnet build WelroRen.slnx -nologo -v q
+dotnet build stubs/SqlServerStandIn -nologo -v q -o out/standin
+run=out/test-run; port=14330
+rm -rf "$run"; bash stubs/runfolder.sh "$run" "$port"
+dotnet out/standin/SqlServerStandIn.dll --port "$port" --db "$run/welroren.db" --schema database > "$run/standin.log" 2>&1 &
+standin=$!
+trap 'kill $standin 2>/dev/null || true' EXIT
+for i in $(seq 1 100); do grep -q listening "$run/standin.log" && break; sleep 0.2; done
+runner="$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)"
+tests="$(pwd)/tests/WelroRen.Tests/bin/Debug/net48/WelroRen.Tests.dll"
+cd "$run" && xvfb-run -a mono "$runner" "$tests" -parallel none
