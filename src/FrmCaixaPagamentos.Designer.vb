@@ -28,8 +28,8 @@ Partial Class FrmCaixaPagamentos
         Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.TbSessaoMoviementoCaixaBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DsRelatorioCaixaTipodePagamento = New WelroRen.DsRelatorioCaixaTipodePagamento()
-        Me.TbSessaoMoviementoCaixaTableAdapter = New WelroRen.DsRelatorioCaixaTipodePagamentoTableAdapters.TbSessaoMoviementoCaixaTableAdapter()
+        Me.DsRelatorioCaixaTipodePagamento = New WelroRen.DsTipodePagamentos()
+        Me.TbSessaoMoviementoCaixaTableAdapter = New WelroRen.DsTipodePagamentosTableAdapters.TbSessaoMoviementoCaixaTableAdapter()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
@@ -148,8 +148,8 @@ Partial Class FrmCaixaPagamentos
     End Sub
     Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
     Friend WithEvents TbSessaoMoviementoCaixaBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DsRelatorioCaixaTipodePagamento As WelroRen.DsRelatorioCaixaTipodePagamento
-    Friend WithEvents TbSessaoMoviementoCaixaTableAdapter As WelroRen.DsRelatorioCaixaTipodePagamentoTableAdapters.TbSessaoMoviementoCaixaTableAdapter
+    Friend WithEvents DsRelatorioCaixaTipodePagamento As WelroRen.DsTipodePagamentos
+    Friend WithEvents TbSessaoMoviementoCaixaTableAdapter As WelroRen.DsTipodePagamentosTableAdapters.TbSessaoMoviementoCaixaTableAdapter
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label

@@ -905,7 +905,7 @@ Partial Class FrmCompraProduto
 
     End Sub
     Friend WithEvents TbNomeProdutoBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TbNomeProdutoTableAdapter As WelroRen.DataSet17TableAdapters.TbNomeProdutoTableAdapter
+    Friend WithEvents TbNomeProdutoTableAdapter As WelroRen.DataSet17TableAdapters.WelroRenTbNomeProdutoTableAdapter
     Friend WithEvents TbNomeProdutoBindingNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel

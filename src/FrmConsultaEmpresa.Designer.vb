@@ -518,6 +518,7 @@ Partial Class FrmConsultaEmpresa
         'TableAdapterManager
         '
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.WelroRenTbEmpresaTableAdapter = Me.TbEmpresaTableAdapter
         Me.TableAdapterManager.UpdateOrder = WelroRen.DataSet11TableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'Button2

@@ -41,7 +41,7 @@ Partial Class FrmRelatorioFornecedorNome
         '
         'TbFornecedorBindingSource
         '
-        Me.TbFornecedorBindingSource.DataMember = "TbFornecedor"
+        Me.TbFornecedorBindingSource.DataMember = "WelroRenTbFornecedor"
         Me.TbFornecedorBindingSource.DataSource = Me.DataSet10
         '
         'DataSet10

@@ -41,7 +41,7 @@ Partial Class FrmRelatorioFuncionario
         '
         'TbFuncionarioBindingSource
         '
-        Me.TbFuncionarioBindingSource.DataMember = "TbFuncionario"
+        Me.TbFuncionarioBindingSource.DataMember = "WelroRenTbFuncionario"
         Me.TbFuncionarioBindingSource.DataSource = Me.DsFuncionarios
         '
         'DsFuncionarios

@@ -25,14 +25,14 @@ Partial Class FrmRelatorioProducaoVendas
         Me.components = New System.ComponentModel.Container()
         Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
         Me.TbComissãoVendedorBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DsTbComissaoVendedor = New WelroRen.DsTbComissaoVendedor()
+        Me.DsTbComissaoVendedor = New WelroRen.DsTipodePagamentos()
         Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.data1 = New System.Windows.Forms.DateTimePicker()
         Me.data2 = New System.Windows.Forms.DateTimePicker()
-        Me.TbComissãoVendedorTableAdapter = New WelroRen.DsTbComissaoVendedorTableAdapters.TbComissãoVendedorTableAdapter()
+        Me.TbComissãoVendedorTableAdapter = New WelroRen.DsTipodePagamentosTableAdapters.TbComissãoVendedorTableAdapter()
         Me.VendedorToolStripTextBox1 = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Button2 = New System.Windows.Forms.Button()
@@ -172,8 +172,8 @@ Partial Class FrmRelatorioProducaoVendas
     End Sub
     Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
     Friend WithEvents TbComissãoVendedorBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DsTbComissaoVendedor As WelroRen.DsTbComissaoVendedor
-    Friend WithEvents TbComissãoVendedorTableAdapter As WelroRen.DsTbComissaoVendedorTableAdapters.TbComissãoVendedorTableAdapter
+    Friend WithEvents DsTbComissaoVendedor As WelroRen.DsTipodePagamentos
+    Friend WithEvents TbComissãoVendedorTableAdapter As WelroRen.DsTipodePagamentosTableAdapters.TbComissãoVendedorTableAdapter
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button

@@ -81,6 +81,7 @@ Partial Class FrmRelatorioProdutoCategoriaApoio
         'TableAdapterManager
         '
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.WelroRenTbCategoriaProdutoTableAdapter = Me.TbCategoriaProdutoTableAdapter
         Me.TableAdapterManager.UpdateOrder = WelroRen.DataSet15TableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'TbCategoriaProdutoBindingNavigator

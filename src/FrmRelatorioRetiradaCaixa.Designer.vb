@@ -39,7 +39,7 @@ Partial Class FrmRelatorioRetiradaCaixa
         '
         'TbRetiradaCaixaBindingSource
         '
-        Me.TbRetiradaCaixaBindingSource.DataMember = "TbRetiradaCaixa"
+        Me.TbRetiradaCaixaBindingSource.DataMember = "WelroRenTbRetiradaCaixa"
         Me.TbRetiradaCaixaBindingSource.DataSource = Me.DsRetirada
         '
         'DsRetirada

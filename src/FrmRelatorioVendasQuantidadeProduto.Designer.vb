@@ -26,17 +26,17 @@ Partial Class FrmRelatorioVendasQuantidadeProduto
         Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmRelatorioVendasQuantidadeProduto))
         Me.TbMovimentacaoCaixaAbertoBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.dsMov = New WelroRen.dsMov()
+        Me.dsMov = New WelroRen.DsTipodePagamentos()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
-        Me.TbMovimentacaoCaixaAbertoTableAdapter = New WelroRen.dsMovTableAdapters.TbMovimentacaoCaixaAbertoTableAdapter()
-        Me.TbNomeCaixaTableAdapter = New WelroRen.DsNomeCaixaTableAdapters.TbNomeCaixaTableAdapter()
+        Me.TbMovimentacaoCaixaAbertoTableAdapter = New WelroRen.DsTipodePagamentosTableAdapters.TbMovimentacaoCaixaAbertoTableAdapter()
+        Me.TbNomeCaixaTableAdapter = New WelroRen.DsTipodePagamentosTableAdapters.TbNomeCaixaTableAdapter()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.TbMovimentacaoCaixaAbertoBindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DsNomeCaixa = New WelroRen.DsNomeCaixa()
+        Me.DsNomeCaixa = New WelroRen.DsTipodePagamentos()
         Me.TbNomeCaixaBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.NomeCaixaToolStripTextBox = New System.Windows.Forms.ComboBox()
         CType(Me.TbMovimentacaoCaixaAbertoBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -188,13 +188,13 @@ Partial Class FrmRelatorioVendasQuantidadeProduto
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
     Friend WithEvents TbMovimentacaoCaixaAbertoBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents dsMov As WelroRen.dsMov
-    Friend WithEvents TbMovimentacaoCaixaAbertoTableAdapter As WelroRen.dsMovTableAdapters.TbMovimentacaoCaixaAbertoTableAdapter
-    Friend WithEvents TbNomeCaixaTableAdapter As WelroRen.DsNomeCaixaTableAdapters.TbNomeCaixaTableAdapter
+    Friend WithEvents dsMov As WelroRen.DsTipodePagamentos
+    Friend WithEvents TbMovimentacaoCaixaAbertoTableAdapter As WelroRen.DsTipodePagamentosTableAdapters.TbMovimentacaoCaixaAbertoTableAdapter
+    Friend WithEvents TbNomeCaixaTableAdapter As WelroRen.DsTipodePagamentosTableAdapters.TbNomeCaixaTableAdapter
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents TbMovimentacaoCaixaAbertoBindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents TbNomeCaixaBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DsNomeCaixa As WelroRen.DsNomeCaixa
+    Friend WithEvents DsNomeCaixa As WelroRen.DsTipodePagamentos
     Friend WithEvents NomeCaixaToolStripTextBox As System.Windows.Forms.ComboBox
 End Class

@@ -59,7 +59,7 @@ Partial Public Class MDIprincipal
         frm.MdiParent = Me
         frm.Show()
     End Sub
-    Private Sub VesãoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VesãoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VesãoToolStripMenuItem.Click
         Dim frm As New versao
         frm.MdiParent = Me
         frm.Show()
@@ -255,7 +255,7 @@ Partial Public Class MDIprincipal
 
     End Sub
 
-    Private Sub TrocaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrocaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrocaToolStripMenuItem.Click
 
         Dim hfrm As New FrmRelatorioTroca
         hfrm.MdiParent = Me
@@ -269,12 +269,12 @@ Partial Public Class MDIprincipal
 
     End Sub
 
-    Private Sub ManualToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ManualToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManualToolStripMenuItem.Click
         System.Diagnostics.Process.Start("http://suporte.vendor.example/login.aspx")
 
     End Sub
 
-    Private Sub SitePeldavioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SitePeldavioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SitePeldavioToolStripMenuItem.Click
         System.Diagnostics.Process.Start("http://www.vendor.example")
     End Sub
 
@@ -284,19 +284,19 @@ Partial Public Class MDIprincipal
         hfrm.Show()
     End Sub
 
-    Private Sub CadastrarToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CadastrarToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CadastrarToolStripMenuItem12.Click
         Dim hfrm As New FrmCategoriaFornecedor
         hfrm.MdiParent = Me
         hfrm.Show()
     End Sub
 
-    Private Sub ExtratoDePagamentoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExtratoDePagamentoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExtratoDePagamentoToolStripMenuItem.Click
         Dim hfrm As New FrmExtradodePagamentosMensalistasn
         hfrm.MdiParent = Me
         hfrm.Show()
     End Sub
 
-    Private Sub HistoricoDeComprasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HistoricoDeComprasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HistoricoDeComprasToolStripMenuItem.Click
         Dim hfrm As New FrmHistoricoClientesVendas
         hfrm.MdiParent = Me
         hfrm.Show()
@@ -311,12 +311,12 @@ Partial Public Class MDIprincipal
 
     End Sub
 
-    Private Sub BlogPeldavioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BlogPeldavioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BlogPeldavioToolStripMenuItem.Click
         System.Diagnostics.Process.Start("http://Blog.vendor.example")
 
     End Sub
 
-    Private Sub LimparLogDeBancoDeDadosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LimparLogDeBancoDeDadosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimparLogDeBancoDeDadosToolStripMenuItem.Click
         LimpaLOGBanCo()
     End Sub
     ''' <summary>
@@ -336,25 +336,25 @@ Partial Public Class MDIprincipal
 
     End Sub
 
-    Private Sub IPEXTERNOToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub IPEXTERNOToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IPEXTERNOToolStripMenuItem.Click
 
         System.Diagnostics.Process.Start("http://ip.vendor.example/")
 
     End Sub
 
-    Private Sub ProdutosVendidosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ProdutosVendidosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProdutosVendidosToolStripMenuItem.Click
         Dim hfrm As New FrmRelatorioProdutosVendidos
         hfrm.MdiParent = Me
         hfrm.Show()
     End Sub
 
-    Private Sub ProdutosVendidosMensalistasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ProdutosVendidosMensalistasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProdutosVendidosMensalistasToolStripMenuItem.Click
         Dim hfrm As New FrmProdutosVendidosMensalistas
         hfrm.MdiParent = Me
         hfrm.Show()
     End Sub
 
-    Private Sub NotifyIcon1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub NotifyIcon1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseDoubleClick
         Me.Show()
         Me.WindowState = FormWindowState.Maximized
     End Sub
@@ -363,7 +363,7 @@ Partial Public Class MDIprincipal
 
     End Sub
 
-    Private Sub IniciarCaixaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IniciarCaixaToolStripMenuItem.Click
+    Private Sub IniciarCaixaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IniciarCaixaToolStripMenuItem.Click, IniciarToolStripMenuItem.Click
         FrmValidaCaixa.Show()
     End Sub
 
@@ -377,7 +377,7 @@ Partial Public Class MDIprincipal
         FRM.Show()
     End Sub
 
-    Private Sub RetiradaToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RetiradaToolStripMenuItem1.Click
+    Private Sub RetiradaToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RetiradaToolStripMenuItem1.Click, RetiradaCaixaToolStripMenuItem.Click
         Me.Show()
         Me.WindowState = FormWindowState.Maximized
         Dim frm As New FrmRetirada
@@ -386,7 +386,7 @@ Partial Public Class MDIprincipal
 
     End Sub
 
-    Private Sub FechaCaixaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FechaCaixaToolStripMenuItem.Click
+    Private Sub FechaCaixaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FechaCaixaToolStripMenuItem.Click, FecharCaixaToolStripMenuItem.Click
         Me.Show()
         Me.WindowState = FormWindowState.Maximized
         Dim hfrm As New FrmFechamentoCaixaDiario
@@ -933,7 +933,7 @@ Partial Public Class MDIprincipal
     End Sub
 
 
-    Private Sub BackupToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BackupToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupToolStripMenuItem1.Click
 
 
     End Sub
@@ -974,5 +974,146 @@ Partial Public Class MDIprincipal
 
                 CarregaPainel()
         End Select
+    End Sub
+
+    Private Sub CadastroToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CadastroToolStripMenuItem.Click
+        FrmCliente.Show()
+    End Sub
+
+    Private Sub ConsultarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConsultarToolStripMenuItem.Click
+        FrmConsultaClientes.Show()
+    End Sub
+
+    Private Sub ProdutosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProdutosToolStripMenuItem.Click
+        FrmCadastroEstoque.Show()
+    End Sub
+
+    Private Sub QuatidadeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuatidadeToolStripMenuItem.Click
+        FrmCompraProduto.Show()
+    End Sub
+
+    Private Sub CadastrarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CadastrarToolStripMenuItem.Click
+        FrmFuncionario.Show()
+    End Sub
+
+    ''' <summary>
+    ''' There is no consultation screen for employees; the report by name lists them.
+    ''' </summary>
+    Private Sub ConsultaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConsultaToolStripMenuItem.Click
+        FrmRelatorioFuncionario.Show()
+    End Sub
+
+    Private Sub CadastrarToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CadastrarToolStripMenuItem3.Click
+        FrmFornecedor.Show()
+    End Sub
+
+    ''' <summary>
+    ''' There is no consultation screen for suppliers; the report by name lists and searches them.
+    ''' </summary>
+    Private Sub ConsultarToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConsultarToolStripMenuItem2.Click
+        FrmRelatorioFornecedorNome.Show()
+    End Sub
+
+    Private Sub DataToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataToolStripMenuItem.Click
+        RelatorioClienteData.Show()
+    End Sub
+
+    Private Sub QuantidadeToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuantidadeToolStripMenuItem1.Click
+        Dim hfrm As New FrmRelatorioQuantidadeEstoqueJuntos
+        hfrm.MdiParent = Me
+        hfrm.Show()
+    End Sub
+
+    Private Sub MDIprincipal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        CarregaStatus()
+    End Sub
+
+    ''' <summary>
+    ''' Fills the status bar that the other screens read: user and level from the login screen
+    ''' (login has already put the id in lblIdAdmin), the company's row, this machine's address and
+    ''' the default printer.
+    ''' </summary>
+    Public Sub CarregaStatus()
+        lblUser.Text = login.txtlogin.Text
+        lblnivel.Text = login.lblnivel.Text
+
+        Dim c As New Configuracoes
+        If c.BuscaEmpresa(lblIdAdmin.Text) = True Then
+            lblNomeEmpresa.Text = c.gNomeEmpresa
+            lblCNPJ.Text = c.gCnpjEmpresa
+            txtIcms.Text = c.gIcms
+            lblNumeroFuncionario.Text = c.gNumeroFuncionario
+            lblApelido.Text = c.gApelidoEmpresa
+            lblEtiquetaEmpresa.Text = c.gEtiquetaEmpresa
+        End If
+
+        Try
+            For Each ip As IPAddress In GetHostEntry(GetHostName()).AddressList
+                If ip.AddressFamily = System.Net.Sockets.AddressFamily.InterNetwork Then lblip.Text = ip.ToString
+            Next
+            lblimpressora.Text = New System.Drawing.Printing.PrinterSettings().PrinterName
+        Catch ex As Exception
+        End Try
+        TShora.Text = Format(Now, "HH:mm:ss")
+    End Sub
+
+    ''' <summary>
+    ''' A click on the status bar reads it again, e.g. after the company's row was changed.
+    ''' </summary>
+    Private Sub StatusStrip1_ItemClicked(ByVal sender As Object, ByVal e As ToolStripItemClickedEventArgs) Handles StatusStrip1.ItemClicked
+        CarregaStatus()
+    End Sub
+
+    ''' <summary>
+    ''' The clock of the status bar.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        TShora.Text = Format(Now, "HH:mm:ss")
+    End Sub
+
+    ''' <summary>
+    ''' Backs up the database (Configuracoes.Backup) and tells how it went. The exit paths call it
+    ''' before End.
+    ''' </summary>
+    Public Sub carregaBackup()
+        Dim c As New Configuracoes
+        Dim hora As Date = Now
+        Try
+            If c.Backup() = True Then
+                MsgBox("Backup Realizado Com Sucesso", MsgBoxStyle.Information, "Backup Sistema -  WelroRen  - " & hora)
+                Exit Sub
+            End If
+        Catch ex As Exception
+        End Try
+        MsgBox("Aconteceu erro no Backup- Verifique com o suporte Técnico", MsgBoxStyle.Critical, "Backup Sistema -  WelroRen")
+    End Sub
+
+    ''' <summary>
+    ''' Timer3, every 15 minutes: counts the orders made in the app (WelroRenTbVendasAPP, one
+    ''' IdSessao per order) of this IdAdmin. When there are more than at the last look, the pop-up
+    ''' tells how many arrived; contVendasOnline keeps the count.
+    ''' </summary>
+    Public Sub PedidosInternet()
+        Try
+            Dim ta As New DsVendasAPPTableAdapters.WelroRenTbVendasAPPTableAdapter
+            Dim ds As New DsVendasAPP
+            ta.Fill(ds.WelroRenTbVendasAPP)
+            Dim pedidos As Integer = (From r In ds.WelroRenTbVendasAPP Where r("IdAdmin").ToString = lblIdAdmin.Text Select r("IdSessao").ToString).Distinct.Count
+            If pedidos > contVendasOnline Then
+                Carregapopapi("Você tem " & (pedidos - contVendasOnline) & " pedido(s) novo(s) no APP")
+            End If
+            contVendasOnline = pedidos
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shows texto in the small notification window at the corner of the screen.
+    ''' </summary>
+    Public Sub Carregapopapi(ByVal texto As String)
+        Dim popup As New PopupNotifier
+        popup.TitleText = "WelroRen"
+        popup.ContentText = texto
+        popup.Popup()
     End Sub
 End Class

@@ -72,7 +72,7 @@ Partial Class RelacaoCliente
         '
         'TbSaldoMensalistaBindingSource
         '
-        Me.TbSaldoMensalistaBindingSource.DataMember = "TbSaldoMensalista"
+        Me.TbSaldoMensalistaBindingSource.DataMember = "WelroRenTbSaldoMensalista"
         Me.TbSaldoMensalistaBindingSource.DataSource = Me.DsSaldoMensalista
         '
         'TbSaldoMensalistaTableAdapter

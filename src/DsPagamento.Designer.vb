@@ -1,0 +1,18 @@
+' Payment types (Configuracoes BuscasPagamentosCadastrados, BuscaPagamentos).
+' Filled only by Configuracoes through SqlDataAdapter.Fill, which adds the columns in SELECT order.
+Partial Public Class DsPagamento
+    Inherits Global.System.Data.DataSet
+
+    Public Sub New()
+        Me.Tables.Add(Me.WelroRenTbPagamento)
+    End Sub
+
+    Public ReadOnly Property WelroRenTbPagamento As New WelroRenTbPagamentoDataTable
+
+    Public Class WelroRenTbPagamentoDataTable
+        Inherits Global.System.Data.DataTable
+        Public Sub New()
+            MyBase.New("WelroRenTbPagamento")
+        End Sub
+    End Class
+End Class

@@ -1,0 +1,18 @@
+' Seller production for commission (Configuracoes BuscaProducaoVendedor).
+' Filled only by Configuracoes through SqlDataAdapter.Fill, which adds the columns in SELECT order.
+Partial Public Class DsProducaoComissaoVendedor
+    Inherits Global.System.Data.DataSet
+
+    Public Sub New()
+        Me.Tables.Add(Me.WelroRenVwCalculoProducao)
+    End Sub
+
+    Public ReadOnly Property WelroRenVwCalculoProducao As New WelroRenVwCalculoProducaoDataTable
+
+    Public Class WelroRenVwCalculoProducaoDataTable
+        Inherits Global.System.Data.DataTable
+        Public Sub New()
+            MyBase.New("WelroRenVwCalculoProducao")
+        End Sub
+    End Class
+End Class

@@ -1,0 +1,18 @@
+' Products sold in a period (Configuracoes BuscaProdutosVendidosAvISTA…).
+' Filled only by Configuracoes through SqlDataAdapter.Fill, which adds the columns in SELECT order.
+Partial Public Class DsProdutosVendidosAvista
+    Inherits Global.System.Data.DataSet
+
+    Public Sub New()
+        Me.Tables.Add(Me.WelroRenVwProdutosVendidosAvista)
+    End Sub
+
+    Public ReadOnly Property WelroRenVwProdutosVendidosAvista As New WelroRenVwProdutosVendidosAvistaDataTable
+
+    Public Class WelroRenVwProdutosVendidosAvistaDataTable
+        Inherits Global.System.Data.DataTable
+        Public Sub New()
+            MyBase.New("WelroRenVwProdutosVendidosAvista")
+        End Sub
+    End Class
+End Class

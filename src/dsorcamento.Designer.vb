@@ -1,0 +1,18 @@
+' Quotations (Configuracoes BuscaConsultaOrcamento, …porID).
+' Filled only by Configuracoes through SqlDataAdapter.Fill, which adds the columns in SELECT order.
+Partial Public Class dsorcamento
+    Inherits Global.System.Data.DataSet
+
+    Public Sub New()
+        Me.Tables.Add(Me.WelroRenTbSessaoOrcamento)
+    End Sub
+
+    Public ReadOnly Property WelroRenTbSessaoOrcamento As New WelroRenTbSessaoOrcamentoDataTable
+
+    Public Class WelroRenTbSessaoOrcamentoDataTable
+        Inherits Global.System.Data.DataTable
+        Public Sub New()
+            MyBase.New("WelroRenTbSessaoOrcamento")
+        End Sub
+    End Class
+End Class
