@@ -1098,7 +1098,7 @@ Partial Public Class MDIprincipal
             Dim ta As New DsVendasAPPTableAdapters.WelroRenTbVendasAPPTableAdapter
             Dim ds As New DsVendasAPP
             ta.Fill(ds.WelroRenTbVendasAPP)
-            Dim pedidos As Integer = (From r In ds.WelroRenTbVendasAPP Where r("IdAdmin").ToString = lblIdAdmin.Text Select r("IdSessao").ToString).Distinct.Count
+            Dim pedidos As Integer = (From r In ds.WelroRenTbVendasAPP Where r("IdAdmin").ToString = lblIdAdmin.Text Select IdSessao = r("IdSessao").ToString).Distinct.Count
             If pedidos > contVendasOnline Then
                 Carregapopapi("Você tem " & (pedidos - contVendasOnline) & " pedido(s) novo(s) no APP")
             End If
