@@ -167,7 +167,7 @@ Public Module TSql
             If s = "(" Then depth += 1
             If s = ")" Then depth -= 1
             Dim split = depth = 0 AndAlso first <> "" AndAlso Starters.Contains(u) AndAlso
-                Not {"ON", "UNION", "ALL", "EXCEPT", "INTERSECT", "AS"}.Contains(prev) AndAlso
+                Not {"UNION", "ALL", "EXCEPT", "INTERSECT", "AS"}.Contains(prev) AndAlso Not (prev = "ON" AndAlso (u = "DELETE" OrElse u = "UPDATE")) AndAlso
                 (u <> "SELECT" OrElse first = "SELECT" OrElse (first = "INSERT" AndAlso hasValues) OrElse {"UPDATE", "DELETE", "SET", "USE", "DBCC", "BACKUP", "DROP"}.Contains(first)) AndAlso
                 (u <> "SET" OrElse (first <> "UPDATE" AndAlso first <> "ALTER"))
             If (s = ";" AndAlso depth = 0) OrElse split Then
@@ -263,10 +263,18 @@ Public Module TSql
                 Dim c = CloseOf(t, n), commas = TopCommas(t, n + 1, c - 1)
                 Dim ty = Regex.Replace(Join(t, n + 1, commas(0) - 1).Trim(), "\(\s*max\s*\)", "", RegexOptions.IgnoreCase)
                 For k = n + 1 To commas(0) : t(k) = "" : Next
+                Dim style = If(commas.Count > 1, Join(t, commas(1) + 1, c - 1).Trim(), "")
                 If commas.Count > 1 Then
                     For k = commas(1) To c - 1 : t(k) = "" : Next
                 End If
-                If ty.ToUpperInvariant().StartsWith("DATE") OrElse ty.ToUpperInvariant() = "SMALLDATETIME" Then t(i) = "tsql_date" Else t(i) = "CAST" : t(c) = " AS " & ty & ")"
+                Dim fmt = If(style = "103", "%d/%m/%Y", If(style = "101", "%m/%d/%Y", If(style = "108", "%H:%M:%S", If(style = "120", "%Y-%m-%d %H:%M:%S", If(style = "23", "%Y-%m-%d", "")))))
+                If ty.ToUpperInvariant().StartsWith("DATE") OrElse ty.ToUpperInvariant() = "SMALLDATETIME" Then
+                    t(i) = "tsql_date"
+                ElseIf fmt <> "" Then
+                    t(i) = "strftime('" & fmt & "', tsql_date" : t(c) = "))"
+                Else
+                    t(i) = "CAST" : t(c) = " AS " & ty & ")"
+                End If
             ElseIf u = "CAST" AndAlso nx = "(" Then
                 Dim c = CloseOf(t, n), ty = Bare(Tok(t, Sig(t, c, -1))).ToUpperInvariant()
                 If ty.StartsWith("DATE") OrElse ty = "SMALLDATETIME" Then

@@ -25,30 +25,14 @@ Public Class Session
         Client = c
     End Sub
 
-    ' A reader thread queues the client's messages, so that an attention can stop a running query.
     Public Sub Run()
-        Dim inbox As New Concurrent.BlockingCollection(Of Object())
-        Dim busy = False
         Try
             Net = Client.GetStream()
-            Dim reader As New Threading.Thread(Sub()
-                                                   Try
-                                                       Do
-                                                           Dim type = 0, status = 0
-                                                           Dim msg = ReadMessage(type, status)
-                                                           If msg Is Nothing Then Exit Do
-                                                           If type = 6 AndAlso busy Then SQLitePCL.raw.sqlite3_interrupt(Db.Handle)
-                                                           inbox.Add({type, status, msg})
-                                                       Loop
-                                                   Catch ex As Exception
-                                                   End Try
-                                                   inbox.CompleteAdding()
-                                               End Sub) With {.IsBackground = True}
-            reader.Start()
-            For Each m In inbox.GetConsumingEnumerable()
-                Dim type = CInt(m(0)), status = CInt(m(1)), msg = CType(m(2), Byte())
+            Do
+                Dim type = 0, status = 0
+                Dim msg = ReadMessage(type, status)
+                If msg Is Nothing Then Exit Do
                 If (status And 8) <> 0 AndAlso TranId <> 0 Then Exec("ROLLBACK", True) : TranId = 0
-                busy = True : Console.Error.WriteLine("msg " & type & " status " & status & " len " & msg.Length)
                 Select Case type
                     Case &H12 : PreLogin()
                     Case &H10 : Login(msg)
@@ -58,9 +42,8 @@ Public Class Session
                     Case 6 : Done(&HFD, &H20, 0, 0)
                     Case Else : SendError("unsupported TDS packet type " & type) : Done(&HFD, 2, 0, 0)
                 End Select
-                busy = False : Console.Error.WriteLine("done " & type)
                 Flush()
-            Next
+            Loop
         Catch ex As IOException
         Catch ex As Exception
             Console.Error.WriteLine("connection failed: " & ex.ToString())
@@ -249,6 +232,7 @@ Public Class Session
             Case &HE7, &HEF, &HA7, &HAF, &HA5, &HAD
                 maxLen = r.ReadUInt16()
                 If t <> &HA5 AndAlso t <> &HAD Then r.ReadBytes(5)
+            Case &H62 : r.ReadInt32()
             Case &H23, &H63, &H22
                 maxLen = r.ReadInt32()
                 If t <> &H22 Then r.ReadBytes(5)
@@ -269,6 +253,16 @@ Public Class Session
             Dim n = r.ReadUInt16()
             If n = &HFFFF Then Return DBNull.Value
             data = r.ReadBytes(n)
+        ElseIf t = &H62 Then ' sql_variant: base type, its properties, the value
+            Dim n = r.ReadInt32()
+            If n = 0 Then Return DBNull.Value
+            t = r.ReadByte()
+            Dim props = r.ReadBytes(r.ReadByte())
+            data = r.ReadBytes(n - 2 - props.Length)
+            If t = &H6A OrElse t = &H6C Then scale = props(1)
+            If t = &H29 OrElse t = &H2A OrElse t = &H2B Then scale = props(0)
+            Dim fixedTypes = {&H30, &H34, &H38, &H7F, &H32, &H3B, &H3E, &H3C, &H7A, &H3A, &H3D}, asNullable = {&H26, &H26, &H26, &H26, &H68, &H6D, &H6D, &H6E, &H6E, &H6F, &H6F}
+            If Array.IndexOf(fixedTypes, CInt(t)) >= 0 Then t = CByte(asNullable(Array.IndexOf(fixedTypes, CInt(t))))
         ElseIf t = &H23 OrElse t = &H63 OrElse t = &H22 Then
             Dim n = r.ReadInt32()
             If n = -1 Then Return DBNull.Value
@@ -409,12 +403,11 @@ Public Class Session
                 k = KStr
             Else ' an expression: typed from its values
                 Dim vals = rows.Select(Function(x) x(c)).Where(Function(x) Not TypeOf x Is DBNull).ToList()
-                Dim first = vals.FirstOrDefault()
-                If TypeOf first Is Long Then
-                    k = If(vals.All(Function(x) TypeOf x Is Long AndAlso CLng(x) >= Integer.MinValue AndAlso CLng(x) <= Integer.MaxValue), KInt, KBig)
-                ElseIf TypeOf first Is Double Then
+                If vals.Count > 0 AndAlso vals.All(Function(x) TypeOf x Is Long) Then
+                    k = KInt
+                ElseIf vals.Count > 0 AndAlso vals.All(Function(x) TypeOf x Is Long OrElse TypeOf x Is Double) Then
                     k = KDec : sc = Math.Max(2, vals.Max(Function(x) If(TypeOf x Is Double, (CDbl(x).ToString("0.####", CultureInfo.InvariantCulture) & ".").Split("."c)(1).Length, 0)))
-                ElseIf TypeOf first Is Byte() Then
+                ElseIf vals.Count > 0 AndAlso TypeOf vals(0) Is Byte() Then
                     k = KBin
                 Else
                     Dim dt As DateTime
