@@ -43,7 +43,7 @@ Public Class Form4
     ''' The extract text of a CFe: issuer, coupon number and date, items, total and access key.
     ''' </summary>
     Public Function TextoCupom(ByVal arquivo As String) As String
-        Dim xml As XDocument = XDocument.Load(arquivo)
+        Dim xml As XDocument = XDocument.Parse(File.ReadAllText(arquivo))
         Dim campo = Function(pai As XElement, nome As String) pai.Descendants.Where(Function(x) x.Name.LocalName = nome).Select(Function(x) x.Value).FirstOrDefault
         Dim infCFe As XElement = xml.Descendants.First(Function(x) x.Name.LocalName = "infCFe")
         Dim emit As XElement = infCFe.Elements.First(Function(x) x.Name.LocalName = "emit")

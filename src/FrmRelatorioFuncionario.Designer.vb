@@ -118,6 +118,7 @@ Partial Class FrmRelatorioFuncionario
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Relatório de Funcionário por Nome"
         CType(Me.TbFuncionarioBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsFuncionarios, System.ComponentModel.ISupportInitialize).EndInit()
         Me.FillByPorNomeToolStrip1.ResumeLayout(False)
         Me.FillByPorNomeToolStrip1.PerformLayout()
         Me.ResumeLayout(False)
