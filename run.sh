@@ -3,6 +3,7 @@
 # the program and the files it reads at fixed Windows paths, and the program under Mono (under Xvfb
 # when there is no display). Build first with: bash test.sh (or dotnet build WelroRen.slnx).
 set -euo pipefail
+export LANG=pt_BR.UTF-8
 cd "$(dirname "$0")"
 root="$(pwd)"; run=out/run; port=14330
 mkdir -p "$run"

@@ -2,6 +2,7 @@
 # Builds WelroRen.exe, UpdatePeldavio.exe, the stand-ins and the tests, then runs the tests under Mono
 # against the SQL Server stand-in on a fresh database.
 set -euo pipefail
+export LANG=pt_BR.UTF-8
 cd "$(dirname "$0")"
 dotnet build WelroRen.slnx -nologo -v q
 dotnet build stubs/SqlServerStandIn -nologo -v q -o out/standin

@@ -14,7 +14,7 @@ Partial Public Class FrmBalcao
             .ForeColor = Color.White
         End With
     End Sub
-    Private Sub DescontoToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub DescontoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ValorPagoF7ToolStripMenuItem.Click
         txtdesconto.Focus()
         With txtdesconto
             .Text = ""
@@ -205,6 +205,7 @@ Partial Public Class FrmBalcao
     ''' Total and change are recalculated before the discount text is reformatted to two decimals.
     ''' </summary>
     Private Sub txtdesconto_LostFocus(sender As Object, e As EventArgs) Handles txtdesconto.LostFocus
+        If txtdesconto.Text = "" Then txtdesconto.Text = "0"
         total()
         CalculaTroco()
         With txtdesconto
@@ -235,6 +236,8 @@ Partial Public Class FrmBalcao
             txtDescricao.Text = Descricao
             txtProduto.Text = Produto
             txtpreco.Text = Preco
+            ' A product on promotion: the operator picks the price this item is sold at.
+            If Val(Conta.gPrecoPromocao) > 0 AndAlso Conta.gPrecoPromocao <> Preco Then FrmChamaPrecoPromocao.ShowDialog()
 
             If txtquantidade.Text = "" Then
                 txtquantidade.Text = "1"
@@ -393,6 +396,8 @@ Partial Public Class FrmBalcao
             Atendente = lblatendente.Text
             sessaoNumero = lblsessao.Text
             referencia = MDIprincipal.lblReferenciaCaixa.Text
+            ' The first item of a sale opens its session.
+            If sessaoNumero = "0" Then AbreSessaoVenda() : sessaoNumero = lblsessao.Text
             Dim IdLogado As String
             IdLogado = MDIprincipal.lblIdAdmin.Text
             ' The exchange box decides the movement type here, the direction of the stock change
@@ -424,7 +429,8 @@ Partial Public Class FrmBalcao
             ' Grid columns are barcode, product, quantity, price, and a fifth value that is always
             ' "0.00".
             Dim row As String() = New String() {Produto, idProduto, Quantidade, preco1, nome}
-            GV.Rows.Add(row)
+            ' The row's Tag keeps the movement type, which subtotal and the cancellations read.
+            GV.Rows(GV.Rows.Add(row)).Tag = TipoCaixa
             With GV
                 .Columns(0).DisplayIndex = 0
             End With

@@ -557,7 +557,7 @@ Partial Public Class FrmOrcamentoProdutos
         Me.Dispose()
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click, ImprimirToolStripMenuItem.Click
 
         ' Administrator id "2" cannot print from this screen.
         If MDIprincipal.lblIdAdmin.Text = "2" Then
@@ -712,7 +712,7 @@ Partial Public Class FrmOrcamentoProdutos
 
     End Sub
 
-    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click, SatToolStripMenuItem.Click
 
         BuscaDataCaixa()
 

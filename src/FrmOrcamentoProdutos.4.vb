@@ -697,7 +697,7 @@ Partial Public Class FrmOrcamentoProdutos
             End If
         End If
     End Sub
-    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click, ResetToolStripMenuItem.Click
         CancelaReset()
     End Sub
 

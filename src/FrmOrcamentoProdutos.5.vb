@@ -38,7 +38,7 @@ Partial Public Class FrmOrcamentoProdutos
     End Sub
 
     '###############################################################################################################
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click, ResetTelaToolStripMenuItem.Click
         resetTela()
     End Sub
 
@@ -273,7 +273,8 @@ Partial Public Class FrmOrcamentoProdutos
         ide.infNFE.Emit.EnderEmit.xPais = "BRASIL"
         ide.infNFE.Emit.EnderEmit.fone = telefoneempresa
         ide.infNFE.Emit.IE = IEempresa
-        ide.infNFE.Emit.CRT = "3"
+        ' CRT 3 is the normal regime ("00"); any other ICMS code is issued as Simples Nacional (1).
+        ide.infNFE.Emit.CRT = If(MDIprincipal.txtIcms.Text = "00", "3", "1")
 
         '---------------------------DESTINATARIO ---------------------------------------------
         'Signature cf-e ref  9.3 Identificação do Destinatário da operação DEST Devem ser preenchidos conforme a operação. Para 21 - NFC-e informar apenas o CPF na TAG CPF do Destinatário ou Não informar nada (modelo NFC-e exclusivo para venda ao consumidor final).
@@ -378,8 +379,7 @@ Partial Public Class FrmOrcamentoProdutos
         valorTotal = totalString
         ide.infNFE.Total = New total()
         ide.infNFE.Total.IcmsTot = New ICMSTot()
-        ' Button14 only calls this method when the code is "00", so from there the else branch is
-        ' never reached.
+        ' Reached with another code through NotafiscalEletronica, where the ICMS base is 0.
         If MDIprincipal.txtIcms.Text = "00" Then
             ' FormatNumber rounds to two decimals and returns text, which is converted back into
             ' the Decimal.
@@ -456,5 +456,32 @@ Partial Public Class FrmOrcamentoProdutos
 
     Public Sub DigitoVerificador()
     End Sub
+
+    ''' <summary>
+    ''' The NF-e of a company whose ICMS code is not "00": the same document, with no ICMS base and the
+    ''' Simples Nacional CRT, both taken from the code inside NotafiscalEletronicaRegimeNormal.
+    ''' </summary>
+    Public Sub NotafiscalEletronica()
+        NotafiscalEletronicaRegimeNormal()
+    End Sub
+
+    ''' <summary>
+    ''' Puts the IBGE code of the city into cMun. A city not in CidadeIBGE leaves cMun as it was.
+    ''' </summary>
+    Sub CarregaCodigoCidade(ByVal Cidade As String, ByVal UF As String)
+        cr.BuscaCodigoCidade(Cidade, UF, MDIprincipal.lblIdAdmin.Text)
+        cMun = cr.gCodigoCidade
+    End Sub
+
+    ''' <summary>
+    ''' The text without accents or cedilla, e.g. "São Paulo" gives "Sao Paulo".
+    ''' </summary>
+    Function fnc_RetiraAcentos_coleta(ByVal s As String) As String
+        Dim semAcento As New StringBuilder
+        For Each c As Char In s.Normalize(NormalizationForm.FormD)
+            If Globalization.CharUnicodeInfo.GetUnicodeCategory(c) <> Globalization.UnicodeCategory.NonSpacingMark Then semAcento.Append(c)
+        Next
+        Return semAcento.ToString
+    End Function
 
 End Class

@@ -291,6 +291,91 @@ Partial Public Class FrmOrcamentoProdutos
 
     End Sub
 
+    ''' <summary>
+    ''' Opens the customer panel (Panel4) over the product list; typing in txtMensalista lists the
+    ''' customers whose name starts with the text.
+    ''' </summary>
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click, ClienteMensalitaaltMToolStripMenuItem.Click
+        Panel4.Visible = True
+        txtMensalista.Text = ""
+        txtMensalista.Focus()
+    End Sub
+
+    Private Sub txtMensalista_TextChanged(sender As Object, e As EventArgs) Handles txtMensalista.TextChanged
+        Try
+            With gvClientes
+                .DataSource = cr.ConsultaClienteNome(txtMensalista.Text, MDIprincipal.lblIdAdmin.Text).WelroRenTbCliente
+                .SelectionMode = DataGridViewSelectionMode.FullRowSelect
+                .DefaultCellStyle.SelectionBackColor = Color.Green
+                .DefaultCellStyle.SelectionForeColor = Color.Yellow
+                ' Column 0 is the Id and column 1 the CPF, hidden but read in CellEnter.
+                .Columns(0).Visible = False
+                .Columns(1).Visible = False
+                .Columns(2).Width = 300
+                .Columns(2).HeaderText = "Nome"
+            End With
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub txtMensalista_KeyDown(sender As Object, e As KeyEventArgs) Handles txtMensalista.KeyDown
+        If e.KeyCode = Keys.Down Or e.KeyCode = Keys.Up Then
+            e.Handled = True
+            gvClientes.Focus()
+        End If
+    End Sub
+
+    Private Sub txtMensalista_KeyUp(sender As Object, e As KeyEventArgs) Handles txtMensalista.KeyUp
+        If e.KeyCode = Keys.Enter Then SelecionaCliente()
+    End Sub
+
+    ''' <summary>
+    ''' The customer of the row entered becomes the quote's customer; cell 2 is the name, cell 1 the CPF.
+    ''' </summary>
+    Private Sub gvClientes_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles gvClientes.CellEnter
+        txtCliente.Text = gvClientes.CurrentRow.Cells(2).Value.ToString
+        lblCpf.Text = gvClientes.CurrentRow.Cells(1).Value.ToString
+    End Sub
+
+    ''' <summary>
+    ''' Enter is suppressed so the grid does not move to the next row before KeyUp takes this one.
+    ''' </summary>
+    Private Sub gvClientes_KeyDown(sender As Object, e As KeyEventArgs) Handles gvClientes.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+        End If
+    End Sub
+
+    Private Sub gvClientes_KeyUp(sender As Object, e As KeyEventArgs) Handles gvClientes.KeyUp
+        If e.KeyData = Keys.Enter Then SelecionaCliente()
+    End Sub
+
+    ''' <summary>
+    ''' Closes the panel on the customer chosen, fills the address and lets the quote be charged to
+    ''' this customer as a mensalista (Button16). With no customer listed nothing changes.
+    ''' </summary>
+    Sub SelecionaCliente()
+        If gvClientes.CurrentRow Is Nothing Then Exit Sub
+        Panel4.Visible = False
+        BuscaCliente()
+        Button16.Enabled = True
+        txtProcuraProduto.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Alt+F3 puts the cursor on the customer of the open quote; the name typed is saved with it.
+    ''' </summary>
+    Private Sub AlteraClienteAbertoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AlteraClienteAbertoToolStripMenuItem.Click
+        txtCliente.Focus()
+        txtCliente.SelectAll()
+    End Sub
+
+    Private Sub VendedorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VendedorToolStripMenuItem.Click
+        cboatentendente.Focus()
+        cboatentendente.SelectAll()
+    End Sub
+
     Private Sub ComboBox1_SelectedValueChanged(sender As Object, e As EventArgs) Handles cbomodFrete.SelectedValueChanged
         chamaFrete()
     End Sub

@@ -125,6 +125,7 @@ Public Class FrmPagamentoAuxiliar
             MsgBox("Total do MultPagamento de Conta Feita Com Sucesso", MsgBoxStyle.Exclamation, "Validação")
             Call CalculoPagamento()
             resp = cr.FechaSessaoOperacaoCaixa(IdMovimentacao, TipoOperacao, Vlrsub, Vlrdesconto, ValorTotal, id, TipoPgto, ValorQtd, PRoduto, ReferenciaVenda, UltimaDataExecucao, IdAdmin)
+            FrmBalcao.FechaSessaoVenda(sessao1, TextBox2.Text, FormatNumber(0, 2))
             FrmBalcao.Gaveta()
             FrmBalcao.CalculaComissao()
             FrmBalcao.Close()

@@ -38,7 +38,7 @@ Public Class DARUMA
         Dim linhas = texto.Split(ChrW(10))
         For i = 0 To linhas.Length - 1
             Dim sobra = Math.Max(0, Colunas - linhas(i).Length)
-            linhas(i) = New String(" "c, If(centro, sobra \ 2, sobra)) & linhas(i)
+            If linhas(i) <> "" Then linhas(i) = New String(" "c, If(centro, sobra \ 2, sobra)) & linhas(i)
         Next
         Return String.Join(vbLf, linhas)
     End Function
