@@ -15,5 +15,7 @@ if ! (exec 3<>/dev/tcp/127.0.0.1/$port) 2>/dev/null; then
   dotnet out/standin/SqlServerStandIn.dll --port "$port" --db "$run/welroren.db" --schema database > "$run/standin.log" 2>&1 &
   for i in $(seq 1 100); do grep -q listening "$run/standin.log" && break; sleep 0.2; done
 fi
+bash stubs/services.sh "$run" >/dev/null
+export http_proxy=http://127.0.0.1:18080 no_proxy=127.0.0.1,localhost
 cd "$run"
 if [ -z "${DISPLAY:-}" ]; then exec xvfb-run -a -s "-screen 0 1280x1024x24" mono WelroRen.exe; else exec mono WelroRen.exe; fi

@@ -213,9 +213,10 @@ Partial Public Class FrmOrcamentoProdutos
 
     End Sub
     ''' <summary>
-    ''' Copies saved rows from gvRetorno into PDV by position. gvRetorno columns 2–6 go into PDV
-    ''' columns 0–4, which AddItemNOvo and AddItem treat as product, quantity, price, total and
-    ''' barcode, whatever the local names say.
+    ''' Copies saved rows from gvRetorno into PDV by position. gvRetorno's designer columns 0–4
+    ''' (Produto, Quantidade, uni, Valor, CodigoBarras; any other column of the data comes after them)
+    ''' go into PDV columns 0–4, which AddItemNOvo and AddItem treat as product, quantity, price, total
+    ''' and barcode, whatever the local names say.
     ''' </summary>
     Public Sub RecuperaGVGravado()
 
@@ -231,11 +232,11 @@ Partial Public Class FrmOrcamentoProdutos
             ' Rows with an empty first cell are skipped, such as the grid's blank new-entry row.
             If Row.Cells(0).Value IsNot Nothing Then
 
-                TOTAL = Row.Cells(2).Value
-                QTD = Row.Cells(3).Value
-                UNIDADE = Row.Cells(4).Value
-                PRECO = Row.Cells(5).Value
-                CODIGO = Row.Cells(6).Value
+                TOTAL = Row.Cells(0).Value
+                QTD = Row.Cells(1).Value
+                UNIDADE = Row.Cells(2).Value
+                PRECO = Row.Cells(3).Value
+                CODIGO = Row.Cells(4).Value
 
 
                 Dim row0 As String() = {TOTAL, QTD, UNIDADE, PRECO, CODIGO}

@@ -19,7 +19,7 @@ Public Class NFe
     Public Function GerarXML() As XmlDocument
         Dim doc As New XmlDocument
         doc.AppendChild(doc.CreateXmlDeclaration("1.0", "UTF-8", Nothing))
-        Dim inf = Elemento(Elemento(doc, "NFe"), "infNFe")
+        Dim inf As XmlElement = Elemento(Elemento(doc, "NFe"), "infNFe")
         inf.SetAttribute("versao", versao)
         inf.SetAttribute("Id", "NFe" & Id)
 
@@ -30,16 +30,16 @@ Public Class NFe
                      "indFinal", .indFinal, "indPres", .indPres, "procEmi", .procEmi, "verProc", .verProc)
         End With
         With infNFE.Emit
-            Dim emit = Elemento(inf, "emit", "CNPJ", .CNPJ, "xNome", .xNome, "xFant", .xFant)
+            Dim emit As XmlElement = Elemento(inf, "emit", "CNPJ", .CNPJ, "xNome", .xNome, "xFant", .xFant)
             Endereco(emit, "enderEmit", .EnderEmit)
             Campos(emit, "IE", .IE, "CRT", .CRT)
         End With
         With infNFE.Dest
-            Dim dest = Elemento(inf, "dest", "CNPJ", .CNPJ, "CPF", .CPF, "xNome", .xNome)
+            Dim dest As XmlElement = Elemento(inf, "dest", "CNPJ", .CNPJ, "CPF", .CPF, "xNome", .xNome)
             Endereco(dest, "enderDest", .EnderDest)
             Campos(dest, "indIEDest", .indIEDest, "IE", .IE)
         End With
-        For i = 0 To infNFE.Det.Count - 1
+        For i As Integer = 0 To infNFE.Det.Count - 1
             Elemento(inf, "det").SetAttribute("nItem", (i + 1).ToString)
         Next
         With infNFE.Total.IcmsTot
@@ -61,20 +61,20 @@ Public Class NFe
     ''' <summary>
     ''' Appends the element nome to pai, then its fields given as name, value pairs.
     ''' </summary>
-    Private Shared Function Elemento(pai As XmlNode, nome As String, ParamArray campos() As Object) As XmlElement
+    Private Shared Function Elemento(pai As XmlNode, nome As String, ParamArray pares() As Object) As XmlElement
         Dim doc As XmlDocument = If(TryCast(pai, XmlDocument), pai.OwnerDocument)
         Dim el As XmlElement = doc.CreateElement(nome, NS)
         pai.AppendChild(el)
-        Campos(el, campos)
+        Campos(el, pares)
         Return el
     End Function
 
-    Private Shared Sub Campos(el As XmlElement, ParamArray campos() As Object)
-        For i = 0 To campos.Length - 2 Step 2
-            Dim valor As Object = campos(i + 1)
+    Private Shared Sub Campos(el As XmlElement, ParamArray pares() As Object)
+        For i As Integer = 0 To pares.Length - 2 Step 2
+            Dim valor As Object = pares(i + 1)
             If TypeOf valor Is Decimal Then valor = CDec(valor).ToString("0.00", CultureInfo.InvariantCulture)
             If valor IsNot Nothing AndAlso CStr(valor) <> "" Then
-                el.AppendChild(el.OwnerDocument.CreateElement(CStr(campos(i)), NS)).InnerText = CStr(valor)
+                el.AppendChild(el.OwnerDocument.CreateElement(CStr(pares(i)), NS)).InnerText = CStr(valor)
             End If
         Next
     End Sub

@@ -29,7 +29,7 @@ Public Class DARUMA
     End Function
 
     Public Shared Function iAcionarGaveta_DUAL_DarumaFramework() As Integer
-        File.AppendAllText("gaveta.log", Now.ToString("yyyy-MM-dd HH:mm:ss") & " gaveta aberta (DARUMA)" & vbLf)
+        File.AppendAllText("gaveta.log", Format(Now, "dd/MM/yyyy HH:mm:ss") & " gaveta aberta (DARUMA)" & Environment.NewLine)
         Return 1
     End Function
 
