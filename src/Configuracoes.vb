@@ -241,6 +241,7 @@ Partial Public Class Configuracoes
         globo = "Data Source = " + configuracao + ";Persist Security Info=True;User ID=app_user;Password=YOUR_DB_PASSWORD;Min Pool Size=5;Max Pool Size=250; Connect Timeout=3"
         dadosMolax = "Data Source=sqlserver.example;Persist Security Info=True;User ID=app_user2;Password=YOUR_DB_PASSWORD;Min Pool Size=5;Max Pool Size=250; Connect Timeout=3"
         TipoSIstema = "Banco de dados Local"
+        dadosObririo = dados
 
     End Sub
 

@@ -236,8 +236,14 @@ Partial Public Class FrmBalcao
             txtDescricao.Text = Descricao
             txtProduto.Text = Produto
             txtpreco.Text = Preco
-            ' A product on promotion: the operator picks the price this item is sold at.
-            If Val(Conta.gPrecoPromocao) > 0 AndAlso Conta.gPrecoPromocao <> Preco Then FrmChamaPrecoPromocao.ShowDialog()
+            ' A product on promotion: the operator picks the price this item is sold at. The code is
+            ' taken out while the dialog has focus, so this box's LostFocus does not look it up again.
+            If Val(Conta.gPrecoPromocao) > 0 AndAlso Conta.gPrecoPromocao <> Preco Then
+                txtcodigoBarras.Text = ""
+                FrmChamaPrecoPromocao.ShowDialog()
+                FrmChamaPrecoPromocao.Dispose()
+                txtcodigoBarras.Text = codigo
+            End If
 
             If txtquantidade.Text = "" Then
                 txtquantidade.Text = "1"

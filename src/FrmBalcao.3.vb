@@ -9,6 +9,7 @@ Partial Public Class FrmBalcao
     ''' and clears the sale; the sale session is created with the first item (AbreSessaoVenda).
     ''' </summary>
     Private Sub FrmBalcao_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Timer1 = New System.Windows.Forms.Timer With {.Interval = 1000, .Enabled = True}
         Dim Conta As New Configuracoes
         Dim IdAdmin As String = MDIprincipal.lblIdAdmin.Text
         cboPagamento.DataSource = Conta.BuscaPagamentos(IdAdmin).WelroRenTbPagamento
@@ -20,7 +21,6 @@ Partial Public Class FrmBalcao
         If lblatendente.Text = "Vend" Then lblatendente.Text = MDIprincipal.lblUser.Text
         If lbldataCaixa.Text = "data" Then lbldataCaixa.Text = Format(Now, "dd/MM/yyyy")
         lblhoraCaixa.Text = Format(Now, "hh:mm:ss")
-        Timer1 = New System.Windows.Forms.Timer With {.Interval = 1000, .Enabled = True}
         NovaVenda()
     End Sub
 
@@ -326,7 +326,7 @@ Partial Public Class FrmBalcao
 
     ''' <summary>Customer of the sale, with delivery data: Cliente (F10), Cli2 (Alt+W), motoboy and "+" buttons.</summary>
     Private Sub Cliente_Click(sender As Object, e As EventArgs) Handles Cliente.Click, Cli2.Click, Button9.Click, Button10.Click
-        FrmChamaCliente.ShowDialog()
+        FrmChamaCliente.Show()
     End Sub
 
     Private Sub ClienteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClienteToolStripMenuItem.Click

@@ -25,8 +25,8 @@ Public Class FrmChamaPrecoPromocao
         Else
             FrmBalcao.txtpreco.Text = RdPrecoPromocao.Text
         End If
-        Me.Dispose()
-        Me.Hide()
+        ' Closed, not disposed: FrmBalcao shows it modally and disposes it afterwards.
+        Me.Close()
 
     End Sub
 End Class

@@ -6,14 +6,14 @@ Public Class FrmConsultaOrcamento
 
     ''' <summary>
     ''' The quotes of the day chosen, newest first; a number typed in txtNumero shows that quote
-    ''' alone. The day goes as yyyyMMdd, which the server reads the same in any language.
+    ''' alone. The day goes as short-date text, as the quote screen writes it (txtdata).
     ''' </summary>
     Sub CarregaGV()
         Dim cr As New Configuracoes
         Dim IdAdmin As String = MDIprincipal.lblIdAdmin.Text
         Try
             If txtNumero.Text = "" Then
-                gv.DataSource = cr.BuscaConsultaOrcamento(Format(dtData.Value, "yyyyMMdd"), IdAdmin).WelroRenTbSessaoOrcamento
+                gv.DataSource = cr.BuscaConsultaOrcamento(FormatDateTime(dtData.Value, DateFormat.ShortDate), IdAdmin).WelroRenTbSessaoOrcamento
             Else
                 gv.DataSource = cr.BuscaConsultaOrcamentoporID(txtNumero.Text, IdAdmin).WelroRenTbSessaoOrcamento
             End If

@@ -169,6 +169,7 @@ Public Class FrmValidaCaixa
                 Dim databuscada As String = cr.gIdDataCaixa
                 FrmBalcao.lbldataCaixa.Text = Format(Now(), "dd/MM/yyyy")
                 FrmBalcao.lblIdCaixa.Text = resultadoidCAixa
+                FrmBalcao.MdiParent = MDIprincipal : FrmBalcao.Show()
             End If
             Exit Sub
 
@@ -232,6 +233,7 @@ Public Class FrmValidaCaixa
                     Dim databuscada As String = cr.gIdDataCaixa
                     FrmBalcao.lbldataCaixa.Text = Format(Now(), "dd/MM/yyyy")
                     FrmBalcao.lblIdCaixa.Text = idNumeroCaixa
+                    FrmBalcao.MdiParent = MDIprincipal : FrmBalcao.Show()
                 End If
                 Exit Sub
             Catch ex As Exception
