@@ -18,7 +18,7 @@ Partial Public Class FrmBalcao
         Conta.LocalizaImpressora("Caixa", IdAdmin)
         txtcaminhoimpressora.Text = Conta.gImpressoradirecionada
         txtStatusCatIMP.Text = "Caixa"
-        If lblatendente.Text = "Vend" Then lblatendente.Text = MDIprincipal.lblUser.Text
+        If lblatendente.Text = "Vend" Or lblatendente.Text = "" Then lblatendente.Text = MDIprincipal.lblUser.Text
         If lbldataCaixa.Text = "data" Then lbldataCaixa.Text = Format(Now, "dd/MM/yyyy")
         lblhoraCaixa.Text = Format(Now, "hh:mm:ss")
         NovaVenda()
@@ -363,13 +363,16 @@ Partial Public Class FrmBalcao
         Gaveta()
     End Sub
 
-    ''' <summary>Help: the screen's shortcut keys, read from its (hidden) menu.</summary>
+    ''' <summary>
+    ''' Help: the screen's shortcut keys, read from its menu items (as an MDI child their menu is
+    ''' merged into the main window's).
+    ''' </summary>
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         Dim Teclas As String = ""
-        Dim Itens As New List(Of ToolStripItem)(MenuStrip1.Items.Cast(Of ToolStripItem))
-        Itens.AddRange(CodigoToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem))
-        For Each Menu As ToolStripMenuItem In Itens.OfType(Of ToolStripMenuItem)
-            If Menu.ShortcutKeys <> Keys.None Then Teclas &= New KeysConverter().ConvertToString(Menu.ShortcutKeys) & " - " & Menu.Text & vbCrLf
+        For Each Menu As ToolStripMenuItem In {CodigoToolStripMenuItem1, BuscaProdutoNomeF3ToolStripMenuItem, QuantidadeToolStripMenuItem, AdicionarToolStripMenuItem,
+                ValorPagoF7ToolStripMenuItem, DescontoF8ToolStripMenuItem, TipoPagamentoToolStripMenuItem, FechaCompraF9ToolStripMenuItem, Cliente, Sat,
+                ClienteToolStripMenuItem, Cli2, NotapaulistaaltMToolStripMenuItem}
+            Teclas &= New KeysConverter().ConvertToString(Menu.ShortcutKeys) & " - " & Menu.Text & vbCrLf
         Next
         MsgBox(Teclas, MsgBoxStyle.Information, "Teclas de Atalho")
     End Sub
