@@ -16,4 +16,9 @@ trap 'kill $standin $services 2>/dev/null || true' EXIT
 for i in $(seq 1 100); do grep -q listening "$run/standin.log" && break; sleep 0.2; done
 runner="$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)"
 tests="$(pwd)/tests/WelroRen.Tests/bin/Debug/net48/WelroRen.Tests.dll"
-cd "$run" && http_proxy=http://127.0.0.1:18080 no_proxy=127.0.0.1,localhost xvfb-run -a mono "$runner" "$tests" -parallel none
+export WELROREN_RUN="$(pwd)/$run"
+cd "$run"
+status=0
+http_proxy=http://127.0.0.1:18080 no_proxy=127.0.0.1,localhost xvfb-run -a mono "$runner" "$tests" -parallel none | tee xunit.log || status=$?
+sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' xunit.log | while read t e f k; do echo "$((t-e-f-k)) passed, $((e+f)) failed, $k skipped"; done
+exit $status

@@ -51,7 +51,7 @@ Partial Public Class Configuracoes
     End Sub
 #End Region
 
-#Region "Agenda veterinário / plano de contas"
+#Region "Agenda veterinário"
     ''' <summary>
     ''' One appointment. Data is the day, Hora the day with the time of the appointment.
     ''' </summary>
@@ -82,6 +82,9 @@ Partial Public Class Configuracoes
         End Try
     End Function
 
+#End Region
+
+#Region "Plano de contas"
     Public Function DeletaPlanoContas(ByVal IdNumero As String, ByVal IdAdmin As String) As Boolean
         Dim cn As New SqlConnection(dados)
         cn.Open()

@@ -3,6 +3,7 @@ Imports WelroRen
 
 ''' <summary>The database stand-in as the program reaches it: Configuracoes, TableAdapters, errors, backup.</summary>
 Public Class DatabaseTests
+    Inherits ProgramTest
 
     <Fact>
     Public Sub CustomerInsertFindUpdate()
@@ -58,7 +59,8 @@ Public Class DatabaseTests
     Public Sub BadStatementIsSqlException()
         Using cn As New SqlConnection(WelroRen.My.MySettings.Default.ConnectionString)
             cn.Open()
-            Assert.Throws(Of SqlException)(Sub() New SqlCommand("SELECT * FROM NoSuchTable", cn).ExecuteReader())
+            Dim bad As New SqlCommand("SELECT * FROM NoSuchTable", cn)
+            Assert.Throws(Of SqlException)(Sub() bad.ExecuteReader())
         End Using
     End Sub
 End Class

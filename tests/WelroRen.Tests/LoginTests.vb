@@ -1,4 +1,5 @@
 Public Class LoginTests
+    Inherits ProgramTest
 
     <Fact>
     Public Sub EmptyFieldIsRefused()

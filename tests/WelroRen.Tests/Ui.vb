@@ -68,3 +68,13 @@ Public Module Ui
         End While
     End Sub
 End Module
+
+''' <summary>
+''' Tests run in the run folder that test.sh lays out (WELROREN_RUN), where the program finds the
+''' files it reads at fixed paths; the console runner starts them in the assembly's folder.
+''' </summary>
+Public MustInherit Class ProgramTest
+    Protected Sub New()
+        Environment.CurrentDirectory = Environment.GetEnvironmentVariable("WELROREN_RUN")
+    End Sub
+End Class
