@@ -87,3 +87,5 @@ INSERT INTO [dbo].[tbTipoLogradouro] ([descTipoLogradouro]) VALUES (N'Rodovia')
 GO
 INSERT INTO [dbo].[tbTipoLogradouro] ([descTipoLogradouro]) VALUES (N'Estrada')
 GO
+INSERT INTO [dbo].[WelroRentbPainel] ([Backcolor], [IdAdmin]) VALUES (N'Control', 1)
+GO

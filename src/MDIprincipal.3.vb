@@ -77,7 +77,7 @@ Partial Public Class MDIprincipal
     End Sub
 
     Private Sub SintéticoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim frm As New FrmRelatorioEstoque
+        Dim frm As New FrmRelatorioQuantidadeEstoqueJuntos
         frm.MdiParent = Me
         frm.Show()
     End Sub
