@@ -280,6 +280,7 @@ Partial Public Class FrmBalcao
             Exit Sub
         End If
         ListBox1.SelectedIndex = 8
+        IO.File.WriteAllText(TextBox3.Text & Resposta(8) & ".xml", System.Text.Encoding.UTF8.GetString(Convert.FromBase64String(Resposta(6))))
         txtCupom.AppendText("CF-e SAT Nº " & Resposta(8).Substring(34, 6) & vbCrLf & "Chave: " & Resposta(8).Substring(3) & vbCrLf)
         FinalizaVenda()
     End Sub
