@@ -934,7 +934,7 @@ Partial Public Class MDIprincipal
 
 
     Private Sub BackupToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupToolStripMenuItem1.Click
-
+        carregaBackup()
 
     End Sub
     ''' <summary>
