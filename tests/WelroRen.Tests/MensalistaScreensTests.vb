@@ -1,0 +1,259 @@
+Imports WelroRen
+
+''' <summary>
+''' Mensalista (on-account) screens, the register withdrawal, the S@T coupon reprint and the app
+''' orders, each through its own form on rows the test writes. Tenants 900-909.
+''' </summary>
+Public Class MensalistaScreensTests
+    Inherits ProgramTest
+
+    ''' <summary>The program's default form instances (of the forms' thread).</summary>
+    Private Shared ReadOnly Property Telas As Global.WelroRen.My.MyProject.MyForms
+        Get
+            Return Global.WelroRen.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>The logged-in account and user, as login leaves them on the main window.</summary>
+    Private Shared Sub Entra(IdAdmin As String)
+        Telas.MDIprincipal.lblIdAdmin.Text = IdAdmin
+        Telas.MDIprincipal.lblReferenciaCaixa.Text = "1"
+        Telas.MDIprincipal.lblUser.Text = "Caixa " & IdAdmin
+        Ui.Messages.Clear()
+    End Sub
+
+    ''' <summary>Today's register, as FrmValidaCaixa opens it.</summary>
+    Private Shared Sub AbreCaixa(IdAdmin As String)
+        Call New Configuracoes().CadastraAbreCaixa("Ca" & Format(Now, "ddMMyyyy"), Format(Now, "ddMMyyyy"), Format(Now, "hhmm"), "False", "0,00", "", 1, IdAdmin)
+    End Sub
+
+    ''' <summary>A product with its stock row, as FrmCadastroEstoque registers it.</summary>
+    Private Shared Sub Produto(Codigo As String, Nome As String, Preco As String, Estoque As Decimal, IdAdmin As String)
+        Dim cr As New Configuracoes
+        cr.ModuloCadastraEstoqueMULTICADASTROsemFoto(Nome, Codigo, Nome, "", "", Estoque, "1,00", Preco, Preco, "", "", "", "", Format(Now, "dd/MM/yyyy"), "", "Sim", "", IdAdmin, "Não", "", "", "")
+        Assert.True(cr.ModuloCadastroEstoqueInicialBuscaIdProdutoMULTICADASTRO(Nome, Codigo, "", IdAdmin))
+        cr.ModuloCadastroEstoqueInicialMULTICADASTRO(cr.gidnumeroProduto, Nome, Estoque, "", "", "1,00", Preco, Preco, "", "", IdAdmin)
+    End Sub
+
+    Private Shared Function Saldo(Cliente As String, IdAdmin As String) As Decimal
+        Dim cr As New Configuracoes
+        Assert.True(cr.BuscaSaldoPagamentoMensalista(Cliente, IdAdmin))
+        Return CDec(cr.gValorBuscaSaldoPagamentoMensalista)
+    End Function
+
+    <Fact>
+    Public Sub OnAccountSaleRaisesBalance()
+        Ui.Run(Sub()
+                   Entra("901")
+                   AbreCaixa("901")
+                   Produto("7890000000901", "Leite Mensal", "4,50", 10, "901")
+                   Dim cr As New Configuracoes
+                   cr.ModuloCadastrarCliente("12345678909", "1", "Marta Conta", #3/15/1980#, "Rua A", "Centro", "Santos", "SP", "1", "2", "", "", "11000000", "901")
+                   For Each quantidade In {"2", "1"}
+                       Dim f As New FrmCadastraMensalista
+                       f.Show()
+                       f.CboCliente.SelectedIndex = 0
+                       f.txtcodigoBarras.Text = "7890000000901"
+                       f.txtquantidade.Text = quantidade
+                       Ui.Click(f.btoAdicionar)
+                       Ui.Click(f.Button1)
+                       Assert.True(f.IsDisposed)
+                   Next
+                   Assert.Equal(13.5D, Saldo("Marta Conta", "901"))
+                   Dim lancamentos = cr.BuscaMensalistaExcluirNome("Marta Conta", "901").WelroRenTbMensalista
+                   Assert.Equal(2, lancamentos.Rows.Count)
+                   Assert.True(cr.LocalizaBaixaEstoquePeloBalcao("7890000000901", "901"))
+                   Assert.Equal(7D, CDec(cr.gquantidadeBaixaEstoque))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OnAccountSaleRefusesEmptyFields()
+        Ui.Run(Sub()
+                   Entra("902")
+                   Dim f As New FrmCadastraMensalista
+                   f.Show()
+                   Ui.Click(f.Button1)
+                   Assert.Contains("Nenhum caixa aberto hoje", Ui.Messages)
+                   AbreCaixa("902")
+                   f.BuscaDataCaixa()
+                   Ui.Click(f.btoAdicionar)
+                   Assert.Contains("Nenhum Produto Encontrado", Ui.Messages)
+                   Ui.Click(f.Button1)
+                   Assert.Contains("Escolha o cliente e os produtos", Ui.Messages)
+                   Assert.Equal(0, New Configuracoes().BuscaMensalistaExcluir("902").WelroRenTbMensalista.Rows.Count)
+                   f.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WithdrawalReachesClosing()
+        Ui.Run(Sub()
+                   Entra("903")
+                   AbreCaixa("903")
+                   Dim f As New FrmRetirada
+                   f.Show()
+                   f.txtDespesa.Text = "Gás"
+                   f.txtValor.Text = "35,50"
+                   Ui.Click(f.Button1)
+                   Assert.Contains("Retirada Realizada", Ui.Messages)
+                   Dim fechamento As New FrmFechamentoCaixaDiario
+                   fechamento.Show()
+                   Assert.Equal(1, fechamento.TbRetiradaCaixaDataGridView.Rows.Count)
+                   Assert.Equal("Gás", fechamento.TbRetiradaCaixaDataGridView.Rows(0).Cells(3).Value)
+                   Assert.Equal(35.5D, CDec(fechamento.txtretirada.Text))
+                   fechamento.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WithdrawalRefusesEmptyFields()
+        Ui.Run(Sub()
+                   Entra("904")
+                   Dim f As New FrmRetirada
+                   f.Show()
+                   f.txtDespesa.Text = "Gás"
+                   f.txtValor.Text = "10,00"
+                   Ui.Click(f.Button1)
+                   Assert.Contains("Nenhum caixa aberto hoje", Ui.Messages)
+                   AbreCaixa("904")
+                   f.BuscaDataCaixa()
+                   f.txtValor.Text = ""
+                   Ui.Click(f.Button1)
+                   f.txtDespesa.Text = ""
+                   f.txtValor.Text = "10,00"
+                   Ui.Click(f.Button1)
+                   Assert.Equal(2, Ui.Messages.Where(Function(m) m = "Informe a despesa e o valor").Count())
+                   Assert.Equal(0, New Configuracoes().CarregaRetiradaCaixaFinal(FormatDateTime(Now, DateFormat.ShortDate), "904").WelroRenTbRetiradaCaixa.Rows.Count)
+                   f.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PaymentLowersBalance()
+        Ui.Run(Sub()
+                   Entra("905")
+                   Dim cr As New Configuracoes
+                   cr.cadastraSaldoPagamentoMensalista("Paulo Conta", "50,00", "905")
+                   Dim f As New FrmAcertoMensalista
+                   f.Show()
+                   Ui.Click(f.Button1)
+                   Assert.Contains("Escolha o cliente e informe o valor pago", Ui.Messages)
+                   f.txtCliente.Text = "Paulo"
+                   Ui.Click(f.Button3)
+                   f.txtValor.Text = "20,00"
+                   Ui.Click(f.Button1)
+                   Assert.Contains("Pagamento Realizado", Ui.Messages)
+                   Assert.Equal(30D, Saldo("Paulo Conta", "905"))
+                   Dim pagos = cr.BuscaWelroRentbHistoricoPagamento(Now.Date, Now.Date, "Paulo Conta", "905").WelroRenTbHistoricoPagamento
+                   Assert.Equal(20D, CDec(pagos.Rows(0)("valor")))
+                   f.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StatementListsPaymentsOfThePeriod()
+        Ui.Run(Sub()
+                   Entra("906")
+                   Dim cr As New Configuracoes
+                   Dim inicio As New Date(Now.Year, Now.Month, 1)
+                   cr.HistoricoPagamentoMensalista(inicio, "Rita Conta", 12.5D, "906")
+                   cr.HistoricoPagamentoMensalista(Now.Date, "Rita Conta", 7.5D, "906")
+                   cr.HistoricoPagamentoMensalista(inicio.AddDays(-1), "Rita Conta", 100D, "906")
+                   cr.HistoricoPagamentoMensalista(Now.Date, "Outra Conta", 100D, "906")
+                   Dim f As New FrmExtradodePagamentosMensalistasn
+                   f.Show()
+                   f.CboCliente.Text = "Rita Conta"
+                   Ui.Click(f.Button1)
+                   Assert.Equal(2, f.gv.Rows.Count)
+                   Assert.Equal(20D, CDec(f.txttotal.Text))
+                   f.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeletedEntryAndPaymentSetTheBalanceRight()
+        Ui.Run(Sub()
+                   Entra("907")
+                   Dim cr As New Configuracoes
+                   cr.CadastroMensalista("Bia Conta", Now.Date, 7.5D, "Pão", "pendente", "1", "1", 0, 7.5D, "907")
+                   cr.CadastroMensalista("Bia Conta", Now.Date, 42.5D, "Queijo", "pendente", "1", "2", 0, 42.5D, "907")
+                   cr.HistoricoPagamentoMensalista(Now.Date, "Bia Conta", 20D, "907")
+                   cr.cadastraSaldoPagamentoMensalista("Bia Conta", "30,00", "907")
+                   Dim f As New Frmexcluimensalista
+                   f.Show()
+                   f.CboCliente.Text = "Bia Conta"
+                   Ui.Click(f.Button1)
+                   Dim pao = f.gvLancamentos.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(5).Value = "Pão")
+                   f.gvLancamentos.CurrentCell = pao.Cells(1)
+                   f.ExcluiLancamento()
+                   Assert.Equal({"Queijo"}, cr.BuscaMensalistaExcluirNome("Bia Conta", "907").WelroRenTbMensalista.Rows.Cast(Of DataRow).Select(Function(r) r("produto").ToString))
+                   Assert.Equal(22.5D, Saldo("Bia Conta", "907"))
+                   f.gvPagamentos.CurrentCell = f.gvPagamentos.Rows(0).Cells(1)
+                   f.ExcluiPagamento()
+                   Assert.Equal(0, f.gvPagamentos.Rows.Count)
+                   Assert.Equal(42.5D, Saldo("Bia Conta", "907"))
+                   f.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SatCouponIsListedAndShown()
+        Ui.Run(Sub()
+                   Entra("908")
+                   AbreCaixa("908")
+                   Produto("7890000000908", "Cafe Cupom 908", "7,50", 10, "908")
+                   Dim cr As New Configuracoes
+                   cr.BuscaCaixaAbertoNOVO(Format(Now, "ddMMyyyy"), 1, "908")
+                   Telas.FrmBalcao.lblNomeCaixa.Text = cr.gNomeCaixa
+                   Telas.FrmBalcao.lbldataCaixa.Text = Format(Now, "dd/MM/yyyy")
+                   Telas.FrmBalcao.lblIdCaixa.Text = cr.gidNumeroCaixa
+                   Telas.FrmBalcao.Show()
+                   Telas.FrmBalcao.txtcodigoBarras.Text = "7890000000908"
+                   Telas.FrmBalcao.txtquantidade.Text = "2"
+                   Telas.FrmBalcao.BuscaProduto()
+                   Ui.Click(Telas.FrmBalcao.Button7)
+                   Telas.FrmBalcao.Close()
+                   Dim f As New Form4
+                   f.Show()
+                   Assert.EndsWith(".xml", f.ListBox1.SelectedItem.ToString)
+                   Assert.Contains("Cafe Cupom 908", f.txtCupom.Text)
+                   Assert.Contains("TOTAL R$ 15.00", f.txtCupom.Text)
+                   f.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AppOrderReachesTheCaixa()
+        Ui.Run(Sub()
+                   Telas.MDIprincipal.Show()
+                   Entra("909")
+                   Dim f As New FrmVendasOnline
+                   f.Show()
+                   Ui.Click(f.Button3)
+                   Assert.Contains("Escolha um pedido", Ui.Messages)
+                   Dim app As New DsVendasAPPTableAdapters.WelroRenTbVendasAPPTableAdapter
+                   app.Insert("P909", "Arroz App", 2D, 6D, 12D, "7890000000919", "", 909, "Pix", "Joana App", Nothing, "Sim", "Aberto")
+                   app.Insert("P909", "Feijao App", 1D, 8D, 8D, "7890000000929", "", 909, "Pix", "Joana App", Nothing, "Sim", "Aberto")
+                   app.Insert("P900", "Arroz App", 1D, 6D, 6D, "7890000000919", "", 900, "Dinheiro", "Outra Conta", Nothing, "Sim", "Aberto")
+                   Ui.Click(f.Button1)
+                   Assert.Equal(2, f.gv.Rows.Count)
+                   Ui.Click(f.Button3)
+                   Assert.Contains("Nenhum caixa aberto hoje, inicie o caixa", Ui.Messages)
+                   AbreCaixa("909")
+                   Produto("7890000000919", "Arroz App", "6,00", 10, "909")
+                   Produto("7890000000929", "Feijao App", "8,00", 10, "909")
+                   Dim cr As New Configuracoes
+                   cr.ModuloCadastroTipodePamento("Dinheiro", "0", "", "909")
+                   cr.ModuloCadastroTipodePamento("Pix", "0", "", "909")
+                   Ui.Click(f.Button3)
+                   Assert.Equal(2, Telas.FrmBalcao.GV.Rows.Count)
+                   Assert.Equal(20D, CDec(Telas.FrmBalcao.txttotal.Text))
+                   Assert.Equal("Pix", Telas.FrmBalcao.cboPagamento.Text)
+                   Assert.Equal("Joana App", Telas.FrmBalcao.lblcliente.Text)
+                   Telas.FrmBalcao.Close()
+                   Telas.MDIprincipal.Hide()
+                   f.Dispose()
+               End Sub)
+    End Sub
+End Class
