@@ -20,8 +20,8 @@ CREATE TABLE [dbo].[WelroRentbEmpresa] (
     [Apelido] [nvarchar](50) NULL DEFAULT (''),
     [Nro] [nvarchar](10) NULL DEFAULT (''),
     [Icms] [nvarchar](10) NULL DEFAULT (''),
-    [CFOP] [nvarchar](10) NULL DEFAULT (''),
-    [tpAmb] [nvarchar](1) NULL DEFAULT (''),
+    [CFOP] [nvarchar](10) NULL DEFAULT ('5102'),
+    [tpAmb] [nvarchar](1) NULL DEFAULT ('2'),
     [funcionario] [nvarchar](10) NULL DEFAULT (''),
     [Etiqueta] [nvarchar](50) NULL DEFAULT ('')
 )

@@ -38,7 +38,7 @@ Partial Public Class FrmOrcamentoProdutos
                     produto = row.Cells(0).Value
                     Quantidade = row.Cells(1).Value
                     unidade = row.Cells(2).Value
-                    valor = row.Cells(3).Value
+                    valor = row.Cells(2).Value
                     CodigoBarras = row.Cells(4).Value
                     ' Text values convert under the current culture, which uses a decimal comma,
                     ' e.g. 2,50 x "3" = 7,50.
@@ -92,7 +92,8 @@ Partial Public Class FrmOrcamentoProdutos
                     ' When the entry is saved, stock is lowered and the receipt prints twice. If
                     ' it fails, the user chooses whether to print.
                     If gv = True Then
-
+                        ' TiraEstoque lowers the stock of the current row, so this row is made current.
+                        PDV.CurrentCell = row.Cells(0)
                         TiraEstoque()
 
                         Imprimir_Fornecedores()

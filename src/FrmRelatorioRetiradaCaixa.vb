@@ -11,6 +11,8 @@ Public Class FrmRelatorioRetiradaCaixa
         Dim DataAtual As String = Dia & "/" & Mes & "/" & Ano
 
         DataToolStripTextBox.Text = DataAtual
+        ' The withdrawals of the day in the box (as the closing screen reads them) feed the report.
+        TbRetiradaCaixaBindingSource.DataSource = New Configuracoes().CarregaRetiradaCaixaFinal(DataToolStripTextBox.Text, MDIprincipal.lblIdAdmin.Text)
 
         ReportViewer1.RefreshReport()
     End Sub
@@ -19,6 +21,7 @@ Public Class FrmRelatorioRetiradaCaixa
         Dim Caixa As Integer = CInt(MDIprincipal.lblReferenciaCaixa.Text)
 
         Try
+            TbRetiradaCaixaBindingSource.DataSource = New Configuracoes().CarregaRetiradaCaixaFinal(DataToolStripTextBox.Text, MDIprincipal.lblIdAdmin.Text)
             ReportViewer1.RefreshReport()
         Catch ex As System.Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
