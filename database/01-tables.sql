@@ -353,14 +353,6 @@ CREATE TABLE [dbo].[WelroRentbComissãoVendedor] (
     [IdAdmin] [int] NULL
 )
 GO
-CREATE TABLE [dbo].[WelroRentbSessaoVendasDiaria] (
-    [IdNumero] [int] IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    [Caixa] [nvarchar](50) NULL,
-    [Vendedor] [nvarchar](100) NULL,
-    [Total] [decimal](18, 2) NULL,
-    [IdAdmin] [int] NULL
-)
-GO
 CREATE TABLE [dbo].[WelroRentbFechamentoCaixaMensal] (
     [IdNumero] [int] IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [Data] [datetime] NULL,

@@ -117,3 +117,7 @@ FROM [dbo].[WelroRentbMovimentacaoCaixaAberto] m
 INNER JOIN [dbo].[WelroRentbNomeCaixa] n
         ON n.NomeCaixa = m.NomeCaixa AND n.IdResp = m.IdResp AND n.IdAdmin = m.IdAdmin
 GO
+CREATE VIEW [dbo].[WelroRentbSessaoVendasDiaria] AS
+SELECT s.IdNumero, s.NomeCaixa AS Caixa, s.Vendedor, s.Total, s.IdAdmin
+FROM [dbo].[WelroRentbSessaoMoviementoCaixa] s
+GO

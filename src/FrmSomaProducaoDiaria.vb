@@ -21,7 +21,7 @@ Public Class FrmSomaProducaoDiaria
         Dim plano As String = cboplano.Text
         Dim caixa As String = txtNomeCaixa.Text
         Dim idadmin As String = MDIprincipal.lblIdAdmin.Text
-        gv.DataSource = cr.BuscaProducaoDiaria(caixa, plano, idadmin)
+        gv.DataSource = cr.BuscaProducaoDiaria(caixa, plano, idadmin).WelroRenTbSessaoVendasDiaria
 
     End Sub
 
