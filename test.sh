@@ -19,6 +19,6 @@ tests="$(pwd)/tests/WelroRen.Tests/bin/Debug/net48/WelroRen.Tests.dll"
 export WELROREN_RUN="$(pwd)/$run"
 cd "$run"
 status=0
-http_proxy=http://127.0.0.1:18080 no_proxy=127.0.0.1,localhost xvfb-run -a mono "$runner" "$tests" -parallel none | tee xunit.log || status=$?
+http_proxy=http://127.0.0.1:18080 no_proxy=127.0.0.1,localhost timeout 2400 xvfb-run -a mono "$runner" "$tests" -parallel none | tee xunit.log || status=$?
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' xunit.log | while read t e f k; do echo "$((t-e-f-k)) passed, $((e+f)) failed, $k skipped"; done
 exit $status

@@ -44,13 +44,14 @@ Public Module Ui
     Public Sub Run(action As Action)
         Start()
         Dim failure As Exception = Nothing
-        host.Invoke(Sub()
-                        Try
-                            action()
-                        Catch ex As Exception
-                            failure = ex
-                        End Try
-                    End Sub)
+        Dim done = host.BeginInvoke(Sub()
+                                        Try
+                                            action()
+                                        Catch ex As Exception
+                                            failure = ex
+                                        End Try
+                                    End Sub)
+        If Not done.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("the forms' thread is blocked")
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
