@@ -38,7 +38,7 @@ Public Class FrmConsultaAgendaVeterinario
             .Columns(1).DefaultCellStyle.Format = "hh:mm"
             .Columns(2).Width = 130
             .Columns(3).Width = 80
-            .Columns(3).DefaultCellStyle.Format = "hh:mm"
+            .Columns(3).DefaultCellStyle.Format = "HH:mm"
             .Columns(4).Width = 140
             .Columns(5).Width = 80
 
@@ -154,7 +154,7 @@ Public Class FrmConsultaAgendaVeterinario
             .Columns(1).DefaultCellStyle.Format = "hh:mm"
             .Columns(2).Width = 130
             .Columns(3).Width = 80
-            .Columns(3).DefaultCellStyle.Format = "hh:mm"
+            .Columns(3).DefaultCellStyle.Format = "HH:mm"
             .Columns(4).Width = 140
             .Columns(5).Width = 80
 

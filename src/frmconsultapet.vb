@@ -55,9 +55,8 @@ Public Class frmconsultapet
         txtraca.Text = GV.CurrentRow.Cells(3).Value.ToString
         txtcor.Text = GV.CurrentRow.Cells(4).Value.ToString
         txtsexo.Text = GV.CurrentRow.Cells(5).Value.ToString
-        ' Setting Text makes the picker parse the string, so the column must hold a date it can
-        ' read.
-        txtnascimetno.Text = GV.CurrentRow.Cells(6).Value.ToString
+        ' Mono's picker parses Text only in its own short format, so the date goes in as a Date.
+        txtnascimetno.Value = CDate(GV.CurrentRow.Cells(6).Value)
         txtcliente.Text = GV.CurrentRow.Cells(7).Value.ToString
         txtobs.Text = GV.CurrentRow.Cells(8).Value.ToString
 
