@@ -446,6 +446,7 @@ Partial Public Class Configuracoes
             cmd.Parameters.AddWithValue("@idnumero", idnumero)
             cmd.Parameters.AddWithValue("@IdAdmin", IdAdmin)
             cmd.ExecuteNonQuery()
+            Return True
         Catch ex As Exception
 
         Finally

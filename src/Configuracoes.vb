@@ -196,7 +196,7 @@ Partial Public Class Configuracoes
     Public preclientetelefone1 As String
     Public preclientetelefone2 As String
     Public preclienteemail As String
-    Public preclientecep As String
+    Public preclientecep As String = ""
     Public preclientecontato As String
     Public preclientergcontato As String
     Public preclientetxtcpfcontato As String

@@ -166,7 +166,7 @@ Partial Class FrmBaixaContasPagar2
         'TbBancoBindingSource
         '
         Me.TbBancoBindingSource.DataMember = "TbBanco"
-        Me.TbBancoBindingSource.DataSource = Me.DsBBBindingSource
+        Me.TbBancoBindingSource.DataSource = Me.DsBB
         '
         'DsBBBindingSource
         '

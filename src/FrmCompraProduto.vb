@@ -278,8 +278,8 @@ Public Class FrmCompraProduto
     End Sub
     ''' <summary>
     ''' Reads the selected row by column position, so the column order of WelroRenVwAddEstoque is a
-    ''' contract here. Indexes 19, 24 and 25 must exist even though the grid setup never mentions
-    ''' them. Column 0 is the id and fills both IdNumeroTextBox and IdProdutoTextBox.
+    ''' contract here. The columns after foto are read by name: Mono's grid makes no column for the
+    ''' foto bytes. Column 0 is the id and fills both IdNumeroTextBox and IdProdutoTextBox.
     ''' </summary>
     Sub CarregarCamposGV()
 
@@ -295,13 +295,13 @@ Public Class FrmCompraProduto
         PrecoVendaTextBox.Text = TbNomeProdutoDataGridView.CurrentRow.Cells(8).Value.ToString()
         PrecoPromocaoTextBox.Text = TbNomeProdutoDataGridView.CurrentRow.Cells(9).Value.ToString()
         QuantidadeTextBox.Text = TbNomeProdutoDataGridView.CurrentRow.Cells(6).Value.ToString()
-        EstoqueInicialTextBox.Text = TbNomeProdutoDataGridView.CurrentRow.Cells(19).Value.ToString()
+        EstoqueInicialTextBox.Text = TbNomeProdutoDataGridView.CurrentRow.Cells("EstoqueInicial").Value.ToString()
         MargemLucroVenda1TextBox.Text = TbNomeProdutoDataGridView.CurrentRow.Cells(12).Value.ToString()
         MargemLucroPromocao1TextBox.Text = TbNomeProdutoDataGridView.CurrentRow.Cells(13).Value.ToString()
         EmpresaTextBox.Text = TbNomeProdutoDataGridView.CurrentRow.Cells(10).Value.ToString()
 
-        txtGrade.Text = TbNomeProdutoDataGridView.CurrentRow.Cells(24).Value.ToString()
-        txtNotaFiscal.Text = TbNomeProdutoDataGridView.CurrentRow.Cells(25).Value.ToString()
+        txtGrade.Text = TbNomeProdutoDataGridView.CurrentRow.Cells("grade").Value.ToString()
+        txtNotaFiscal.Text = TbNomeProdutoDataGridView.CurrentRow.Cells("notafiscal").Value.ToString()
 
         SomaEstoque()
 

@@ -79,7 +79,7 @@ Public Class FrmConsultaContasReceverPERIODO
     Sub deleta()
         If MsgBox("Deseja Excluir este item ?", MsgBoxStyle.YesNo, "Excluir") = MsgBoxResult.Yes Then
             Dim objcfg As New Configuracoes
-            Dim codigo As String = gv.CurrentRow.Cells(6).Value.ToString
+            Dim codigo As String = gv.CurrentRow.Cells(0).Value.ToString
             Dim resultado As Boolean
             Dim idusuario As String = MDIprincipal.lblIdAdmin.Text
             resultado = objcfg.DeletaContasReceber(codigo, idusuario)

@@ -208,10 +208,11 @@ Public Class FrmProdutoaddFoto
         Try
 
             Dim ContidoDB As Byte()
-            ' Column 8 holds the stored photo bytes, beyond the seven shown fields. A DBNull cell
+            ' The row's foto column holds the stored photo bytes (read from the row, since Mono's
+            ' grid makes no column for bytes), beyond the seven shown fields. A DBNull cell
             ' fails this cast, and empty or undecodable bytes fail the Bitmap constructor; the
             ' Catch shows the default picture for all of these.
-            ContidoDB = gv.CurrentRow.Cells.Item(8).Value
+            ContidoDB = CType(gv.CurrentRow.DataBoundItem, DataRowView)("foto")
             Dim memstr As System.IO.MemoryStream
             ' The stream is left open because a GDI+ Bitmap reads from its source stream for as
             ' long as the image lives.

@@ -202,6 +202,7 @@ Partial Class FrmRelatorioProdutoCategoriaApoio
         '
         'TbCategoriaProdutoDataGridView
         '
+        Me.TbCategoriaProdutoDataGridView.AllowUserToAddRows = False
         Me.TbCategoriaProdutoDataGridView.AutoGenerateColumns = False
         Me.TbCategoriaProdutoDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TbCategoriaProdutoDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CategoriaProdutoDataGridViewTextBoxColumn})

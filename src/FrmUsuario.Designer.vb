@@ -81,7 +81,7 @@ Partial Class FrmUsuario
         'TbNivelAcessoBindingSource3
         '
         Me.TbNivelAcessoBindingSource3.DataMember = "TbNivelAcesso"
-        Me.TbNivelAcessoBindingSource3.DataSource = Me.NiveldeAcessoBindingSource
+        Me.TbNivelAcessoBindingSource3.DataSource = Me.NiveldeAcesso
         '
         'NiveldeAcessoBindingSource
         '

@@ -5,8 +5,9 @@ Imports System.Drawing.Printing
 Imports System.IO
 ''' <summary>
 ''' Screen that reorders the showcase. gv2 lists showcase products and is loaded on open, while gv
-''' lists stock products found by name, barcode or category. Both grids read column 2 as barcode, 12
-''' as position and 15 as photo, so every method here depends on the view keeping that column order.
+''' lists stock products found by name, barcode or category. Both grids read column 2 as barcode,
+''' vitrine as position and Imagem as photo (these two by name, as Mono's grid makes no column for the
+''' foto bytes before them), so every method here depends on the view keeping that column order.
 ''' </summary>
 Public Class frmOrdernarVitrine
     Dim cr As New Configuracoes
@@ -86,10 +87,10 @@ Public Class frmOrdernarVitrine
             Dim idAdmin As String
             Dim strFotoEstoque As String
             idAdmin = MDIprincipal.lblIdAdmin.Text
-            ' Column 15 holds either the literal "Foto", meaning no photo, or an address fetched
+            ' Column Imagem holds either the literal "Foto", meaning no photo, or an address fetched
             ' synchronously on the UI thread. Any failure, including having no current row, is
             ' swallowed and leaves the previous image shown.
-            strFotoEstoque = gv.CurrentRow.Cells(15).Value.ToString
+            strFotoEstoque = gv.CurrentRow.Cells("Imagem").Value.ToString
             If strFotoEstoque = "Foto" Then
                 pcFoto.Image = Nothing
                 pcFoto.BackColor = Nothing
@@ -163,7 +164,7 @@ Public Class frmOrdernarVitrine
     ''' </summary>
     Public Sub CarregaDadosGrid()
         txtCodigoBarrasEstoque.Text = gv.CurrentRow.Cells(2).Value.ToString
-        txtPosicaoEstoque.Text = gv.CurrentRow.Cells(12).Value.ToString
+        txtPosicaoEstoque.Text = gv.CurrentRow.Cells("vitrine").Value.ToString
         idNumeroProduto = gv.CurrentRow.Cells(0).Value.ToString
 
         NomeProduto = gv.CurrentRow.Cells(1).Value.ToString
@@ -225,7 +226,7 @@ Public Class frmOrdernarVitrine
         With gv2
             .DataSource = cr.CarregaOrderVitrine(idAdmin).WelroRenVwManutencaoProdutos
             ' Columns 0 to 14 are indexed here, so the view must return at least 15. gv2_CellEnter
-            ' also reads column 15, which is left visible.
+            ' also reads column Imagem, which is left visible.
             .Columns(0).Visible = False
 
             .Columns(1).Width = 250
@@ -258,13 +259,13 @@ Public Class frmOrdernarVitrine
         Dim strFotoEstoque As String
         Try
             txtCodigoBarrasSite.Text = gv2.CurrentRow.Cells(2).Value.ToString
-            ' Position comes from column 12, the same index CarregaDadosGrid reads for stock rows.
-            txtPosicao.Text = gv2.CurrentRow.Cells(12).Value.ToString
+            ' Position comes from column vitrine, the same column CarregaDadosGrid reads for stock rows.
+            txtPosicao.Text = gv2.CurrentRow.Cells("vitrine").Value.ToString
 
             Dim cr As New Configuracoes
             Dim idAdmin As String
             idAdmin = MDIprincipal.lblIdAdmin.Text
-            strFotoSite = gv2.CurrentRow.Cells(15).Value.ToString
+            strFotoSite = gv2.CurrentRow.Cells("Imagem").Value.ToString
             If strFotoSite = "Foto" Then
                 pcFoto.Image = Nothing
                 pcFoto.BackColor = Nothing
