@@ -59,72 +59,9 @@ Namespace DataSet9TableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class TbUserTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits Global.WelroRen.UpdatableTableAdapterBase
         
-        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-        
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-        
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
-        
-        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
-        
-        Private _clearBeforeFill As Boolean
-        
-        Public Sub New()
-            MyBase.New
-            Me.ClearBeforeFill = true
-        End Sub
-        
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me.InitAdapter
-                End If
-                Return Me._adapter
-            End Get
-        End Property
-        
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me.InitConnection
-                End If
-                Return Me._connection
-            End Get
-        End Property
-        
-        Friend Property Transaction() As Global.System.Data.SqlClient.SqlTransaction
-            Get
-                Return Me._transaction
-            End Get
-            Set
-                Me._transaction = value
-                Me.Adapter.InsertCommand.Transaction = value
-                Me.Adapter.UpdateCommand.Transaction = value
-                Me.Adapter.DeleteCommand.Transaction = value
-            End Set
-        End Property
-        
-        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
-            Get
-                If (Me._commandCollection Is Nothing) Then
-                    Me.InitCommandCollection
-                End If
-                Return Me._commandCollection
-            End Get
-        End Property
-        
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
-        End Property
-        
-        Private Sub InitAdapter()
+        Protected Overrides Sub InitAdapter()
             Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand("DELETE FROM [TbUser] WHERE ([IdNumero] = @Original_IdNumero)", Me.Connection)
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_IdNumero", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "IdNumero", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
@@ -141,12 +78,7 @@ Namespace DataSet9TableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_IdNumero", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "IdNumero", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         End Sub
         
-        Private Sub InitConnection()
-            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = My.MySettings.Default.ConnectionString
-        End Sub
-        
-        Private Sub InitCommandCollection()
+        Protected Overrides Sub InitCommandCollection()
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(1) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand("SELECT IdNumero, Login, Senha, Nivel, data FROM TbUser", Me.Connection)
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand("SELECT IdNumero, Login, Senha, Nivel, data FROM TbUser WHERE (Login LIKE @Login + '%')", Me.Connection)
@@ -175,10 +107,6 @@ Namespace DataSet9TableAdapters
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
             Return returnValue
         End Function
-        
-        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
-            Return Me.Adapter.Update(dataRows)
-        End Function
     End Class
     
     '''<summary>
@@ -187,22 +115,9 @@ Namespace DataSet9TableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class TableAdapterManager
-        Inherits Global.System.ComponentModel.Component
-        
-        Private _updateOrder As UpdateOrderOption
+        Inherits Global.WelroRen.TableAdapterManagerBase
         
         Private _tbUserTableAdapter As TbUserTableAdapter
-        
-        Private _backupDataSetBeforeUpdate As Boolean
-        
-        Public Property UpdateOrder() As UpdateOrderOption
-            Get
-                Return Me._updateOrder
-            End Get
-            Set
-                Me._updateOrder = value
-            End Set
-        End Property
         
         Public Property TbUserTableAdapter() As TbUserTableAdapter
             Get
@@ -213,74 +128,15 @@ Namespace DataSet9TableAdapters
             End Set
         End Property
         
-        Public Property BackupDataSetBeforeUpdate() As Boolean
-            Get
-                Return Me._backupDataSetBeforeUpdate
-            End Get
-            Set
-                Me._backupDataSetBeforeUpdate = value
-            End Set
-        End Property
-        
         '''<summary>
         '''Update all changes to the dataset.
         '''</summary>
         Public Overridable Function UpdateAll(ByVal dataSet As DataSet9) As Integer
-            If (dataSet Is Nothing) Then
-                Throw New Global.System.ArgumentNullException("dataSet")
-            End If
-            If ((dataSet.HasChanges = false) OrElse (Me._tbUserTableAdapter Is Nothing)) Then
+            Dim tableAdapter As TbUserTableAdapter = Me._tbUserTableAdapter
+            If Me.NothingToUpdate(dataSet, tableAdapter) Then
                 Return 0
             End If
-            Dim backupDataSet As Global.System.Data.DataSet = Nothing
-            If Me.BackupDataSetBeforeUpdate Then
-                backupDataSet = New Global.System.Data.DataSet()
-                backupDataSet.Merge(dataSet)
-            End If
-            Dim workConnection As Global.System.Data.SqlClient.SqlConnection = Me._tbUserTableAdapter.Connection
-            Dim workConnOpened As Boolean = false
-            If ((workConnection.State And Global.System.Data.ConnectionState.Open) <> Global.System.Data.ConnectionState.Open) Then
-                workConnection.Open
-                workConnOpened = true
-            End If
-            Dim workTransaction As Global.System.Data.SqlClient.SqlTransaction = workConnection.BeginTransaction
-            Me._tbUserTableAdapter.Transaction = workTransaction
-            Try
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.TbUser.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.TbUser.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.TbUser.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                Dim result As Integer = 0
-                If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
-                    result = (result + Me._tbUserTableAdapter.Update(updatedRows))
-                    result = (result + Me._tbUserTableAdapter.Update(addedRows))
-                Else
-                    result = (result + Me._tbUserTableAdapter.Update(addedRows))
-                    result = (result + Me._tbUserTableAdapter.Update(updatedRows))
-                End If
-                result = (result + Me._tbUserTableAdapter.Update(deletedRows))
-                workTransaction.Commit
-                Return result
-            Catch ex As Global.System.Exception
-                workTransaction.Rollback
-                If (Not (backupDataSet) Is Nothing) Then
-                    dataSet.Clear
-                    dataSet.Merge(backupDataSet)
-                End If
-                Throw
-            Finally
-                Me._tbUserTableAdapter.Transaction = Nothing
-                If workConnOpened Then
-                    workConnection.Close
-                End If
-            End Try
+            Return Me.UpdateTable(dataSet, dataSet.TbUser, tableAdapter.Connection, Sub(t) tableAdapter.Transaction = t, AddressOf tableAdapter.Update)
         End Function
-        
-        '''<summary>
-        '''Update Order Option
-        '''</summary>
-        Public Enum UpdateOrderOption
-            InsertUpdateDelete = 0
-            UpdateInsertDelete = 1
-        End Enum
     End Class
 End Namespace

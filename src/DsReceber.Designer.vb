@@ -64,72 +64,9 @@ Namespace DsReceberTableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class TbReceberTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits Global.WelroRen.UpdatableTableAdapterBase
         
-        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
-        
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-        
-        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
-        
-        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
-        
-        Private _clearBeforeFill As Boolean
-        
-        Public Sub New()
-            MyBase.New
-            Me.ClearBeforeFill = true
-        End Sub
-        
-        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me.InitAdapter
-                End If
-                Return Me._adapter
-            End Get
-        End Property
-        
-        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                If (Me._connection Is Nothing) Then
-                    Me.InitConnection
-                End If
-                Return Me._connection
-            End Get
-        End Property
-        
-        Friend Property Transaction() As Global.System.Data.SqlClient.SqlTransaction
-            Get
-                Return Me._transaction
-            End Get
-            Set
-                Me._transaction = value
-                Me.Adapter.InsertCommand.Transaction = value
-                Me.Adapter.UpdateCommand.Transaction = value
-                Me.Adapter.DeleteCommand.Transaction = value
-            End Set
-        End Property
-        
-        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
-            Get
-                If (Me._commandCollection Is Nothing) Then
-                    Me.InitCommandCollection
-                End If
-                Return Me._commandCollection
-            End Get
-        End Property
-        
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
-        End Property
-        
-        Private Sub InitAdapter()
+        Protected Overrides Sub InitAdapter()
             Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand("DELETE FROM [TbReceber] WHERE ([IdNumero] = @Original_IdNumero)", Me.Connection)
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_IdNumero", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "IdNumero", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
@@ -156,12 +93,7 @@ Namespace DsReceberTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_IdNumero", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "IdNumero", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         End Sub
         
-        Private Sub InitConnection()
-            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = My.MySettings.Default.ConnectionString
-        End Sub
-        
-        Private Sub InitCommandCollection()
+        Protected Overrides Sub InitCommandCollection()
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand("SELECT IdNumero, Data, Descricao, Origem, PlanoReceber, FormaRecebimento, Valor, StatusConta, ContaContabil, CodPlanodeContas FROM TbReceber WHERE (Data = @Data)", Me.Connection)
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Data", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Data", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -180,10 +112,6 @@ Namespace DsReceberTableAdapters
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
             Return returnValue
         End Function
-        
-        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
-            Return Me.Adapter.Update(dataRows)
-        End Function
     End Class
     
     '''<summary>
@@ -192,22 +120,9 @@ Namespace DsReceberTableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class TableAdapterManager
-        Inherits Global.System.ComponentModel.Component
-        
-        Private _updateOrder As UpdateOrderOption
+        Inherits Global.WelroRen.TableAdapterManagerBase
         
         Private _tbReceberTableAdapter As TbReceberTableAdapter
-        
-        Private _backupDataSetBeforeUpdate As Boolean
-        
-        Public Property UpdateOrder() As UpdateOrderOption
-            Get
-                Return Me._updateOrder
-            End Get
-            Set
-                Me._updateOrder = value
-            End Set
-        End Property
         
         Public Property TbReceberTableAdapter() As TbReceberTableAdapter
             Get
@@ -218,75 +133,16 @@ Namespace DsReceberTableAdapters
             End Set
         End Property
         
-        Public Property BackupDataSetBeforeUpdate() As Boolean
-            Get
-                Return Me._backupDataSetBeforeUpdate
-            End Get
-            Set
-                Me._backupDataSetBeforeUpdate = value
-            End Set
-        End Property
-        
         '''<summary>
         '''Update all changes to the dataset.
         '''</summary>
         Public Overridable Function UpdateAll(ByVal dataSet As DsReceber) As Integer
-            If (dataSet Is Nothing) Then
-                Throw New Global.System.ArgumentNullException("dataSet")
-            End If
-            If ((dataSet.HasChanges = false) OrElse (Me._tbReceberTableAdapter Is Nothing)) Then
+            Dim tableAdapter As TbReceberTableAdapter = Me._tbReceberTableAdapter
+            If Me.NothingToUpdate(dataSet, tableAdapter) Then
                 Return 0
             End If
-            Dim backupDataSet As Global.System.Data.DataSet = Nothing
-            If Me.BackupDataSetBeforeUpdate Then
-                backupDataSet = New Global.System.Data.DataSet()
-                backupDataSet.Merge(dataSet)
-            End If
-            Dim workConnection As Global.System.Data.SqlClient.SqlConnection = Me._tbReceberTableAdapter.Connection
-            Dim workConnOpened As Boolean = false
-            If ((workConnection.State And Global.System.Data.ConnectionState.Open) <> Global.System.Data.ConnectionState.Open) Then
-                workConnection.Open
-                workConnOpened = true
-            End If
-            Dim workTransaction As Global.System.Data.SqlClient.SqlTransaction = workConnection.BeginTransaction
-            Me._tbReceberTableAdapter.Transaction = workTransaction
-            Try
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.TbReceber.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.TbReceber.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.TbReceber.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                Dim result As Integer = 0
-                If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
-                    result = (result + Me._tbReceberTableAdapter.Update(updatedRows))
-                    result = (result + Me._tbReceberTableAdapter.Update(addedRows))
-                Else
-                    result = (result + Me._tbReceberTableAdapter.Update(addedRows))
-                    result = (result + Me._tbReceberTableAdapter.Update(updatedRows))
-                End If
-                result = (result + Me._tbReceberTableAdapter.Update(deletedRows))
-                workTransaction.Commit
-                Return result
-            Catch ex As Global.System.Exception
-                workTransaction.Rollback
-                If (Not (backupDataSet) Is Nothing) Then
-                    dataSet.Clear
-                    dataSet.Merge(backupDataSet)
-                End If
-                Throw
-            Finally
-                Me._tbReceberTableAdapter.Transaction = Nothing
-                If workConnOpened Then
-                    workConnection.Close
-                End If
-            End Try
+            Return Me.UpdateTable(dataSet, dataSet.TbReceber, tableAdapter.Connection, Sub(t) tableAdapter.Transaction = t, AddressOf tableAdapter.Update)
         End Function
-        
-        '''<summary>
-        '''Update Order Option
-        '''</summary>
-        Public Enum UpdateOrderOption
-            InsertUpdateDelete = 0
-            UpdateInsertDelete = 1
-        End Enum
     End Class
 End Namespace
 
