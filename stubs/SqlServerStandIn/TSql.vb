@@ -331,6 +331,8 @@ Public Module TSql
         Dim rest = String.Join(" ", w.Skip(k))
         If w.Any(Function(x) x.ToUpperInvariant() = "IDENTITY") Then Return name & " integer PRIMARY KEY AUTOINCREMENT"
         If ty.StartsWith("bit") Then Return name & " bit text " & rest & " COLLATE TSQLBIT"
+        ' Stored as real numbers, so that SUM over whole amounts still comes back with its decimals.
+        If ty.StartsWith("decimal") OrElse ty.StartsWith("numeric") OrElse ty.Contains("money") Then Return name & " " & ty.Replace("(", " real(") & If(ty.Contains("("), "", " real") & " " & rest
         If ty.StartsWith("date") OrElse ty = "smalldatetime" Then Return name & " " & ty & " " & rest & " COLLATE TSQLDATE"
         If (ty.Contains("char") OrElse ty.Contains("text") OrElse ty = "sysname") AndAlso Not rest.ToUpperInvariant().Contains("COLLATE") Then rest &= " COLLATE NOCASE"
         Return name & " " & ty & " " & rest

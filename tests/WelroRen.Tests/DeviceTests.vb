@@ -1,0 +1,191 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Reflection
+Imports WelroRen
+
+''' <summary>
+''' Devices and outside services as the program reaches them, each against its stand-in: the CEP
+''' services, the printer and the DARUMA printer/drawer, the camera, the ticket panel, the updater.
+''' Tenants 600-699.
+''' </summary>
+Public Class DeviceTests
+    Inherits ProgramTest
+
+    ' The program's main window (VB's default instance, one per thread: use it inside Ui.Run).
+    Private Shared ReadOnly Property Main As MDIprincipal
+        Get
+            Return WelroRen.My.MyProject.Forms.MDIprincipal
+        End Get
+    End Property
+
+    Private Shared Sub LeaveField(c As Control)
+        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Address(street As Control, name As Control, district As Control, city As Control, uf As Control) As String
+        Return String.Join("|", street.Text, name.Text, district.Text, city.Text, uf.Text)
+    End Function
+
+    <Fact>
+    Public Sub CepFillsCustomerAddressFromXmlService()
+        Ui.Run(Sub()
+                   Dim f As New FrmCliente
+                   f.txtcep.Text = "01310100"
+                   LeaveField(f.txtcep)
+                   Assert.Equal("Avenida|Paulista|Bela Vista|São Paulo|SP", Address(f.txtlogradouro, f.txtendereco, f.txtbairro, f.txtcidade, f.txtuf))
+                   f.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CepFillsEmployeeAndSupplierAddressFromSoapService()
+        Ui.Run(Sub()
+                   Dim func As New FrmFuncionario, forn As New FrmFornecedor
+                   func.txtcep.Text = "20040020"
+                   forn.txtcep.Text = "80010000"
+                   LeaveField(func.txtcep)
+                   LeaveField(forn.txtcep)
+                   Assert.Equal("Avenida|Rio Branco|Centro|Rio de Janeiro|RJ", Address(func.txtlogradouro, func.txtendereco, func.txtbairro, func.txtcidade, func.txtuf))
+                   Assert.Equal("Rua|XV de Novembro|Centro|Curitiba|PR", Address(forn.txtlogradouro, forn.txtendereco, forn.txtbairro, forn.txtcidade, forn.txtuf))
+                   func.Dispose() : forn.Dispose()
+               End Sub)
+    End Sub
+
+    ' Opens today's register of the tenant and records a sale paid with the given payment type, as
+    ' FrmValidaCaixa and the counter do, then opens the closing screen on it.
+    Private Shared Function ClosingScreen(admin As String, payment As String) As FrmFechamentoCaixaDiario
+        Dim cr As New Configuracoes
+        cr.CadastraAbreCaixa("Ca" & Format(Now, "ddMMyyyy"), Format(Now, "ddMMyyyy"), Format(Now, "hhmm"), "False", "100,00", Format(Now, "dd/MM/yyyy"), 1, admin)
+        cr.FechaSessaoOperacaoCaixa("1", "1", 50D, 0D, 50D, "0", payment, 50D, "1", "1", Today, admin)
+        Main.lblIdAdmin.Text = admin
+        Main.lblReferenciaCaixa.Text = "1"
+        Dim f As New FrmFechamentoCaixaDiario
+        f.Show()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub ClosingPrintsOnThePrinter()
+        Dim pdfs = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before = If(Directory.Exists(pdfs), Directory.GetFiles(pdfs), {})
+        Ui.Run(Sub()
+                   Dim f = ClosingScreen("601", "Pix601")
+                   Assert.Equal("150,00", f.TotalGeralCAIXA.Text)
+                   Ui.Click(f.Button5)
+                   f.Dispose()
+               End Sub)
+        ' CUPS hands the job to its PDF printer, which writes the page to ~/PDF.
+        Dim printed = ""
+        For i = 1 To 150
+            For Each pdf In If(Directory.Exists(pdfs), Directory.GetFiles(pdfs), {}).Except(before)
+                Dim gs As New ProcessStartInfo("gs", "-q -sDEVICE=txtwrite -o - """ & pdf & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+                Dim text = Process.Start(gs).StandardOutput.ReadToEnd()
+                If text.Contains("Pix601") Then printed = text
+            Next
+            If printed <> "" Then Exit For
+            Threading.Thread.Sleep(200)
+        Next
+        Assert.Contains("Fechamento", printed)
+        Assert.Contains("Valor Geral", printed)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingCouponGoesToDarumaAndOpensTheDrawer()
+        Dim drawer = If(File.Exists("gaveta.log"), File.ReadAllLines("gaveta.log").Length, 0)
+        Ui.Run(Sub()
+                   Dim f = ClosingScreen("602", "Pix602")
+                   Ui.Click(f.Button6)
+                   f.Dispose()
+               End Sub)
+        Dim roll = File.ReadAllText("daruma.txt")
+        Assert.Contains("Pix602   -   50", roll)
+        Assert.Contains("Total de Vendas" & vbLf & "150,00", roll)
+        Assert.Equal(drawer + 1, File.ReadAllLines("gaveta.log").Length)
+    End Sub
+
+    <Fact>
+    Public Sub CameraFrameSavedAsProductPhoto()
+        Dim id As Integer
+        Using cn As New SqlConnection(WelroRen.My.MySettings.Default.ConnectionString)
+            cn.Open()
+            Dim add As New SqlCommand("INSERT INTO WelroRentbNomeProduto (Produto, CodigoBarras, Descricao, Status, IdAdmin) VALUES ('Caneca', '7890000000600', 'Caneca azul', 'Sim', 600)", cn)
+            add.ExecuteNonQuery()
+            id = CInt(New SqlCommand("SELECT IdNumero FROM WelroRentbNomeProduto WHERE IdAdmin = 600", cn).ExecuteScalar())
+            add = New SqlCommand("INSERT INTO WelroRentbEstoque (IdProduto, Quantidade, IdAdmin) VALUES (@id, 5, 600)", cn)
+            add.Parameters.AddWithValue("@id", id)
+            add.ExecuteNonQuery()
+        End Using
+        Ui.Run(Sub()
+                   Ui.Messages.Clear()
+                   Main.lblIdAdmin.Text = "600"
+                   Dim f As New FrmProdutoaddFoto
+                   f.Show()
+                   f.gv.CurrentCell = f.gv.Rows(0).Cells(1)
+                   ' The device dialog is modal: pick the camera from a timer, as a user would.
+                   Dim pick As New Windows.Forms.Timer With {.Interval = 100}
+                   AddHandler pick.Tick, Sub()
+                                             For Each d In Application.OpenForms.OfType(Of AForge.Video.DirectShow.VideoCaptureDeviceForm)().ToList()
+                                                 pick.Stop()
+                                                 d.AcceptButton.PerformClick()
+                                             Next
+                                         End Sub
+                   pick.Start()
+                   Ui.Click(f.ButtonCAMARA)
+                   Ui.Pump(600)
+                   Ui.Click(f.Button1)
+                   Ui.Click(f.Button4)
+                   Assert.Contains("Produto Alterado Com Sucesso !", Ui.Messages)
+               End Sub)
+        Using cn As New SqlConnection(WelroRen.My.MySettings.Default.ConnectionString)
+            cn.Open()
+            Dim read As New SqlCommand("SELECT foto FROM WelroRentbNomeProduto WHERE IdNumero = @id", cn)
+            read.Parameters.AddWithValue("@id", id)
+            Using photo = Drawing.Image.FromStream(New MemoryStream(CType(read.ExecuteScalar(), Byte())))
+                Assert.Equal(New Drawing.Size(640, 480), photo.Size)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TicketPanelReceivesTheNextNumber()
+        Ui.Run(Sub()
+                   Main.txtEspelhoPainel.Text = "641"
+                   Dim f As New Form5
+                   f.Show()
+                   Ui.Click(f.Button1)
+                   Assert.Equal("642", f.lblSenha.Text)
+                   ' The panel gets the number on Timer5's turn.
+                   GetType(Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main.Timer5, {EventArgs.Empty})
+                   Main.Timer4.Enabled = False ' Timer5 hands over to the clock; the panel is left off.
+                   f.Dispose()
+               End Sub)
+        Assert.Contains(vbTab & "642" & vbTab, File.ReadAllText("panel.log"))
+    End Sub
+
+    <Fact>
+    Public Sub UpdaterReplacesTheProgramWithTheServedFile()
+        Dim run = Environment.CurrentDirectory
+        Dim served = File.ReadAllBytes(Path.Combine(run, "www", "www.peldavio.example", "Updater", "WelroRen", "WelroRen.zip"))
+        Dim updater = Path.GetFullPath(Path.Combine(run, "..", "..", "src", "UpdatePeldavio", "bin", "Debug", "net48", "UpdatePeldavio.exe"))
+        Dim scratch = Path.Combine(Path.GetTempPath(), "welroren-update-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(scratch)
+        Dim exe = Path.Combine(scratch, "WelroRen.exe")
+        File.WriteAllText(exe, "versão antiga")
+        ' http_proxy (set by test.sh) takes the download to the services stand-in.
+        Dim p = Process.Start(New ProcessStartInfo("mono", """" & updater & """") With {.WorkingDirectory = scratch, .UseShellExecute = False})
+        Dim replaced = False
+        Try
+            For i = 1 To 300
+                replaced = File.Exists(exe) AndAlso File.ReadAllBytes(exe).SequenceEqual(served) AndAlso Not File.Exists(Path.Combine(scratch, "BackupExe.exe"))
+                If replaced OrElse p.HasExited Then Exit For
+                Threading.Thread.Sleep(200)
+            Next
+        Finally
+            ' After the download it waits in its message box, before it would start WelroRen.exe.
+            If Not p.HasExited Then p.Kill()
+            p.WaitForExit()
+        End Try
+        Assert.True(replaced)
+        Directory.Delete(scratch, True)
+    End Sub
+End Class
