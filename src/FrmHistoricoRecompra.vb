@@ -56,8 +56,8 @@ Public Class FrmHistoricoRecompra
         ' By default the range runs from one month ago to now, and the grid loads straight away.
         Dim dataatual As Date = Now
         established = dataatual.AddMonths(-1)
-        data1.Text = established
-        data2.Text = dataatual
+        data1.Value = established
+        data2.Value = dataatual
         CarregaGV()
 
     End Sub

@@ -49,7 +49,7 @@ Public Class FrmSangria
             idNumero = cn.gidNumeroCaixa
             ' The status bar is only filled when the register is not flagged and its date matches
             ' today's ddMMyyyy; otherwise it keeps the designer text, which Cadastrar reads back.
-            If Not flgStatusCaixa And DataNum = DATAHOJE Then
+            If Not flgStatusCaixa = True And DataNum = DATAHOJE Then
                 lblcaixa.Text = NomeCaixa
                 lbldata.Text = Format(Now, "dd/MM/yyyy")
                 lblid.Text = idNumero

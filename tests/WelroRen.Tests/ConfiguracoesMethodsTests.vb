@@ -1,0 +1,209 @@
+Imports System.Reflection
+Imports WelroRen
+
+''' <summary>
+''' The Configuracoes methods of Configuracoes.13.vb, each through the screen that uses it, on rows
+''' the test writes under its own IdAdmin (400-409).
+''' </summary>
+Public Class ConfiguracoesMethodsTests
+    Inherits ProgramTest
+
+    ''' <summary>The program's default form instances (of the forms' thread).</summary>
+    Private Shared ReadOnly Property Telas As Global.WelroRen.My.MyProject.MyForms
+        Get
+            Return Global.WelroRen.My.MyProject.Forms
+        End Get
+    End Property
+
+    Friend Shared Sub LostFocus(control As Control)
+        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Login(idAdmin As String)
+        Telas.MDIprincipal.lblIdAdmin.Text = idAdmin
+        Telas.MDIprincipal.lblReferenciaCaixa.Text = idAdmin & "0"
+        Telas.MDIprincipal.lblUser.Text = "operador" & idAdmin
+        Telas.MDIprincipal.lblnivel.Text = "1"
+    End Sub
+
+    ''' <summary>A product with its stock row, as the stock screens write them.</summary>
+    Friend Shared Sub Produto(nome As String, codigo As String, custo As String, venda As String, quantidade As Decimal,
+                               data As Date, destaque As String, idAdmin As String)
+        Dim cr As New Configuracoes
+        cr.ModuloCadastraEstoqueMULTICADASTROsemFoto(nome, codigo, "", "Fornecedor", "Geral", quantidade, custo, venda, venda, "Loja", "", "", "",
+                                                      data.ToString("dd/MM/yyyy"), "", "Sim", "", idAdmin, destaque, "", "", "")
+        cr.ModuloCadastroEstoqueInicialBuscaIdProdutoMULTICADASTRO(nome, codigo, "", idAdmin)
+        cr.ModuloCadastroEstoqueInicialMULTICADASTRO(cr.gidnumeroProduto, nome, quantidade, "Geral", "Fornecedor", custo, venda, venda, "", "Loja", idAdmin)
+    End Sub
+
+    <Fact>
+    Public Sub SangriaIsReadBackAtTheDailyClosing()
+        Ui.Run(Sub()
+                   Login("400")
+                   Call New Configuracoes().CadastraAbreCaixa("Caixa400", Format(Now, "ddMMyyyy"), "08:00:00", "False", "0", Format(Now, "dd/MM/yyyy"), 4000, "400")
+                   Ui.Messages.Clear()
+                   Using sangria As New FrmSangria
+                       sangria.Show()
+                       sangria.txtDinheiro.Text = "25,50"
+                       sangria.txtDebito.Text = "10,00"
+                       sangria.txtCredito.Text = "4,50"
+                       Ui.Click(sangria.Button1)
+                       Assert.Contains("Cadastro Realizado", Ui.Messages)
+                   End Using
+
+                   Using fechamento As New FrmFechamentoCaixaDiario
+                       fechamento.Show()
+                       Assert.Equal(1, fechamento.gvSangria.Rows.Count)
+                       Assert.Equal(25.5D, CDec(fechamento.txtDinheiro.Text))
+                       Assert.Equal(10D, CDec(fechamento.txtDebito.Text))
+                       Assert.Equal(40D, CDec(fechamento.txtValorTotalSangria.Text))
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CpfAndCnpjChecks()
+        Ui.Run(Sub()
+                   Using funcionario As New FrmFuncionario
+                       funcionario.Show()
+                       funcionario.txtcpf.Text = "52998224725"
+                       LostFocus(funcionario.txtcpf)
+                       Assert.Equal("CPF VÁLIDO", funcionario.lblmsg.Text)
+                       funcionario.txtcpf.Text = "52998224735"
+                       LostFocus(funcionario.txtcpf)
+                       Assert.Equal("CPF INVÁLIDO", funcionario.lblmsg.Text)
+                   End Using
+
+                   Using fornecedor As New FrmFornecedor
+                       fornecedor.Show()
+                       fornecedor.txtcnpj.Text = "11222333000181"
+                       LostFocus(fornecedor.txtcnpj)
+                       Assert.Equal("CNPJ VÁLIDO", fornecedor.lblmsg.Text)
+                       fornecedor.txtcnpj.Text = "11222333000191"
+                       LostFocus(fornecedor.txtcnpj)
+                       Assert.Equal("CNPJ INVÁLIDO", fornecedor.lblmsg.Text)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RepurchaseRadarListsEachPurchaseOfThePeriod()
+        Dim cr As New Configuracoes
+        cr.CadastraHistoricoVendaCliente("Marta Radar", "Arroz", "1", 10D, "Dinheiro", Today.AddDays(-10), "9001", "111", "401")
+        cr.CadastraHistoricoVendaCliente("Marta Radar", "Feijão", "1", 5D, "Dinheiro", Today.AddDays(-10), "9001", "112", "401")
+        cr.CadastraHistoricoVendaCliente("Marta Radar", "Arroz", "2", 20D, "Dinheiro", Today.AddDays(-3), "9002", "111", "401")
+        cr.CadastraHistoricoVendaCliente("Marta Radar", "Arroz", "1", 10D, "Dinheiro", Today.AddDays(-90), "9000", "111", "401")
+        Ui.Run(Sub()
+                   Login("401")
+                   Using f As New FrmHistoricoRecompra
+                       f.Show()
+                       Assert.Equal(2, f.gv.Rows.Count)
+                       Assert.Equal("Marta Radar", f.gv.Rows(0).Cells(3).Value)
+                       Assert.Equal(15D, CDec(f.gv.Rows(0).Cells(4).Value))
+                       Assert.Equal(20D, CDec(f.gv.Rows(1).Cells(4).Value))
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AveragePriceReportGivesMeanMarginAndDays()
+        Produto("Caneca Media", "4020001", "10,00", "16,00", 4D, Today.AddDays(-100), "Não", "402")
+        Ui.Run(Sub()
+                   Login("402")
+                   Using f As New FrmProdutoMedia
+                       f.Show()
+                       f.CheckBox1.Checked = True
+                       Ui.Click(f.Button2)
+                       Dim row = f.GV.Rows(0)
+                       Assert.Equal("Caneca Media", row.Cells(1).Value)
+                       Assert.Equal("13,00", row.Cells(9).Value)
+                       Assert.Equal("30,00", row.Cells(10).Value)
+                       Assert.Equal(100, CInt(row.Cells(11).Value))
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RestockListPutsTheLowestStockFirst()
+        Produto("Vela Cheia", "4030001", "1,00", "3,00", 7D, Today, "Não", "403")
+        Produto("Vela Quase", "4030002", "1,00", "3,00", 2D, Today, "Não", "403")
+        Ui.Run(Sub()
+                   Login("403")
+                   Using f As New FrmRelatorioReposicao
+                       f.Show()
+                       Assert.Equal(2, f.GV.Rows.Count)
+                       Assert.Equal("Vela Quase", f.GV.Rows(0).Cells(1).Value)
+                       Assert.Equal("Vela Cheia", f.GV.Rows(1).Cells(1).Value)
+                       Assert.Equal(9D, CDec(f.TextBox2.Text))
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VitrineSwapsTwoPositions()
+        Produto("Bolsa Vitrine", "4040001", "20,00", "50,00", 1D, Today, "Sim", "404")
+        Produto("Cinto Vitrine", "4040002", "10,00", "30,00", 1D, Today, "Sim", "404")
+        Dim cr As New Configuracoes
+        cr.TrocaVitrine("1", "404", "4040001")
+        cr.TrocaVitrine("2", "404", "4040002")
+        Ui.Run(Sub()
+                   Login("404")
+                   Using f As New frmOrdernarVitrine
+                       f.Show()
+                       Assert.Equal("Bolsa Vitrine", f.gv2.Rows(0).Cells(1).Value)
+                       f.gv2.CurrentCell = f.gv2.Rows(0).Cells(1)
+                       f.TextBox1.Text = "4040002"
+                       Ui.Click(f.Button3)
+                       f.gv.CurrentCell = f.gv.Rows(0).Cells(1)
+                       Assert.Equal("4040001", f.txtCodigoBarrasSite.Text)
+                       Assert.Equal("4040002", f.txtCodigoBarrasEstoque.Text)
+                       f.txtPosicaoEstoque.Text = "1"
+                       f.txtPosicao.Text = "2"
+                       Ui.Click(f.Button5)
+                       Assert.Equal("Cinto Vitrine", f.gv2.Rows(0).Cells(1).Value)
+                       Assert.Equal("Bolsa Vitrine", f.gv2.Rows(1).Cells(1).Value)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeliveryFindsTheCustomerByPhone()
+        Call New Configuracoes().ModuloCadastrarCliente("", "", "Joana Entrega", #4/2/1985#, "Rua das Flores 40", "Jardim", "Campinas", "SP",
+                                                        "(19)3405-4050", "(19)94050-4050", "", "Portão verde", "13000-405", "405")
+        Ui.Run(Sub()
+                   Login("405")
+                   Using f As New FrmDelivery
+                       f.Show()
+                       f.txttelefonecomercial.Text = "(19)94050-4050"
+                       Ui.Click(f.Button4)
+                       Assert.Equal("Joana Entrega", f.txtnome.Text)
+                       Assert.Equal("Portão verde", f.txtreferencia.Text)
+                       f.txttelefonecomercial.Text = "(19)3405-4050"
+                       f.txtnome.Text = ""
+                       Ui.Click(f.Button4)
+                       Assert.Equal("Joana Entrega", f.txtnome.Text)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BankIsRegisteredAndEmptyFieldRefused()
+        Ui.Run(Sub()
+                   Login("406")
+                   Ui.Messages.Clear()
+                   Using f As New FrmCadastroBanco
+                       f.Show()
+                       f.txtbanco.Text = "Banco 406"
+                       f.txtNumeroBancoTextBox.Text = "406"
+                       Ui.Click(f.Button1)
+                       Assert.Contains("Preencha todos os campos", Ui.Messages)
+                       f.txtagencia.Text = "0406"
+                       Ui.Click(f.Button1)
+                       Assert.Contains("Cadastrado Realizado com sucesso", Ui.Messages)
+                   End Using
+               End Sub)
+        Dim read As New DataSet12
+        Call New DataSet12TableAdapters.TbBancoTableAdapter().FillBy(read.TbBanco, "Banco 406")
+        Assert.Equal("0406", read.TbBanco.Rows(0)("Agencia"))
+    End Sub
+End Class
