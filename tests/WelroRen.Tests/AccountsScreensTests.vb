@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Drawing
 Imports WelroRen
 
@@ -9,18 +8,11 @@ Imports WelroRen
 Public Class AccountsScreensTests
     Inherits ProgramTest
 
-    Private Shared ReadOnly Property Forms As WelroRen.My.MyProject.MyForms
-        Get
-            Return WelroRen.My.MyProject.Forms
-        End Get
-    End Property
-
     <Fact>
     Public Sub PayableShowsUpInConsultaContasPagar()
         Assert.True(New Configuracoes().CadastroPlanodeConta("Aluguel", "851"))
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "851"
-                   Ui.Messages.Clear()
+                   LogIn("851")
                    Dim f As New FrmContasaPagar
                    f.Show()
                    f.cboempresa.Text = "Imobiliária Sol"
@@ -48,8 +40,7 @@ Public Class AccountsScreensTests
     Public Sub ReceivableShowsUpInConsultaContasReceber()
         Assert.True(New Configuracoes().CadastroPlanodeConta("Mensalidades", "852"))
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "852"
-                   Ui.Messages.Clear()
+                   LogIn("852")
                    Dim f As New FrmCadastroReceber
                    f.Show()
                    f.txtdata.Value = #7/18/2031#
@@ -78,8 +69,7 @@ Public Class AccountsScreensTests
     <Fact>
     Public Sub PlanItemListedInFaturaThenDeleted()
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "853"
-                   Ui.Messages.Clear()
+                   LogIn("853")
                    Dim f As New FrmPlanoContas
                    f.Show()
                    f.txtplano.Text = "Energia"
@@ -98,7 +88,7 @@ Public Class AccountsScreensTests
 
                    Dim consulta As New FrmConsultaPlanoContas
                    consulta.Show()
-                   Answer.Yes(consulta)
+                   Ui.AnswerYes(consulta)
                    Ui.Click(consulta.Button1)
                    Assert.Contains("Cadastro Excluido com Sucesso", Ui.Messages)
                    Assert.Equal("0", consulta.lbltotal.Text)
@@ -109,8 +99,7 @@ Public Class AccountsScreensTests
     <Fact>
     Public Sub EmptyFieldsAreRefused()
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "858"
-                   Ui.Messages.Clear()
+                   LogIn("858")
                    Dim telas As Form() = {New FrmContasaPagar, New FrmCadastroReceber, New FrmPlanoContas, New FrmEstoqueExpress, New FrmCompraProdutonNOVO}
                    For Each tela In telas
                        tela.Show()
@@ -126,7 +115,7 @@ Public Class AccountsScreensTests
     <Fact>
     Public Sub ColourChosenIsWhatCarregaFundoApplies()
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "1"
+                   LogIn("1")
                    Dim f As New frmPapeldeParede
                    f.Show()
                    f.cbocor.SelectedItem = "Teal"
@@ -142,9 +131,9 @@ Public Class AccountsScreensTests
 
     <Fact>
     Public Sub StockReportMultipliesQuantityByPrice()
-        CounterSaleTests.Produto(854, "Ração 854", "7000854", "80,00", 3)
+        RegisterProduct("854", "Ração 854", "7000854", "80,00", 3)
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "854"
+                   LogIn("854")
                    Dim f As New FrmRelatorioQuantidadeEstoqueJuntos
                    f.Show()
                    Assert.Equal("Ração 854", f.GV.Rows(0).Cells(1).Value)
@@ -156,10 +145,9 @@ Public Class AccountsScreensTests
 
     <Fact>
     Public Sub ExpressEntryAddsToTheStock()
-        CounterSaleTests.Produto(855, "Coleira 855", "7000855", "25,00", 3)
+        RegisterProduct("855", "Coleira 855", "7000855", "25,00", 3)
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "855"
-                   Ui.Messages.Clear()
+                   LogIn("855")
                    Dim f As New FrmEstoqueExpress
                    f.Show()
                    Assert.Equal(3D, CDec(f.txtestoque.Text))
@@ -169,15 +157,14 @@ Public Class AccountsScreensTests
                    Assert.Equal(5D, CDec(f.txtestoque.Text))
                    f.Close()
                End Sub)
-        Assert.Equal(5D, CounterSaleTests.Estoque(855, "7000855"))
+        Assert.Equal(5D, StockOf("855", "7000855"))
     End Sub
 
     <Fact>
     Public Sub PurchaseOfAProductFoundByNameAddsToTheStockAtItsNewPrice()
-        CounterSaleTests.Produto(856, "Petisco 856", "7000856", "12,00", 4)
+        RegisterProduct("856", "Petisco 856", "7000856", "12,00", 4)
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "856"
-                   Ui.Messages.Clear()
+                   LogIn("856")
                    Dim f As New FrmCompraProdutonNOVO
                    f.Show()
                    f.txtlocalizar.Text = "Petisco"
@@ -196,15 +183,10 @@ Public Class AccountsScreensTests
     ''' <summary>Sales are the registers closed in the period, costs the bills paid in it.</summary>
     <Fact>
     Public Sub MonthlyCostReportGivesSalesCostsAndProfit()
-        Using cn As New SqlConnection(WelroRen.My.MySettings.Default.ConnectionString)
-            cn.Open()
-            Dim cm As New SqlCommand("INSERT INTO WelroRentbNomeCaixa(NomeCaixa,SegundaData,TotalCaixa,IdAdmin) VALUES('Ca857',@d,'500,00',857);" &
-                                     "INSERT INTO WelroRentbContasPagar(Empresa,DataVencimento,DescricaoConta,ValorConta,StatusConta,ValorPago,IdAdmin) VALUES('Luz 857',@d,'Luz','120,00','Pago','120,00',857)", cn)
-            cm.Parameters.AddWithValue("@d", #8/14/2031#)
-            cm.ExecuteNonQuery()
-        End Using
+        Sql("INSERT INTO WelroRentbNomeCaixa(NomeCaixa,SegundaData,TotalCaixa,IdAdmin) VALUES('Ca857',@p0,'500,00',857);" &
+            "INSERT INTO WelroRentbContasPagar(Empresa,DataVencimento,DescricaoConta,ValorConta,StatusConta,ValorPago,IdAdmin) VALUES('Luz 857',@p0,'Luz','120,00','Pago','120,00',857)", #8/14/2031#)
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "857"
+                   LogIn("857")
                    Dim f As New FrmRelatorioMensalCusto
                    f.Show()
                    f.txtdata1.Value = #8/1/2031#

@@ -12,25 +12,6 @@ Public Class CaixaScreensTests
     Private ReadOnly Hoje As String = Format(Now, "dd/MM/yyyy")
     Private ReadOnly Caixa As String = "Ca" & Format(Now, "ddMMyyyy")
 
-    ''' <summary>The main window's labels as login leaves them for a supervisor (nivel 1).</summary>
-    Friend Shared Sub Entra(admin As String)
-        Dim m = WelroRen.My.MyProject.Forms.MDIprincipal
-        m.lblIdAdmin.Text = admin
-        m.lblReferenciaCaixa.Text = admin
-        m.lblUser.Text = "Vendedor " & admin
-        m.lblnivel.Text = "1"
-    End Sub
-
-    ''' <summary>Text the report viewer of a screen shows.</summary>
-    Friend Shared Function Relatorio(f As Form, Optional nome As String = "ReportViewer1") As String
-        Return f.Controls.Find(nome, True)(0).Controls.OfType(Of TextBox)().Single().Text
-    End Function
-
-    ''' <summary>Some line of the text holds every part.</summary>
-    Friend Shared Sub TemLinha(texto As String, ParamArray partes As String())
-        Assert.True(texto.Split(ChrW(10)).Any(Function(l) partes.All(Function(p) l.Contains(p))), String.Join(" + ", partes) & " not in:" & vbLf & texto)
-    End Sub
-
     ''' <summary>
     ''' Today's register opened with the balance given (FrmValidaCaixa.ResultadoFalse), then one sale of
     ''' 2 x "Bolo" at 12,50 paid with pagamento (FrmBalcao: session, item, payment, session totals,
@@ -55,7 +36,7 @@ Public Class CaixaScreensTests
     <Fact>
     Public Sub DailyReportsShowTheSale()
         Ui.Run(Sub()
-                   Entra("201")
+                   LogIn("201", user:="Vendedor 201")
                    Venda("201", "201,00", "Pix 201")
                    Dim diario As New FrmRelatorioCaixaDiario
                    diario.Show()
@@ -77,7 +58,7 @@ Public Class CaixaScreensTests
     <Fact>
     Public Sub PaymentTypeAndSellerReports()
         Ui.Run(Sub()
-                   Entra("202")
+                   LogIn("202", user:="Vendedor 202")
                    Venda("202", "0,00", "Pix 202")
                    Dim pagamentos As New FrmCaixaPagamentos
                    pagamentos.Show()
@@ -97,7 +78,7 @@ Public Class CaixaScreensTests
     <Fact>
     Public Sub SellerProduction()
         Ui.Run(Sub()
-                   Entra("203")
+                   LogIn("203", user:="Vendedor 203")
                    Venda("203", "0,00", "Pix 203")
                    Dim producao As New FrmRelatorioProducaoVendas
                    producao.Show()
@@ -115,7 +96,7 @@ Public Class CaixaScreensTests
     <Fact>
     Public Sub ProductsSoldReports()
         Ui.Run(Sub()
-                   Entra("204")
+                   LogIn("204", user:="Vendedor 204")
                    Venda("204", "0,00", "Pix 204")
                    Dim quantidade As New FrmRelatorioVendasQuantidadeProduto
                    quantidade.Show()
@@ -141,8 +122,7 @@ Public Class CaixaScreensTests
     <Fact>
     Public Sub ClosingTheRegisterThenMonthlyReports()
         Ui.Run(Sub()
-                   Entra("205")
-                   Ui.Messages.Clear()
+                   LogIn("205", user:="Vendedor 205")
                    Dim semCaixa As New FrmFechamentoCaixaDiario
                    semCaixa.Show()
                    Assert.Contains("Caixa Ainda Não Foi Aberto", Ui.Messages)
@@ -190,7 +170,7 @@ Public Class CaixaScreensTests
     <Fact>
     Public Sub ChangingAPaymentShowsTheDaysSales()
         Ui.Run(Sub()
-                   Entra("206")
+                   LogIn("206", user:="Vendedor 206")
                    Dim cr As New Configuracoes
                    cr.ModuloCadastroTipodePamento("Cartão 206", "30", "Loja", "206")
                    cr.ModuloCadastroTipodePamento("Pix 206", "0", "Loja", "206")
@@ -208,7 +188,7 @@ Public Class CaixaScreensTests
     <Fact>
     Public Sub MonthlyCustomersList()
         Ui.Run(Sub()
-                   Entra("207")
+                   LogIn("207", user:="Vendedor 207")
                    Dim cr As New Configuracoes
                    cr.cadastraSaldoPagamentoMensalista("Mensalista 207", "33,00", "207")
                    Dim relacao As New RelacaoCliente

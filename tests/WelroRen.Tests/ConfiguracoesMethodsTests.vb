@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports WelroRen
 
 ''' <summary>
@@ -8,38 +7,10 @@ Imports WelroRen
 Public Class ConfiguracoesMethodsTests
     Inherits ProgramTest
 
-    ''' <summary>The program's default form instances (of the forms' thread).</summary>
-    Private Shared ReadOnly Property Telas As Global.WelroRen.My.MyProject.MyForms
-        Get
-            Return Global.WelroRen.My.MyProject.Forms
-        End Get
-    End Property
-
-    Friend Shared Sub LostFocus(control As Control)
-        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub Login(idAdmin As String)
-        Telas.MDIprincipal.lblIdAdmin.Text = idAdmin
-        Telas.MDIprincipal.lblReferenciaCaixa.Text = idAdmin & "0"
-        Telas.MDIprincipal.lblUser.Text = "operador" & idAdmin
-        Telas.MDIprincipal.lblnivel.Text = "1"
-    End Sub
-
-    ''' <summary>A product with its stock row, as the stock screens write them.</summary>
-    Friend Shared Sub Produto(nome As String, codigo As String, custo As String, venda As String, quantidade As Decimal,
-                               data As Date, destaque As String, idAdmin As String)
-        Dim cr As New Configuracoes
-        cr.ModuloCadastraEstoqueMULTICADASTROsemFoto(nome, codigo, "", "Fornecedor", "Geral", quantidade, custo, venda, venda, "Loja", "", "", "",
-                                                      data.ToString("dd/MM/yyyy"), "", "Sim", "", idAdmin, destaque, "", "", "")
-        cr.ModuloCadastroEstoqueInicialBuscaIdProdutoMULTICADASTRO(nome, codigo, "", idAdmin)
-        cr.ModuloCadastroEstoqueInicialMULTICADASTRO(cr.gidnumeroProduto, nome, quantidade, "Geral", "Fornecedor", custo, venda, venda, "", "Loja", idAdmin)
-    End Sub
-
     <Fact>
     Public Sub SangriaIsReadBackAtTheDailyClosing()
         Ui.Run(Sub()
-                   Login("400")
+                   LogIn("400", "4000")
                    Call New Configuracoes().CadastraAbreCaixa("Caixa400", Format(Now, "ddMMyyyy"), "08:00:00", "False", "0", Format(Now, "dd/MM/yyyy"), 4000, "400")
                    Ui.Messages.Clear()
                    Using sangria As New FrmSangria
@@ -94,7 +65,7 @@ Public Class ConfiguracoesMethodsTests
         cr.CadastraHistoricoVendaCliente("Marta Radar", "Arroz", "2", 20D, "Dinheiro", Today.AddDays(-3), "9002", "111", "401")
         cr.CadastraHistoricoVendaCliente("Marta Radar", "Arroz", "1", 10D, "Dinheiro", Today.AddDays(-90), "9000", "111", "401")
         Ui.Run(Sub()
-                   Login("401")
+                   LogIn("401", "4010")
                    Using f As New FrmHistoricoRecompra
                        f.Show()
                        Assert.Equal(2, f.gv.Rows.Count)
@@ -107,9 +78,9 @@ Public Class ConfiguracoesMethodsTests
 
     <Fact>
     Public Sub AveragePriceReportGivesMeanMarginAndDays()
-        Produto("Caneca Media", "4020001", "10,00", "16,00", 4D, Today.AddDays(-100), "Não", "402")
+        RegisterProduct("402", "Caneca Media", "4020001", "16,00", 4D, "10,00", Today.AddDays(-100), "Não")
         Ui.Run(Sub()
-                   Login("402")
+                   LogIn("402", "4020")
                    Using f As New FrmProdutoMedia
                        f.Show()
                        f.CheckBox1.Checked = True
@@ -125,10 +96,10 @@ Public Class ConfiguracoesMethodsTests
 
     <Fact>
     Public Sub RestockListPutsTheLowestStockFirst()
-        Produto("Vela Cheia", "4030001", "1,00", "3,00", 7D, Today, "Não", "403")
-        Produto("Vela Quase", "4030002", "1,00", "3,00", 2D, Today, "Não", "403")
+        RegisterProduct("403", "Vela Cheia", "4030001", "3,00", 7D, "1,00")
+        RegisterProduct("403", "Vela Quase", "4030002", "3,00", 2D, "1,00")
         Ui.Run(Sub()
-                   Login("403")
+                   LogIn("403", "4030")
                    Using f As New FrmRelatorioReposicao
                        f.Show()
                        Assert.Equal(2, f.GV.Rows.Count)
@@ -141,13 +112,13 @@ Public Class ConfiguracoesMethodsTests
 
     <Fact>
     Public Sub VitrineSwapsTwoPositions()
-        Produto("Bolsa Vitrine", "4040001", "20,00", "50,00", 1D, Today, "Sim", "404")
-        Produto("Cinto Vitrine", "4040002", "10,00", "30,00", 1D, Today, "Sim", "404")
+        RegisterProduct("404", "Bolsa Vitrine", "4040001", "50,00", 1D, "20,00", featured:="Sim")
+        RegisterProduct("404", "Cinto Vitrine", "4040002", "30,00", 1D, "10,00", featured:="Sim")
         Dim cr As New Configuracoes
         cr.TrocaVitrine("1", "404", "4040001")
         cr.TrocaVitrine("2", "404", "4040002")
         Ui.Run(Sub()
-                   Login("404")
+                   LogIn("404", "4040")
                    Using f As New frmOrdernarVitrine
                        f.Show()
                        Assert.Equal("Bolsa Vitrine", f.gv2.Rows(0).Cells(1).Value)
@@ -171,7 +142,7 @@ Public Class ConfiguracoesMethodsTests
         Call New Configuracoes().ModuloCadastrarCliente("", "", "Joana Entrega", #4/2/1985#, "Rua das Flores 40", "Jardim", "Campinas", "SP",
                                                         "(19)3405-4050", "(19)94050-4050", "", "Portão verde", "13000-405", "405")
         Ui.Run(Sub()
-                   Login("405")
+                   LogIn("405", "4050")
                    Using f As New FrmDelivery
                        f.Show()
                        f.txttelefonecomercial.Text = "(19)94050-4050"
@@ -189,8 +160,7 @@ Public Class ConfiguracoesMethodsTests
     <Fact>
     Public Sub BankIsRegisteredAndEmptyFieldRefused()
         Ui.Run(Sub()
-                   Login("406")
-                   Ui.Messages.Clear()
+                   LogIn("406", "4060")
                    Using f As New FrmCadastroBanco
                        f.Show()
                        f.txtbanco.Text = "Banco 406"

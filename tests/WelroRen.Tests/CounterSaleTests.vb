@@ -1,11 +1,9 @@
-Imports System.Data.SqlClient
-Imports System.Reflection
 Imports WelroRen
 
 ''' <summary>
-''' What a shop has before it sells, written the way the program writes it, for one tenant: the
-''' main window's labels as login fills them, products as FrmCadastroEstoque registers them, a
-''' payment type as FrmPagamento does and today's open register as FrmValidaCaixa creates it.
+''' What a shop has before it sells, written the way the program writes it, for one tenant (the
+''' main window and products come from Ui.ShowMainWindow and Ui.RegisterProduct): a payment type
+''' as FrmPagamento does and today's open register as FrmValidaCaixa creates it.
 ''' </summary>
 Public MustInherit Class LojaTest
     Inherits ProgramTest
@@ -15,40 +13,9 @@ Public MustInherit Class LojaTest
         Ui.Run(AddressOf Fecha)
     End Sub
 
-    ''' <summary>The program's default instances (My.Forms) of the forms' thread.</summary>
-    Shared Function Principal() As MDIprincipal
-        Return WelroRen.My.MyProject.Forms.MDIprincipal
-    End Function
-
+    ''' <summary>The counter screen (the default instance of the forms' thread).</summary>
     Shared Function Balcao() As FrmBalcao
-        Return WelroRen.My.MyProject.Forms.FrmBalcao
-    End Function
-
-    ''' <summary>
-    ''' The main window shown for the tenant, as login leaves it (its Load reads the company row);
-    ''' a user number other than "0" makes FrmValidaCaixa wait for Iniciar.
-    ''' </summary>
-    Shared Sub Entra(IdAdmin As Integer)
-        Principal().lblIdAdmin.Text = IdAdmin
-        Principal().lblReferenciaCaixa.Text = IdAdmin
-        Principal().Show()
-        Principal().lblUser.Text = "Operador"
-        Principal().lblNumeroFuncionario.Text = "1"
-    End Sub
-
-    ''' <summary>Promotional price left as the sale price, as FrmCadastroEstoque does when it is empty.</summary>
-    Shared Sub Produto(IdAdmin As Integer, Nome As String, Codigo As String, Preco As String, Estoque As Decimal)
-        Dim c As New Configuracoes
-        Assert.True(c.ModuloCadastraEstoqueMULTICADASTROsemFoto(Nome, Codigo, Nome, "", "", Estoque, "0,00", Preco, Preco, "", "", "", "",
-                                                                Format(Now, "dd/MM/yyyy"), "", "Sim", "", IdAdmin, "Não", "", "", ""))
-        Assert.True(c.ModuloCadastroEstoqueInicialBuscaIdProdutoMULTICADASTRO(Nome, Codigo, "", IdAdmin))
-        c.ModuloCadastroEstoqueInicialMULTICADASTRO(c.gidnumeroProduto, Nome, Estoque, "", "", "0,00", Preco, Preco, "", "", IdAdmin)
-    End Sub
-
-    Shared Function Estoque(IdAdmin As Integer, Codigo As String) As Decimal
-        Dim c As New Configuracoes
-        Assert.True(c.LocalizaBaixaEstoquePeloBalcao(Codigo, IdAdmin))
-        Return CDec(c.gquantidadeBaixaEstoque)
+        Return Forms.FrmBalcao
     End Function
 
     ''' <summary>Two payment types (Cartao with 30 days' grace) and today's register, open.</summary>
@@ -68,30 +35,14 @@ Public MustInherit Class LojaTest
 
     ''' <summary>Rows of the tenant in a table, oldest first.</summary>
     Shared Function Linhas(Tabela As String, IdAdmin As Integer) As DataTable
-        Dim t As New DataTable
-        Using cn As New SqlConnection(WelroRen.My.MySettings.Default.ConnectionString)
-            Dim cm As New SqlCommand("SELECT * FROM " & Tabela & " WHERE IdAdmin=@IdAdmin ORDER BY IdNumero", cn)
-            cm.Parameters.AddWithValue("@IdAdmin", IdAdmin)
-            Call New SqlDataAdapter(cm).Fill(t)
-        End Using
-        Return t
+        Return Sql("SELECT * FROM " & Tabela & " WHERE IdAdmin=@p0 ORDER BY IdNumero", IdAdmin)
     End Function
-
-    ''' <summary>Raises LostFocus as leaving the box does.</summary>
-    Shared Sub Sai(Caixa As Control)
-        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>A key let go on a control.</summary>
-    Shared Sub Tecla(Controle As Control, Tecla As Keys)
-        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Controle, {New KeyEventArgs(Tecla)})
-    End Sub
 
     ''' <summary>A barcode read into the counter screen: the box loses focus and the item is added.</summary>
     Shared Sub Passa(Codigo As String, Optional Quantidade As String = "1")
         Balcao().txtquantidade.Text = Quantidade
         Balcao().txtcodigoBarras.Text = Codigo
-        Sai(Balcao().txtcodigoBarras)
+        LostFocus(Balcao().txtcodigoBarras)
     End Sub
 
     ''' <summary>Answers the next InputBox titled Titulo with Texto (or its default), as pressing OK does.</summary>
@@ -124,9 +75,9 @@ Public Class CounterSaleTests
     <Fact>
     Public Sub SaleOfTwoProductsIsRecordedAndScreenReset()
         Ui.Run(Sub()
-                   Entra(501)
-                   Produto(501, "Caderno 501", "5010001", "12,50", 10)
-                   Produto(501, "Caneta 501", "5010002", "3,00", 20)
+                   ShowMainWindow("501")
+                   RegisterProduct("501", "Caderno 501", "5010001", "12,50", 10)
+                   RegisterProduct("501", "Caneta 501", "5010002", "3,00", 20)
                    AbreCaixa(501)
                    IniciaCaixa()
                    Assert.Equal("Ca" & Format(Now, "ddMMyyyy"), Balcao().lblNomeCaixa.Text)
@@ -135,12 +86,12 @@ Public Class CounterSaleTests
                    Assert.Equal("18,50", Balcao().txtsubtotal.Text)
                    Balcao().cboPagamento.Text = "Dinheiro"
                    Balcao().txtvalorPago.Text = "20,00"
-                   Sai(Balcao().txtvalorPago)
+                   LostFocus(Balcao().txtvalorPago)
                    Ui.Messages.Clear()
                    Ui.Click(Balcao().Button4)
 
-                   Assert.Equal(9D, Estoque(501, "5010001"))
-                   Assert.Equal(18D, Estoque(501, "5010002"))
+                   Assert.Equal(9D, StockOf("501", "5010001"))
+                   Assert.Equal(18D, StockOf("501", "5010002"))
                    Dim sessao = Linhas("WelroRentbSessaoMoviementoCaixa", 501).Rows(0)
                    Assert.Equal(18.5D, CDec(sessao("Total")))
                    Assert.Equal("Dinheiro", sessao("TipoPagamento"))
@@ -158,20 +109,20 @@ Public Class CounterSaleTests
     <Fact>
     Public Sub CancelledItemGoesBackToStock()
         Ui.Run(Sub()
-                   Entra(502)
-                   Produto(502, "Caderno 502", "5020001", "12,50", 10)
-                   Produto(502, "Caneta 502", "5020002", "3,00", 20)
+                   ShowMainWindow("502")
+                   RegisterProduct("502", "Caderno 502", "5020001", "12,50", 10)
+                   RegisterProduct("502", "Caneta 502", "5020002", "3,00", 20)
                    AbreCaixa(502)
                    IniciaCaixa()
                    Passa("5020001")
                    Passa("5020002", "2")
-                   Assert.Equal(18D, Estoque(502, "5020002"))
+                   Assert.Equal(18D, StockOf("502", "5020002"))
                    ' Canc.Item asks the item's number; its default is the last one.
                    Responde("Cancelamento de Item")
                    Ui.Click(Balcao().Button3)
 
-                   Assert.Equal(20D, Estoque(502, "5020002"))
-                   Assert.Equal(9D, Estoque(502, "5020001"))
+                   Assert.Equal(20D, StockOf("502", "5020002"))
+                   Assert.Equal(9D, StockOf("502", "5020001"))
                    Assert.Equal("12,50", Balcao().txtsubtotal.Text)
                    Dim itens = Linhas("WelroRentbMovimentacaoCaixaAberto", 502)
                    Assert.Equal(1, itens.Rows.Count)
@@ -182,15 +133,15 @@ Public Class CounterSaleTests
     <Fact>
     Public Sub SplitPaymentClosesSaleWhenNothingIsLeft()
         Ui.Run(Sub()
-                   Entra(503)
-                   Produto(503, "Caderno 503", "5030001", "12,50", 10)
-                   Produto(503, "Caneta 503", "5030002", "3,00", 20)
+                   ShowMainWindow("503")
+                   RegisterProduct("503", "Caderno 503", "5030001", "12,50", 10)
+                   RegisterProduct("503", "Caneta 503", "5030002", "3,00", 20)
                    AbreCaixa(503)
                    IniciaCaixa()
                    Passa("5030001")
                    Passa("5030002", "2")
                    Ui.Click(Balcao().Button1)
-                   Dim p = WelroRen.My.MyProject.Forms.FrmPagamentoAuxiliar
+                   Dim p = Forms.FrmPagamentoAuxiliar
                    p.cbopag.Text = "Dinheiro"
                    p.TextBox1.Text = "10,00"
                    Ui.Click(p.Button6)
@@ -211,15 +162,15 @@ Public Class CounterSaleTests
                    Dim sessao = Linhas("WelroRentbSessaoMoviementoCaixa", 503).Rows(0)
                    Assert.Equal("Venda MultPagamento", sessao("TipoPagamento"))
                    Assert.Equal(18.5D, CDec(sessao("Total")))
-                   Assert.Equal(9D, Estoque(503, "5030001"))
+                   Assert.Equal(9D, StockOf("503", "5030001"))
                End Sub)
     End Sub
 
     <Fact>
     Public Sub FinishChecksItemsAndAmountPaid()
         Ui.Run(Sub()
-                   Entra(504)
-                   Produto(504, "Caderno 504", "5040001", "12,50", 10)
+                   ShowMainWindow("504")
+                   RegisterProduct("504", "Caderno 504", "5040001", "12,50", 10)
                    AbreCaixa(504)
                    IniciaCaixa()
                    Ui.Messages.Clear()
@@ -229,7 +180,7 @@ Public Class CounterSaleTests
                    ' Finalizar waits for the paid amount to be typed and left.
                    Assert.False(Balcao().Button4.Enabled)
                    Balcao().txtvalorPago.Text = "10,00"
-                   Sai(Balcao().txtvalorPago)
+                   LostFocus(Balcao().txtvalorPago)
                    Assert.True(Balcao().Button4.Enabled)
                    Ui.Click(Balcao().Button4)
                    Assert.Contains("Valor Pago menor que o Total da Venda", Ui.Messages)

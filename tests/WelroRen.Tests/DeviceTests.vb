@@ -1,6 +1,4 @@
-Imports System.Data.SqlClient
 Imports System.IO
-Imports System.Reflection
 Imports WelroRen
 
 ''' <summary>
@@ -11,17 +9,6 @@ Imports WelroRen
 Public Class DeviceTests
     Inherits ProgramTest
 
-    ' The program's main window (VB's default instance, one per thread: use it inside Ui.Run).
-    Private Shared ReadOnly Property Main As MDIprincipal
-        Get
-            Return WelroRen.My.MyProject.Forms.MDIprincipal
-        End Get
-    End Property
-
-    Private Shared Sub LeaveField(c As Control)
-        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     Private Shared Function Address(street As Control, name As Control, district As Control, city As Control, uf As Control) As String
         Return String.Join("|", street.Text, name.Text, district.Text, city.Text, uf.Text)
     End Function
@@ -31,7 +18,7 @@ Public Class DeviceTests
         Ui.Run(Sub()
                    Dim f As New FrmCliente
                    f.txtcep.Text = "01310100"
-                   LeaveField(f.txtcep)
+                   LostFocus(f.txtcep)
                    Assert.Equal("Avenida|Paulista|Bela Vista|São Paulo|SP", Address(f.txtlogradouro, f.txtendereco, f.txtbairro, f.txtcidade, f.txtuf))
                    f.Dispose()
                End Sub)
@@ -43,8 +30,8 @@ Public Class DeviceTests
                    Dim func As New FrmFuncionario, forn As New FrmFornecedor
                    func.txtcep.Text = "20040020"
                    forn.txtcep.Text = "80010000"
-                   LeaveField(func.txtcep)
-                   LeaveField(forn.txtcep)
+                   LostFocus(func.txtcep)
+                   LostFocus(forn.txtcep)
                    Assert.Equal("Avenida|Rio Branco|Centro|Rio de Janeiro|RJ", Address(func.txtlogradouro, func.txtendereco, func.txtbairro, func.txtcidade, func.txtuf))
                    Assert.Equal("Rua|XV de Novembro|Centro|Curitiba|PR", Address(forn.txtlogradouro, forn.txtendereco, forn.txtbairro, forn.txtcidade, forn.txtuf))
                    func.Dispose() : forn.Dispose()
@@ -57,8 +44,7 @@ Public Class DeviceTests
         Dim cr As New Configuracoes
         cr.CadastraAbreCaixa("Ca" & Format(Now, "ddMMyyyy"), Format(Now, "ddMMyyyy"), Format(Now, "hhmm"), "False", "100,00", Format(Now, "dd/MM/yyyy"), 1, admin)
         cr.FechaSessaoOperacaoCaixa("1", "1", 50D, 0D, 50D, "0", payment, 50D, "1", "1", Today, admin)
-        Main.lblIdAdmin.Text = admin
-        Main.lblReferenciaCaixa.Text = "1"
+        LogIn(admin, "1")
         Dim f As New FrmFechamentoCaixaDiario
         f.Show()
         Return f
@@ -105,19 +91,11 @@ Public Class DeviceTests
 
     <Fact>
     Public Sub CameraFrameSavedAsProductPhoto()
-        Dim id As Integer
-        Using cn As New SqlConnection(WelroRen.My.MySettings.Default.ConnectionString)
-            cn.Open()
-            Dim add As New SqlCommand("INSERT INTO WelroRentbNomeProduto (Produto, CodigoBarras, Descricao, Status, IdAdmin) VALUES ('Caneca', '7890000000600', 'Caneca azul', 'Sim', 600)", cn)
-            add.ExecuteNonQuery()
-            id = CInt(New SqlCommand("SELECT IdNumero FROM WelroRentbNomeProduto WHERE IdAdmin = 600", cn).ExecuteScalar())
-            add = New SqlCommand("INSERT INTO WelroRentbEstoque (IdProduto, Quantidade, IdAdmin) VALUES (@id, 5, 600)", cn)
-            add.Parameters.AddWithValue("@id", id)
-            add.ExecuteNonQuery()
-        End Using
+        Sql("INSERT INTO WelroRentbNomeProduto (Produto, CodigoBarras, Descricao, Status, IdAdmin) VALUES ('Caneca', '7890000000600', 'Caneca azul', 'Sim', 600)")
+        Dim id = CInt(Sql("SELECT IdNumero FROM WelroRentbNomeProduto WHERE IdAdmin = 600").Rows(0)(0))
+        Sql("INSERT INTO WelroRentbEstoque (IdProduto, Quantidade, IdAdmin) VALUES (@p0, 5, 600)", id)
         Ui.Run(Sub()
-                   Ui.Messages.Clear()
-                   Main.lblIdAdmin.Text = "600"
+                   LogIn("600")
                    Dim f As New FrmProdutoaddFoto
                    f.Show()
                    f.gv.CurrentCell = f.gv.Rows(0).Cells(1)
@@ -136,27 +114,22 @@ Public Class DeviceTests
                    Ui.Click(f.Button4)
                    Assert.Contains("Produto Alterado Com Sucesso !", Ui.Messages)
                End Sub)
-        Using cn As New SqlConnection(WelroRen.My.MySettings.Default.ConnectionString)
-            cn.Open()
-            Dim read As New SqlCommand("SELECT foto FROM WelroRentbNomeProduto WHERE IdNumero = @id", cn)
-            read.Parameters.AddWithValue("@id", id)
-            Using photo = Drawing.Image.FromStream(New MemoryStream(CType(read.ExecuteScalar(), Byte())))
-                Assert.Equal(New Drawing.Size(640, 480), photo.Size)
-            End Using
+        Using photo = Drawing.Image.FromStream(New MemoryStream(CType(Sql("SELECT foto FROM WelroRentbNomeProduto WHERE IdNumero = @p0", id).Rows(0)(0), Byte())))
+            Assert.Equal(New Drawing.Size(640, 480), photo.Size)
         End Using
     End Sub
 
     <Fact>
     Public Sub TicketPanelReceivesTheNextNumber()
         Ui.Run(Sub()
-                   Main.txtEspelhoPainel.Text = "641"
+                   Forms.MDIprincipal.txtEspelhoPainel.Text = "641"
                    Dim f As New Form5
                    f.Show()
                    Ui.Click(f.Button1)
                    Assert.Equal("642", f.lblSenha.Text)
                    ' The panel gets the number on Timer5's turn.
-                   GetType(Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main.Timer5, {EventArgs.Empty})
-                   Main.Timer4.Enabled = False ' Timer5 hands over to the clock; the panel is left off.
+                   Ui.Raise(Forms.MDIprincipal.Timer5, "OnTick", EventArgs.Empty)
+                   Forms.MDIprincipal.Timer4.Enabled = False ' Timer5 hands over to the clock; the panel is left off.
                    f.Dispose()
                End Sub)
         Assert.Contains(vbTab & "642" & vbTab, File.ReadAllText("panel.log"))

@@ -22,7 +22,7 @@ Public Class ListScreensTests
         cr.ModuloCadastrarCliente("11122233396", "1", "Ana Lima 320", #1/2/1980#, "Rua A 1", "Centro", "Santos", "SP", "1133334444", "11999998888", "ana@x.br", "portao azul", "11000100", "320")
         cr.ModuloCadastrarCliente("", "1", "Bruno 320", #1/2/1981#, "Rua B 2", "Vila", "Santos", "SP", "1", "2", "", "", "11000200", "320")
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "320"
+                   LogIn("320")
                    Dim f As New FrmChamaCliente
                    f.Show()
                    f.txtCliente.Text = "Ana"
@@ -45,7 +45,7 @@ Public Class ListScreensTests
         Dim valid = "C:\ExportWelroRen\Email" & day & "Validado.txt"
         Dim full = "C:\ExportWelroRen\Email" & day & "Completo.txt"
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "321"
+                   LogIn("321")
                    Dim f As New FrmEnvelope
                    f.Show()
                    Assert.Equal(2, f.gvCliente.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
@@ -76,7 +76,7 @@ Public Class ListScreensTests
         cr.CadastraHistoricoVendaCliente("Elis 322", "Acucar", "1", 4.25D, "Pix", #10/9/2031#, "S2", "789002", "322")
         cr.CadastraHistoricoVendaCliente("Elis 322", "Sal", "1", 2D, "Pix", #11/1/2031#, "S3", "789003", "322")
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "322"
+                   LogIn("322")
                    Dim f As New FrmHistoricoClientesVendas
                    f.Show()
                    f.data1.Value = #10/1/2031#
@@ -94,7 +94,7 @@ Public Class ListScreensTests
         Product(323, "Prego 323", "323001", "Ferragens", "Não", "50000")
         Product(323, "Martelo 323", "323002", "Ferramentas", "Não", "50000")
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "323"
+                   LogIn("323")
                    Dim f As New FrmHelpCaixaNomedosProdutos
                    f.Show()
                    Assert.Equal(2, f.gv.Rows.Count)
@@ -115,7 +115,7 @@ Public Class ListScreensTests
         Product(324, "Torta 324", "324002", "Doces", "Sim", "1")
         Product(324, "Pudim 324", "324003", "Doces", "Não", "50000")
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "324"
+                   LogIn("324")
                    Dim f As New frmOrdernarVitrine
                    f.Show()
                    Assert.Equal({"Torta 324", "Bolo 324"}, f.gv2.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(1).Value).ToArray())
@@ -144,8 +144,7 @@ Public Class ListScreensTests
         End Using
         Product(325, "Vaso 325", "325001", "Casa", "Não", "50000", png.ToArray())
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "325"
-                   Ui.Messages.Clear()
+                   LogIn("325")
                    Dim f As New FrmProdutoaddFoto
                    f.Show()
                    Assert.Equal({"Vaso 325", "325001"}, Row(f.gv, 0).Skip(1).Take(2))
@@ -168,8 +167,7 @@ Public Class ListScreensTests
         cr.gravarReciboPRodutos("326-1", "111", "Tinta", 60D)
         cr.gravarReciboPRodutos("326-1", "112", "Rolo", 40D)
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "326"
-                   Forms.MDIprincipal.lblReferenciaCaixa.Text = "1"
+                   LogIn("326", "1")
                    Dim f As New FrmOrdemServicoConsulta
                    f.Show()
                    f.data1.Value = #12/1/2031#
@@ -193,8 +191,7 @@ Public Class ListScreensTests
         cr.ModuloCadastroSetorFuncionario("Entregas 327", "1500", "Loja", "327")
         cr.gravarRecibo("P1", "Lia 327", "1", "2", "Rua L 5", "Centro", "Vitoria", "29000000", "ES", #12/1/2031#, #12/10/2031#, 80D, 0D, 0D, 80D, "", "Aberto", "Instalacao", "327-1", "327")
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "327"
-                   Ui.Messages.Clear()
+                   LogIn("327")
                    Dim f As New FrmFuncionario
                    f.Show()
                    f.cboSetor.SelectedIndex = f.cboSetor.FindStringExact("Entregas 327")
@@ -232,8 +229,7 @@ Public Class ListScreensTests
         cr.CadastraFornecedor("Bebidas 328", "Loja", "328")
         cr.CadastraFornecedor("Limpeza 328", "Loja", "328")
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "328"
-                   Ui.Messages.Clear()
+                   LogIn("328")
                    Dim f As New FrmFornecedor
                    f.Show()
                    Assert.Equal(2, f.CboCategoria.Items.Count)
@@ -269,7 +265,7 @@ Public Class ListScreensTests
         Sql("INSERT INTO WelroRentbFornecedor (Nome, IdAdmin) VALUES ('Outro', 329)")
         Sql("INSERT INTO WelroRentbFornecedor (Nome, IdAdmin) VALUES ('Forn 329', 329)")
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "329"
+                   LogIn("329")
                    Dim f As New RelatorioEstoqueInicial
                    f.Show()
                    f.cboFornecedor.SelectedIndex = f.cboFornecedor.FindStringExact("Forn 329")
@@ -294,7 +290,7 @@ Public Class ListScreensTests
         Product(330, "Suco Uva 330", "330001", "Bebidas 330", "Não", "50000")
         Product(330, "Suco Caju 330", "330002", "Sucos 330", "Não", "50000")
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "330"
+                   LogIn("330")
                    Dim f As New FrmRelatorioEstoqueOnline
                    f.Show()
                    Assert.Equal(2, f.cboCategoria.Items.Count)
@@ -319,7 +315,7 @@ Public Class ListScreensTests
         cr.PlanoRecebimento(#7/20/2031#, "Matricula 331", "Escola 331", "Servicos", "Boleto", 50D, "Aberto", "1", "1", "331")
         cr.PlanoRecebimento(#7/21/2031#, "Venda 331", "Balcao 331", "Vendas", "Pix", 9D, "Aberto", "1", "1", "331")
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "331"
+                   LogIn("331")
                    Dim f As New FrmConsultaContasReceverPERIODO
                    f.Show()
                    Assert.Equal(2, f.cboplano.Items.Count)
@@ -331,7 +327,7 @@ Public Class ListScreensTests
                    Assert.Equal({"Mensalidade 331", "Escola 331", "Servicos", "Boleto"}, Row(f.gv, 0).Skip(2).Take(4))
                    Assert.Equal("250,00", f.TextBox1.Text)
                    f.gv.CurrentCell = f.gv.Rows(1).Cells(2)
-                   Answer.Yes(f)
+                   Ui.AnswerYes(f)
                    Ui.Click(f.Button3)
                    Assert.Equal("1", f.lbltotal.Text)
                    Assert.Equal("200,00", f.TextBox1.Text)

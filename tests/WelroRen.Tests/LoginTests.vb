@@ -17,10 +17,10 @@ Public Class LoginTests
     <Fact>
     Public Sub GoodPasswordOpensTheMainWindow()
         Ui.Run(Sub()
-                   Dim m = WelroRen.My.MyProject.Forms.MDIprincipal
+                   Dim m = Forms.MDIprincipal
                    m.lblIdAdmin.Text = ""
                    m.Hide()
-                   Dim f = WelroRen.My.MyProject.Forms.login
+                   Dim f = Forms.login
                    f.txtlogin.Text = "admin"
                    f.txtsenha.Text = "admin"
                    f.txtCNPJ.Text = "11.222.333/0001-81"
@@ -41,7 +41,7 @@ Public Class LoginTests
     Public Sub WrongPasswordIsRefused()
         Ui.Run(Sub()
                    Ui.Messages.Clear()
-                   Dim m = WelroRen.My.MyProject.Forms.MDIprincipal
+                   Dim m = Forms.MDIprincipal
                    m.lblIdAdmin.Text = ""
                    Dim f As New WelroRen.login
                    f.txtlogin.Text = "admin"

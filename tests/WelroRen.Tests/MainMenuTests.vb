@@ -1,26 +1,9 @@
-Imports System.Data.SqlClient
 Imports System.Reflection
 Imports System.Text.RegularExpressions
 
 ''' <summary>The main window's menu, status bar, clock and tray icon, on tenant 700-701.</summary>
 Public Class MainMenuTests
     Inherits ProgramTest
-
-    ''' <summary>The main window as login leaves it: tenant, register responsible, level; shown.</summary>
-    Private Shared Function MainWindow() As WelroRen.MDIprincipal
-        Dim m = WelroRen.My.MyProject.Forms.MDIprincipal
-        m.lblIdAdmin.Text = "700"
-        m.lblReferenciaCaixa.Text = "700"
-        m.lblnivel.Text = "1"
-        m.Show()
-        ' The company's employee flag "0" makes FrmValidaCaixa check the register at once.
-        m.lblNumeroFuncionario.Text = "1"
-        Return m
-    End Function
-
-    Private Shared Sub Raise(target As Object, method As String, arg As Object)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {arg})
-    End Sub
 
     <Theory>
     <InlineData("CadastrarToolStripMenuItem", "FrmFuncionario")>
@@ -45,7 +28,7 @@ Public Class MainMenuTests
     <InlineData("VesãoToolStripMenuItem", "versao")>
     Public Sub MenuItemOpensItsScreen(item As String, screen As String)
         Ui.Run(Sub()
-                   Dim m = MainWindow()
+                   Dim m = ShowMainWindow("700")
                    Dim opened = Function() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = screen).ToList()
                    For Each f In opened() : f.Dispose() : Next
                    CType(m.GetType().GetProperty(item, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(m), ToolStripMenuItem).PerformClick()
@@ -60,7 +43,7 @@ Public Class MainMenuTests
         If IO.File.Exists(copy) Then IO.File.Delete(copy)
         Ui.Run(Sub()
                    Ui.Messages.Clear()
-                   MainWindow().BackupToolStripMenuItem1.PerformClick()
+                   ShowMainWindow("700").BackupToolStripMenuItem1.PerformClick()
                    Assert.Contains("Backup Realizado Com Sucesso", Ui.Messages)
                End Sub)
         Assert.True(New IO.FileInfo(copy).Length > 0)
@@ -70,23 +53,17 @@ Public Class MainMenuTests
     Public Sub LogCleanupReportsSuccess()
         Ui.Run(Sub()
                    Ui.Messages.Clear()
-                   MainWindow().LimparLogDeBancoDeDadosToolStripMenuItem.PerformClick()
+                   ShowMainWindow("700").LimparLogDeBancoDeDadosToolStripMenuItem.PerformClick()
                    Assert.Contains("Parabens ! - Log Limpo Com Sucesso", Ui.Messages)
                End Sub)
     End Sub
 
     <Fact>
     Public Sub StatusBarClickReadsTheCompanyAgain()
-        Using cn As New SqlConnection(WelroRen.My.MySettings.Default.ConnectionString)
-            cn.Open()
-            Dim add As New SqlCommand("INSERT INTO WelroRentbEmpresa (cnpj, InsEstadual, Nome, endereco, bairro, cidade, cep, uf, telefone1, telefone2, IdAdmin, Apelido, Nro, Icms, CFOP, tpAmb, funcionario, Etiqueta)" &
-                                      " VALUES (@cnpj, 'ISENTO', @nome, 'Rua B', 'Centro', 'Santos', '11000000', 'SP', '', '', 701, 'L701', '1', '0', '5102', '2', '1', '')", cn)
-            add.Parameters.AddWithValue("@cnpj", "70170170000170")
-            add.Parameters.AddWithValue("@nome", "Loja Setecentos")
-            add.ExecuteNonQuery()
-        End Using
+        Sql("INSERT INTO WelroRentbEmpresa (cnpj, InsEstadual, Nome, endereco, bairro, cidade, cep, uf, telefone1, telefone2, IdAdmin, Apelido, Nro, Icms, CFOP, tpAmb, funcionario, Etiqueta)" &
+            " VALUES (@p0, 'ISENTO', @p1, 'Rua B', 'Centro', 'Santos', '11000000', 'SP', '', '', 701, 'L701', '1', '0', '5102', '2', '1', '')", "70170170000170", "Loja Setecentos")
         Ui.Run(Sub()
-                   Dim m = MainWindow()
+                   Dim m = ShowMainWindow("700")
                    m.lblIdAdmin.Text = "701"
                    Raise(m.StatusStrip1, "OnItemClicked", New ToolStripItemClickedEventArgs(m.TShora))
                    Assert.Equal("Loja Setecentos", m.lblNomeEmpresa.Text)
@@ -97,7 +74,7 @@ Public Class MainMenuTests
     <Fact>
     Public Sub ClockTickShowsTheTime()
         Ui.Run(Sub()
-                   Dim m = MainWindow()
+                   Dim m = ShowMainWindow("700")
                    m.TShora.Text = ""
                    Raise(m.Timer1, "OnTick", EventArgs.Empty)
                    Assert.Matches(New Regex("^\d\d:\d\d:\d\d$"), m.TShora.Text)
@@ -107,7 +84,7 @@ Public Class MainMenuTests
     <Fact>
     Public Sub TrayDoubleClickBringsTheWindowBack()
         Ui.Run(Sub()
-                   Dim m = MainWindow()
+                   Dim m = ShowMainWindow("700")
                    m.Hide()
                    Assert.False(m.Visible)
                    Raise(m.NotifyIcon1, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))

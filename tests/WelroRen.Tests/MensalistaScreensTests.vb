@@ -7,32 +7,9 @@ Imports WelroRen
 Public Class MensalistaScreensTests
     Inherits ProgramTest
 
-    ''' <summary>The program's default form instances (of the forms' thread).</summary>
-    Private Shared ReadOnly Property Telas As Global.WelroRen.My.MyProject.MyForms
-        Get
-            Return Global.WelroRen.My.MyProject.Forms
-        End Get
-    End Property
-
-    ''' <summary>The logged-in account and user, as login leaves them on the main window.</summary>
-    Private Shared Sub Entra(IdAdmin As String)
-        Telas.MDIprincipal.lblIdAdmin.Text = IdAdmin
-        Telas.MDIprincipal.lblReferenciaCaixa.Text = "1"
-        Telas.MDIprincipal.lblUser.Text = "Caixa " & IdAdmin
-        Ui.Messages.Clear()
-    End Sub
-
     ''' <summary>Today's register, as FrmValidaCaixa opens it.</summary>
     Private Shared Sub AbreCaixa(IdAdmin As String)
         Call New Configuracoes().CadastraAbreCaixa("Ca" & Format(Now, "ddMMyyyy"), Format(Now, "ddMMyyyy"), Format(Now, "hhmm"), "False", "0,00", "", 1, IdAdmin)
-    End Sub
-
-    ''' <summary>A product with its stock row, as FrmCadastroEstoque registers it.</summary>
-    Private Shared Sub Produto(Codigo As String, Nome As String, Preco As String, Estoque As Decimal, IdAdmin As String)
-        Dim cr As New Configuracoes
-        cr.ModuloCadastraEstoqueMULTICADASTROsemFoto(Nome, Codigo, Nome, "", "", Estoque, "1,00", Preco, Preco, "", "", "", "", Format(Now, "dd/MM/yyyy"), "", "Sim", "", IdAdmin, "Não", "", "", "")
-        Assert.True(cr.ModuloCadastroEstoqueInicialBuscaIdProdutoMULTICADASTRO(Nome, Codigo, "", IdAdmin))
-        cr.ModuloCadastroEstoqueInicialMULTICADASTRO(cr.gidnumeroProduto, Nome, Estoque, "", "", "1,00", Preco, Preco, "", "", IdAdmin)
     End Sub
 
     Private Shared Function Saldo(Cliente As String, IdAdmin As String) As Decimal
@@ -44,9 +21,9 @@ Public Class MensalistaScreensTests
     <Fact>
     Public Sub OnAccountSaleRaisesBalance()
         Ui.Run(Sub()
-                   Entra("901")
+                   LogIn("901", "1", "Caixa 901")
                    AbreCaixa("901")
-                   Produto("7890000000901", "Leite Mensal", "4,50", 10, "901")
+                   RegisterProduct("901", "Leite Mensal", "7890000000901", "4,50", 10, "1,00")
                    Dim cr As New Configuracoes
                    cr.ModuloCadastrarCliente("12345678909", "1", "Marta Conta", #3/15/1980#, "Rua A", "Centro", "Santos", "SP", "1", "2", "", "", "11000000", "901")
                    For Each quantidade In {"2", "1"}
@@ -70,7 +47,7 @@ Public Class MensalistaScreensTests
     <Fact>
     Public Sub OnAccountSaleRefusesEmptyFields()
         Ui.Run(Sub()
-                   Entra("902")
+                   LogIn("902", "1", "Caixa 902")
                    Dim f As New FrmCadastraMensalista
                    f.Show()
                    Ui.Click(f.Button1)
@@ -89,7 +66,7 @@ Public Class MensalistaScreensTests
     <Fact>
     Public Sub WithdrawalReachesClosing()
         Ui.Run(Sub()
-                   Entra("903")
+                   LogIn("903", "1", "Caixa 903")
                    AbreCaixa("903")
                    Dim f As New FrmRetirada
                    f.Show()
@@ -109,7 +86,7 @@ Public Class MensalistaScreensTests
     <Fact>
     Public Sub WithdrawalRefusesEmptyFields()
         Ui.Run(Sub()
-                   Entra("904")
+                   LogIn("904", "1", "Caixa 904")
                    Dim f As New FrmRetirada
                    f.Show()
                    f.txtDespesa.Text = "Gás"
@@ -132,7 +109,7 @@ Public Class MensalistaScreensTests
     <Fact>
     Public Sub PaymentLowersBalance()
         Ui.Run(Sub()
-                   Entra("905")
+                   LogIn("905", "1", "Caixa 905")
                    Dim cr As New Configuracoes
                    cr.cadastraSaldoPagamentoMensalista("Paulo Conta", "50,00", "905")
                    Dim f As New FrmAcertoMensalista
@@ -154,7 +131,7 @@ Public Class MensalistaScreensTests
     <Fact>
     Public Sub StatementListsPaymentsOfThePeriod()
         Ui.Run(Sub()
-                   Entra("906")
+                   LogIn("906", "1", "Caixa 906")
                    Dim cr As New Configuracoes
                    Dim inicio As New Date(Now.Year, Now.Month, 1)
                    cr.HistoricoPagamentoMensalista(inicio, "Rita Conta", 12.5D, "906")
@@ -174,7 +151,7 @@ Public Class MensalistaScreensTests
     <Fact>
     Public Sub DeletedEntryAndPaymentSetTheBalanceRight()
         Ui.Run(Sub()
-                   Entra("907")
+                   LogIn("907", "1", "Caixa 907")
                    Dim cr As New Configuracoes
                    cr.CadastroMensalista("Bia Conta", Now.Date, 7.5D, "Pão", "pendente", "1", "1", 0, 7.5D, "907")
                    cr.CadastroMensalista("Bia Conta", Now.Date, 42.5D, "Queijo", "pendente", "1", "2", 0, 42.5D, "907")
@@ -200,20 +177,20 @@ Public Class MensalistaScreensTests
     <Fact>
     Public Sub SatCouponIsListedAndShown()
         Ui.Run(Sub()
-                   Entra("908")
+                   LogIn("908", "1", "Caixa 908")
                    AbreCaixa("908")
-                   Produto("7890000000908", "Cafe Cupom 908", "7,50", 10, "908")
+                   RegisterProduct("908", "Cafe Cupom 908", "7890000000908", "7,50", 10, "1,00")
                    Dim cr As New Configuracoes
                    cr.BuscaCaixaAbertoNOVO(Format(Now, "ddMMyyyy"), 1, "908")
-                   Telas.FrmBalcao.lblNomeCaixa.Text = cr.gNomeCaixa
-                   Telas.FrmBalcao.lbldataCaixa.Text = Format(Now, "dd/MM/yyyy")
-                   Telas.FrmBalcao.lblIdCaixa.Text = cr.gidNumeroCaixa
-                   Telas.FrmBalcao.Show()
-                   Telas.FrmBalcao.txtcodigoBarras.Text = "7890000000908"
-                   Telas.FrmBalcao.txtquantidade.Text = "2"
-                   Telas.FrmBalcao.BuscaProduto()
-                   Ui.Click(Telas.FrmBalcao.Button7)
-                   Telas.FrmBalcao.Close()
+                   Forms.FrmBalcao.lblNomeCaixa.Text = cr.gNomeCaixa
+                   Forms.FrmBalcao.lbldataCaixa.Text = Format(Now, "dd/MM/yyyy")
+                   Forms.FrmBalcao.lblIdCaixa.Text = cr.gidNumeroCaixa
+                   Forms.FrmBalcao.Show()
+                   Forms.FrmBalcao.txtcodigoBarras.Text = "7890000000908"
+                   Forms.FrmBalcao.txtquantidade.Text = "2"
+                   Forms.FrmBalcao.BuscaProduto()
+                   Ui.Click(Forms.FrmBalcao.Button7)
+                   Forms.FrmBalcao.Close()
                    Dim f As New Form4
                    f.Show()
                    Assert.EndsWith(".xml", f.ListBox1.SelectedItem.ToString)
@@ -226,8 +203,8 @@ Public Class MensalistaScreensTests
     <Fact>
     Public Sub AppOrderReachesTheCaixa()
         Ui.Run(Sub()
-                   Telas.MDIprincipal.Show()
-                   Entra("909")
+                   Forms.MDIprincipal.Show()
+                   LogIn("909", "1", "Caixa 909")
                    Dim f As New FrmVendasOnline
                    f.Show()
                    Ui.Click(f.Button3)
@@ -241,18 +218,18 @@ Public Class MensalistaScreensTests
                    Ui.Click(f.Button3)
                    Assert.Contains("Nenhum caixa aberto hoje, inicie o caixa", Ui.Messages)
                    AbreCaixa("909")
-                   Produto("7890000000919", "Arroz App", "6,00", 10, "909")
-                   Produto("7890000000929", "Feijao App", "8,00", 10, "909")
+                   RegisterProduct("909", "Arroz App", "7890000000919", "6,00", 10, "1,00")
+                   RegisterProduct("909", "Feijao App", "7890000000929", "8,00", 10, "1,00")
                    Dim cr As New Configuracoes
                    cr.ModuloCadastroTipodePamento("Dinheiro", "0", "", "909")
                    cr.ModuloCadastroTipodePamento("Pix", "0", "", "909")
                    Ui.Click(f.Button3)
-                   Assert.Equal(2, Telas.FrmBalcao.GV.Rows.Count)
-                   Assert.Equal(20D, CDec(Telas.FrmBalcao.txttotal.Text))
-                   Assert.Equal("Pix", Telas.FrmBalcao.cboPagamento.Text)
-                   Assert.Equal("Joana App", Telas.FrmBalcao.lblcliente.Text)
-                   Telas.FrmBalcao.Close()
-                   Telas.MDIprincipal.Hide()
+                   Assert.Equal(2, Forms.FrmBalcao.GV.Rows.Count)
+                   Assert.Equal(20D, CDec(Forms.FrmBalcao.txttotal.Text))
+                   Assert.Equal("Pix", Forms.FrmBalcao.cboPagamento.Text)
+                   Assert.Equal("Joana App", Forms.FrmBalcao.lblcliente.Text)
+                   Forms.FrmBalcao.Close()
+                   Forms.MDIprincipal.Hide()
                    f.Dispose()
                End Sub)
     End Sub

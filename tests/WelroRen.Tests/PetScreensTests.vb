@@ -7,20 +7,12 @@ Imports WelroRen
 Public Class PetScreensTests
     Inherits ProgramTest
 
-    ''' <summary>The default instances of the forms' thread (use inside Ui.Run only).</summary>
-    Private Shared ReadOnly Property Forms As WelroRen.My.MyProject.MyForms
-        Get
-            Return WelroRen.My.MyProject.Forms
-        End Get
-    End Property
-
     <Fact>
     Public Sub PetRegisteredFoundByNameAndDeleted()
         Dim cr As New Configuracoes
         Assert.True(cr.ModuloCadastrarCliente("", "", "Marta Lobo", #1/2/1970#, "", "", "", "", "", "", "", "", "", "801"))
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "801"
-                   Ui.Messages.Clear()
+                   LogIn("801")
                    Forms.FrmPronturarioPet.Show()
                    Ui.Click(Forms.FrmPronturarioPet.Button1)
                    Dim pet = Forms.FrmPet
@@ -44,7 +36,7 @@ Public Class PetScreensTests
                    Assert.Equal(1, consulta.GV.Rows.Count)
                    Assert.Equal("Labrador", consulta.txtraca.Text)
                    Assert.Equal(#3/4/2020#, consulta.txtnascimetno.Value.Date)
-                   Answer.Yes(consulta)
+                   Ui.AnswerYes(consulta)
                    Ui.Click(consulta.Button1)
                    Assert.Contains("Cadastro Excluido com Sucesso", Ui.Messages)
                    Assert.Equal(0, consulta.GV.Rows.Count)
@@ -57,7 +49,7 @@ Public Class PetScreensTests
         Dim cr As New Configuracoes
         Assert.True(cr.CadastraPet("Mimi", "Gatos", "Siamês", "0", "Femea", #5/6/2019#, "Rui Dias", "", 802))
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "802"
+                   LogIn("802")
                    Dim record = Forms.FrmPronturarioPet
                    record.Show()
                    Assert.Equal("Rui Dias", record.txtproprietario.Text)
@@ -94,8 +86,7 @@ Public Class PetScreensTests
         Assert.True(cr.cadastrarCategoriaAgendaVeterinario("Consulta", 80D, 803))
         Assert.True(cr.CadastraAgendaVeterinario(Date.Today, "Lia Prado", Date.Today.AddHours(9), "Dr. Caio", "Consulta", "Bob", "", "", 803))
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "803"
-                   Ui.Messages.Clear()
+                   LogIn("803")
                    Forms.FrmConsultaAgendaVeterinario.Show()
                    Ui.Click(Forms.FrmConsultaAgendaVeterinario.Button1)
                    Dim novo = Forms.frmAgendaVeterinario
@@ -117,7 +108,7 @@ Public Class PetScreensTests
                    Assert.Equal("Consulta", agenda.gv.Rows(0).Cells("Categoria").Value)
                    Assert.Equal("Retorno", agenda.txtdescricao.Text)
 
-                   Answer.Yes(agenda)
+                   Ui.AnswerYes(agenda)
                    Ui.Click(agenda.Button2)
                    Assert.Contains("Cadastro Excluido com Sucesso", Ui.Messages)
                    Assert.Equal("1", agenda.lbltotal.Text)
@@ -129,8 +120,7 @@ Public Class PetScreensTests
     <Fact>
     Public Sub CategoryWithPriceAddedAndDeleted()
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "804"
-                   Ui.Messages.Clear()
+                   LogIn("804")
                    Dim f As New FrmCadastraCategoriaAgendaVeterinario
                    f.Show()
                    f.txttipopagamento.Text = "Banho"
@@ -140,24 +130,10 @@ Public Class PetScreensTests
                    Assert.Equal("1", f.lbltotal.Text)
                    Assert.Equal("Banho", f.gv.Rows(0).Cells("Categoria").Value)
                    Assert.Equal(45.5D, CDec(f.gv.Rows(0).Cells("Valor").Value))
-                   Answer.Yes(f)
+                   Ui.AnswerYes(f)
                    Ui.Click(f.Button3)
                    Assert.Equal("0", f.lbltotal.Text)
                    f.Close()
                End Sub)
     End Sub
 End Class
-
-''' <summary>
-''' Ui answers every message box with OK. A question (Yes/No) that a screen asks right after this
-''' call is answered Yes instead: the posted call runs first in the box's message loop, before any
-''' timer, and sets the box's result as it closes.
-''' </summary>
-Friend Module Answer
-    Sub Yes(screen As Control)
-        screen.BeginInvoke(Sub()
-                               Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
-                               If box IsNot Nothing Then AddHandler box.FormClosed, Sub() box.DialogResult = DialogResult.Yes
-                           End Sub)
-    End Sub
-End Module

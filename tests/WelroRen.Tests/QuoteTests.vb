@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Xml
 Imports WelroRen
 
@@ -11,7 +10,7 @@ Public Class QuoteTests
     ''' product typed in the search box and added.
     ''' </summary>
     Shared Function Orcamento(Cliente As String, ParamArray Produtos() As String) As FrmOrcamentoProdutos
-        Dim q = WelroRen.My.MyProject.Forms.FrmOrcamentoProdutos
+        Dim q = Forms.FrmOrcamentoProdutos
         q.Show()
         q.txtCliente.Text = Cliente
         Ui.Click(q.Button8)
@@ -29,9 +28,9 @@ Public Class QuoteTests
     <Fact>
     Public Sub QuoteSavedAndReopenedFromArchive()
         Ui.Run(Sub()
-                   Entra(505)
-                   Produto(505, "Caderno 505", "5050001", "12,50", 10)
-                   Produto(505, "Caneta 505", "5050002", "3,00", 20)
+                   ShowMainWindow("505")
+                   RegisterProduct("505", "Caderno 505", "5050001", "12,50", 10)
+                   RegisterProduct("505", "Caneta 505", "5050002", "3,00", 20)
                    Dim q = Orcamento("", "Caderno 505", "Caneta 505")
                    Dim numero = q.txtCodID.Text
                    Assert.NotEqual("", numero)
@@ -39,13 +38,13 @@ Public Class QuoteTests
                    Ui.Click(q.Button4)
                    Assert.Contains("Cadastro de Orçamento Relalizado com Sucesso !", Ui.Messages)
 
-                   Dim c = WelroRen.My.MyProject.Forms.FrmConsultaOrcamento
+                   Dim c = Forms.FrmConsultaOrcamento
                    c.Show()
                    Dim linha = c.gv.Rows.Cast(Of DataGridViewRow).Single(Function(l) l.Cells("IdNumero").Value.ToString = numero)
                    Assert.Equal("Sem Cliente", linha.Cells("Cliente").Value)
                    c.gv.CurrentCell = linha.Cells("Cliente")
                    Ui.Click(c.Button1)
-                   Dim r = WelroRen.My.MyProject.Forms.FrmOrcamentoProdutos
+                   Dim r = Forms.FrmOrcamentoProdutos
                    Assert.Equal(numero, r.txtCodID.Text)
                    Assert.Equal({"Caderno 505", "Caneta 505"}, Itens(r.PDV, 0))
                    Assert.Equal({"5050001", "5050002"}, Itens(r.PDV, 4))
@@ -57,9 +56,9 @@ Public Class QuoteTests
     <Fact>
     Public Sub QuoteSentToCaixaLandsInCounterScreen()
         Ui.Run(Sub()
-                   Entra(506)
-                   Produto(506, "Caderno 506", "5060001", "12,50", 10)
-                   Produto(506, "Caneta 506", "5060002", "3,00", 20)
+                   ShowMainWindow("506")
+                   RegisterProduct("506", "Caderno 506", "5060001", "12,50", 10)
+                   RegisterProduct("506", "Caneta 506", "5060002", "3,00", 20)
                    AbreCaixa(506)
                    Dim q = Orcamento("", "Caderno 506", "Caneta 506")
                    q.cboPagamento.Text = "Cartao"
@@ -69,17 +68,17 @@ Public Class QuoteTests
                    Assert.Equal({"5060001", "5060002"}, Itens(Balcao().GV, 0))
                    Assert.Equal("15,50", Balcao().txtsubtotal.Text)
                    Assert.Equal("Cartao", Balcao().cboPagamento.Text)
-                   Assert.Equal(9D, Estoque(506, "5060001"))
-                   Assert.Equal(19D, Estoque(506, "5060002"))
+                   Assert.Equal(9D, StockOf("506", "5060001"))
+                   Assert.Equal(19D, StockOf("506", "5060002"))
                End Sub)
     End Sub
 
     <Fact>
     Public Sub QuoteChargedToMensalistaRaisesBalance()
         Ui.Run(Sub()
-                   Entra(507)
-                   Produto(507, "Caderno 507", "5070001", "12,50", 10)
-                   Produto(507, "Caneta 507", "5070002", "3,00", 20)
+                   ShowMainWindow("507")
+                   RegisterProduct("507", "Caderno 507", "5070001", "12,50", 10)
+                   RegisterProduct("507", "Caneta 507", "5070002", "3,00", 20)
                    Dim cr As New Configuracoes
                    Assert.True(cr.ModuloCadastrarCliente("12345678909", "", "Marta 507", #3/15/1980#, "Rua A", "Centro", "Santos", "SP", "1", "2", "m@x.br", "", "11000000", "507"))
                    cr.cadastraSaldoPagamentoMensalista("Marta 507", "15,00", "507")
@@ -93,7 +92,7 @@ Public Class QuoteTests
                    Ui.Click(q.Button15)
                    q.txtMensalista.Text = "Marta"
                    q.gvClientes.CurrentCell = q.gvClientes.Rows(0).Cells(2)
-                   Tecla(q.gvClientes, Keys.Enter)
+                   Ui.Raise(q.gvClientes, "OnKeyUp", New KeyEventArgs(Keys.Enter))
                    Assert.Equal("Marta 507", q.txtCliente.Text)
                    Assert.True(q.Button16.Enabled)
                    Ui.Click(q.Button16)
@@ -101,8 +100,8 @@ Public Class QuoteTests
                    Assert.True(cr.BuscaSaldoPagamentoMensalista("Marta 507", "507"))
                    Assert.Equal(33.5D, CDec(cr.gValorBuscaSaldoPagamentoMensalista))
                    Assert.Equal(2, Linhas("WelroRentbMensalista", 507).Rows.Count)
-                   Assert.Equal(9D, Estoque(507, "5070001"))
-                   Assert.Equal(18D, Estoque(507, "5070002"))
+                   Assert.Equal(9D, StockOf("507", "5070001"))
+                   Assert.Equal(18D, StockOf("507", "5070002"))
                End Sub)
     End Sub
 
@@ -111,18 +110,13 @@ Public Class QuoteTests
         Ui.Run(Sub()
                    Dim cr As New Configuracoes
                    Assert.True(cr.ModuloEmpresa("11.222.333/0001-81", "123.456.789.110", "Loja 508", "Rua das Flores 100", "Centro", "Santos", "11010-000", "SP", "(13)3222-0000", "(13)9999-0000", "508"))
-                   Using cn As New SqlConnection(WelroRen.My.MySettings.Default.ConnectionString)
-                       cn.Open()
-                       ' The fiscal fields of the company row, which no screen writes.
-                       Dim cm As New SqlCommand("UPDATE WelroRentbEmpresa SET Nro='100', Icms='00', CFOP='5102', tpAmb='2' WHERE IdAdmin=@IdAdmin", cn)
-                       cm.Parameters.AddWithValue("@IdAdmin", 508)
-                       cm.ExecuteNonQuery()
-                       Call New SqlCommand("INSERT INTO CidadeIBGE (Cidade, Uf, CodigoIBGE) VALUES ('Santos', 'SP', '3548500')", cn).ExecuteNonQuery()
-                   End Using
+                   ' The fiscal fields of the company row, which no screen writes.
+                   Sql("UPDATE WelroRentbEmpresa SET Nro='100', Icms='00', CFOP='5102', tpAmb='2' WHERE IdAdmin=@p0", 508)
+                   Sql("INSERT INTO CidadeIBGE (Cidade, Uf, CodigoIBGE) VALUES ('Santos', 'SP', '3548500')")
                    Assert.True(cr.ModuloCadastrarCliente("123.456.789-09", "", "Rui 508", #3/15/1980#, "Rua B", "Gonzaga", "Santos", "SP", "1", "2", "r@x.br", "", "11000000", "508"))
-                   Entra(508)
-                   Produto(508, "Caderno 508", "5080001", "12,50", 10)
-                   Produto(508, "Caneta 508", "5080002", "3,00", 20)
+                   ShowMainWindow("508")
+                   RegisterProduct("508", "Caderno 508", "5080001", "12,50", 10)
+                   RegisterProduct("508", "Caneta 508", "5080002", "3,00", 20)
                    Dim comando = "C:\ACBrMonitorPLUS\Ent.txt"
                    If IO.File.Exists(comando) Then IO.File.Delete(comando)
                    Dim q = Orcamento("Rui 508", "Caderno 508", "Caneta 508")
@@ -150,8 +144,8 @@ Public Class QuoteTests
     <Fact>
     Public Sub QuoteWithoutSessionOrCustomerIsRefused()
         Ui.Run(Sub()
-                   Entra(509)
-                   Dim q = WelroRen.My.MyProject.Forms.FrmOrcamentoProdutos
+                   ShowMainWindow("509")
+                   Dim q = Forms.FrmOrcamentoProdutos
                    q.Show()
                    Ui.Messages.Clear()
                    Ui.Click(q.Button4)

@@ -1,46 +1,4 @@
-Imports System.Data.SqlClient
 Imports WelroRen
-
-''' <summary>Writes and reads the rows a test needs, on the connection the TableAdapters use.</summary>
-Friend Module TestRows
-    ''' <summary>The program's default form instances (MDIprincipal, FrmCliente ...) of the calling thread.</summary>
-    Friend ReadOnly Property Forms As WelroRen.My.MyProject.MyForms
-        Get
-            Return WelroRen.My.MyProject.Forms
-        End Get
-    End Property
-
-    Public Function Sql(text As String, ParamArray values() As Object) As DataTable
-        Using cn As New SqlConnection(WelroRen.My.MySettings.Default.ConnectionString), cmd As New SqlCommand(text, cn)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Dim t As New DataTable
-            Using da As New SqlDataAdapter(cmd)
-                da.Fill(t)
-            End Using
-            Return t
-        End Using
-    End Function
-
-    ''' <summary>Moves a list screen's BindingSource to the row whose column holds the value.</summary>
-    Public Sub MoveTo(source As BindingSource, column As String, value As Object)
-        source.Position = source.Find(column, value)
-        Assert.Equal(value, CType(source.Current, DataRowView)(column))
-    End Sub
-
-    ''' <summary>Types into a bound box and tabs on, which is when Mono's binding writes the row.</summary>
-    Public Sub TypeIn(box As TextBox, text As String)
-        Dim f = box.FindForm()
-        f.ActiveControl = box
-        box.Text = text
-        f.SelectNextControl(box, True, True, True, True)
-    End Sub
-
-    Public Function GridHas(grid As DataGridView, column As Integer, value As String) As Boolean
-        Return grid.Rows.Cast(Of DataGridViewRow)().Any(Function(r) Convert.ToString(r.Cells(column).Value) = value)
-    End Function
-End Module
 
 ''' <summary>The register, account and list screens that read and save through typed DataSets.</summary>
 Public Class RegisterScreensTests
@@ -51,8 +9,7 @@ Public Class RegisterScreensTests
         Sql("INSERT INTO tbTipoLogradouro (descTipoLogradouro) VALUES (@p0)", "Viela301")
         Sql("INSERT INTO tbCidade (Cidade, UF) VALUES (@p0, @p1)", "Vila 301", "ZZ")
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "301"
-                   Ui.Messages.Clear()
+                   LogIn("301")
                    Dim f As New FrmEmpresa
                    f.Show()
                    f.txtlogradouro.SelectedValue = "Viela301"
@@ -89,8 +46,7 @@ Public Class RegisterScreensTests
     Public Sub UserRegisteredWithALevelThenPasswordChangedInTheUserList()
         Sql("INSERT INTO TbNivelAcesso (DisplayNivel, ValorNivel) VALUES (@p0, @p1)", "Conferente 302", "7")
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "302"
-                   Ui.Messages.Clear()
+                   LogIn("302")
                    Dim f As New FrmUsuario
                    f.Show()
                    f.cbonivel.SelectedIndex = f.cbonivel.FindStringExact("Conferente 302")
@@ -141,8 +97,7 @@ Public Class RegisterScreensTests
         cr.CadastroContasaPagar("Loja 304", #2/3/2031#, "Luz 304", "Energia", "120,50", "01/01/2031", "Aberto", "304")
         cr.ModuloCadastroBanco("Banco Baixa 304", "304", "0304", "304")
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "304"
-                   Ui.Messages.Clear()
+                   LogIn("304")
                    Forms.FrmBaixaContaPagar.Show()
                    Dim f = Forms.FrmBaixaContaPagar
                    f.Data1ToolStripTextBox.Value = #2/3/2031#
@@ -305,7 +260,7 @@ Public Class RegisterScreensTests
         Sql("INSERT INTO WelroRentbNomeProduto (Produto, CodigoBarras, Descricao, Fornecedor, Categoria, EstoqueInicial, PrecoCusto, PrecoVenda, PrecoPromocao, Status, IdAdmin, grade, notafiscal) VALUES ('Parafuso 311', '7890311', 'Aco', 'Forn 311', 'Ferragens', 5, '1,00', '2,50', '0,00', 'Sim', 311, 'G1', 'NF311')")
         Sql("INSERT INTO WelroRentbEstoque (IdProduto, NomeProduto, Quantidade, PrecoVenda, IdAdmin) SELECT IdNumero, Produto, 4, PrecoVenda, 311 FROM WelroRentbNomeProduto WHERE IdAdmin = 311")
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "311"
+                   LogIn("311")
                    Forms.FrmCompraProduto.Show()
                    Dim f = Forms.FrmCompraProduto
                    f.txtLocalizarProduto.Text = "rafuso"
@@ -325,8 +280,7 @@ Public Class RegisterScreensTests
     <Fact>
     Public Sub CustomerRegisteredFromTheCustomerForm()
         Ui.Run(Sub()
-                   Forms.MDIprincipal.lblIdAdmin.Text = "312"
-                   Ui.Messages.Clear()
+                   LogIn("312")
                    Forms.FrmCliente.Show()
                    Dim f = Forms.FrmCliente
                    f.txtCpf.Text = "12345678909"

@@ -9,18 +9,10 @@ Imports WelroRen
 Public Class ReportScreensTests
     Inherits ProgramTest
 
-    Private Shared Function Relatorio(f As Form) As String
-        Return CaixaScreensTests.Relatorio(f)
-    End Function
-
-    Private Shared Sub TemLinha(texto As String, ParamArray partes As String())
-        CaixaScreensTests.TemLinha(texto, partes)
-    End Sub
-
     <Fact>
     Public Sub CaixaWithdrawalsByDate()
         Ui.Run(Sub()
-                   CaixaScreensTests.Entra("210")
+                   LogIn("210", user:="Vendedor 210")
                    Dim cr As New Configuracoes
                    Dim hoje = Format(Now, "dd/MM/yyyy"), caixa = "Ca" & Format(Now, "ddMMyyyy")
                    cr.CadastraAbreCaixa(caixa, Format(Now, "ddMMyyyy"), Format(Now, "hhmm"), "False", "0,00", hoje, 210, "210")
@@ -39,7 +31,7 @@ Public Class ReportScreensTests
     <Fact>
     Public Sub CustomersByNameAndBirthDate()
         Ui.Run(Sub()
-                   CaixaScreensTests.Entra("211")
+                   LogIn("211", user:="Vendedor 211")
                    Assert.True(New Configuracoes().ModuloCadastrarCliente("12345678909", "211", "Marta Relatorio 211", #7/21/1977#, "Rua D", "Centro", "Santos", "SP", "1", "2", "m@x.br", "", "11000000", "211"))
                    Dim porNome As New FrmRelatorioClienteNome
                    porNome.Show()
@@ -59,7 +51,7 @@ Public Class ReportScreensTests
     <Fact>
     Public Sub SuppliersAndEmployees()
         Ui.Run(Sub()
-                   CaixaScreensTests.Entra("212")
+                   LogIn("212", user:="Vendedor 212")
                    Dim cr As New Configuracoes
                    Assert.True(cr.ModuloCadastroFornecedor("11222333000181", "212", "Atacado 212", "Rua E", "Centro", "Santos", "11000000", "SP", "1", "2", "Ana", "1", "2", "Geral", "Loja", "212"))
                    Assert.True(cr.ModuloCadastroFuncionario("11144477735", "212", "Rita 212", "02/02/1992", "Rua F", "Centro", "Santos", "SP", "3", "4", "Caixa", "1000", "Ativo", "Loja", "212"))
@@ -84,7 +76,7 @@ Public Class ReportScreensTests
     <Fact>
     Public Sub ProductsStockAndPurchases()
         Ui.Run(Sub()
-                   CaixaScreensTests.Entra("213")
+                   LogIn("213", user:="Vendedor 213")
                    Dim cr As New Configuracoes
                    Assert.True(cr.ModuloCadastraEstoqueMULTICADASTROsemFoto("Caneta 213", "7890213", "azul", "Papelaria 213", "Escritorio", 5D, "2,00", "4,00", "3,50", "Loja", "20,00", "100", "75", Format(Now, "dd/MM/yyyy"), "", "Sim", "", "213", "Não", "", "", ""))
                    Assert.True(cr.ModuloCadastroEstoqueInicialBuscaIdProdutoMULTICADASTRO("Caneta 213", "7890213", "", "213"))
@@ -118,7 +110,7 @@ Public Class ReportScreensTests
     <Fact>
     Public Sub PayablesAndReceivablesOfTheDay()
         Ui.Run(Sub()
-                   CaixaScreensTests.Entra("214")
+                   LogIn("214", user:="Vendedor 214")
                    Dim cr As New Configuracoes
                    Assert.True(cr.CadastroContasaPagar("Loja", Today, "Luz 214", "Despesas", "80,00", Format(Now, "dd/MM/yyyy"), "Aberto", "214"))
                    Assert.True(cr.PlanoRecebimento(Today, "Cheque 214", "Balcao", "Vendas", "Cheque", "55,00", "214"))

@@ -7,25 +7,10 @@ Imports WelroRen
 Public Class StockScreensTests
     Inherits ProgramTest
 
-    ''' <summary>The program's default form instances (of the forms' thread).</summary>
-    Private Shared ReadOnly Property Telas As Global.WelroRen.My.MyProject.MyForms
-        Get
-            Return Global.WelroRen.My.MyProject.Forms
-        End Get
-    End Property
-
-    Private Shared Sub Login(idAdmin As String)
-        Telas.MDIprincipal.lblIdAdmin.Text = idAdmin
-        Telas.MDIprincipal.lblReferenciaCaixa.Text = idAdmin & "0"
-        Telas.MDIprincipal.lblUser.Text = "operador" & idAdmin
-        Telas.MDIprincipal.lblCNPJ.Text = "11222333000181"
-    End Sub
-
     <Fact>
     Public Sub ProductRegisteredIsFoundAtTheCounter()
         Ui.Run(Sub()
-                   Login("410")
-                   Ui.Messages.Clear()
+                   LogIn("410", "4100")
                    Using f As New FrmCadastroEstoque
                        f.Show()
                        f.txtproduto.Text = "Sabonete Erva"
@@ -40,7 +25,7 @@ Public Class StockScreensTests
                    Using balcao As New FrmBalcao
                        balcao.Show()
                        balcao.txtcodigoBarras.Text = "4100001"
-                       ConfiguracoesMethodsTests.LostFocus(balcao.txtcodigoBarras)
+                       LostFocus(balcao.txtcodigoBarras)
                        Assert.Equal("Sabonete Erva", balcao.GV.Rows(0).Cells(1).Value)
                        Assert.Equal("5,00", balcao.GV.Rows(0).Cells(3).Value)
                    End Using
@@ -49,12 +34,11 @@ Public Class StockScreensTests
 
     <Fact>
     Public Sub StockIsAddedToTheProduct()
-        ConfiguracoesMethodsTests.Produto("Toalha Banho", "4110001", "9,00", "20,00", 5D, Today, "Não", "411")
+        RegisterProduct("411", "Toalha Banho", "4110001", "20,00", 5D, "9,00")
         Dim cr As New Configuracoes
         cr.ModuloCadastroEstoqueInicialBuscaIdProdutoMULTICADASTRO("Toalha Banho", "4110001", "", "411")
         Ui.Run(Sub()
-                   Login("411")
-                   Ui.Messages.Clear()
+                   LogIn("411", "4110")
                    Using f As New FrmAdicionarProduto
                        f.txtcodigo.Text = cr.gidnumeroProduto
                        f.txtcodigoBarras.Text = "4110001"
@@ -76,10 +60,9 @@ Public Class StockScreensTests
 
     <Fact>
     Public Sub RenameIsSeenInTheProductList()
-        ConfiguracoesMethodsTests.Produto("Shampoo Velho", "4120001", "6,00", "14,00", 3D, Today, "Não", "412")
+        RegisterProduct("412", "Shampoo Velho", "4120001", "14,00", 3D, "6,00")
         Ui.Run(Sub()
-                   Login("412")
-                   Ui.Messages.Clear()
+                   LogIn("412", "4120")
                    Using f As New FrmTrocaNomeProduto
                        f.Show()
                        f.gv.CurrentCell = f.gv.Rows(0).Cells("Produto")
@@ -96,8 +79,8 @@ Public Class StockScreensTests
     <Fact>
     Public Sub SizeIsSavedAndListed()
         Ui.Run(Sub()
-                   Login("413")
-                   Ui.Messages.Clear()
+                   LogIn("413", "4130")
+                   Forms.MDIprincipal.lblCNPJ.Text = "11222333000181"
                    Using f As New FrmGrade
                        f.Show()
                        f.txtGrade.Text = "42"
@@ -119,7 +102,7 @@ Public Class StockScreensTests
         cr.ModuloCadastrarCliente("", "", "Rosa Lima", #7/9/1970#, "Rua B 4", "Centro", "Itu", "SP", "", "", "", "", "", "414")
         cr.ModuloCadastrarCliente("", "", "Paulo Reis", #1/3/1975#, "Rua C 5", "Centro", "Itu", "SP", "", "", "", "", "", "414")
         Ui.Run(Sub()
-                   Login("414")
+                   LogIn("414", "4140")
                    Using f As New FrmConsultaClientes
                        f.Show()
                        Assert.Equal(2, f.gv.Rows.Count)
@@ -127,9 +110,9 @@ Public Class StockScreensTests
                        Assert.Equal(1, f.gv.Rows.Count)
                        Assert.Equal("Rosa Lima", f.gv.Rows(0).Cells("Nome").Value)
                        Ui.Click(f.Button1)
-                       Assert.Equal("Rosa Lima", Telas.FrmCliente.txtnome.Text)
-                       Assert.Equal("Rua B 4", Telas.FrmCliente.txtendereco.Text)
-                       Telas.FrmCliente.Close()
+                       Assert.Equal("Rosa Lima", Forms.FrmCliente.txtnome.Text)
+                       Assert.Equal("Rua B 4", Forms.FrmCliente.txtendereco.Text)
+                       Forms.FrmCliente.Close()
                    End Using
                End Sub)
     End Sub
@@ -143,7 +126,7 @@ Public Class StockScreensTests
         cr.gravarRecibo("1", "Ana Obra", "", "", "Rua E 1", "Vila", "Sorocaba", "18000-000", "SP", dia, dia.AddDays(30), 50D, 0D, 0D, 50D, "", "Aberto", "Reparo", "415002", "415")
         cr.GravarSaidaServico("415002", "Ana Obra", "Rua E 1", "Vila", "Sorocaba", "SP", "Reparo", "Carlos Equipe", dia.ToString("dd/MM/yyyy"), "10:00", "415")
         Ui.Run(Sub()
-                   Login("415")
+                   LogIn("415", "4150")
                    Using f As New FrmSaidaEquipeConsulta
                        f.Show()
                        f.data1.Value = Today.AddDays(-7)
@@ -159,15 +142,15 @@ Public Class StockScreensTests
     <Fact>
     Public Sub TicketPanelMovesTheNumber()
         Ui.Run(Sub()
-                   Telas.MDIprincipal.txtEspelhoPainel.Text = "7"
+                   Forms.MDIprincipal.txtEspelhoPainel.Text = "7"
                    Using f As New Form5
                        f.Show()
                        Assert.Equal("7", f.lblSenha.Text)
                        Ui.Click(f.Button1)
-                       Assert.Equal("8", Telas.MDIprincipal.txtEspelhoPainel.Text)
+                       Assert.Equal("8", Forms.MDIprincipal.txtEspelhoPainel.Text)
                        Assert.Equal("8", f.lblSenha.Text)
                        Ui.Click(f.Button2)
-                       Assert.Equal("7", Telas.MDIprincipal.txtEspelhoPainel.Text)
+                       Assert.Equal("7", Forms.MDIprincipal.txtEspelhoPainel.Text)
                    End Using
                End Sub)
     End Sub
@@ -175,8 +158,7 @@ Public Class StockScreensTests
     <Fact>
     Public Sub EmptyFieldsAreRefused()
         Ui.Run(Sub()
-                   Login("419")
-                   Ui.Messages.Clear()
+                   LogIn("419", "4190")
                    Using cadastro As New FrmCadastroEstoque
                        cadastro.Show()
                        cadastro.txtPrecoVenda.Text = "5,00"
