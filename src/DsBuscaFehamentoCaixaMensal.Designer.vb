@@ -7,12 +7,5 @@ Partial Public Class DsBuscaFehamentoCaixaMensal
         Me.Tables.Add(Me.WelroRenTbFechamentoCaixaMensal)
     End Sub
 
-    Public ReadOnly Property WelroRenTbFechamentoCaixaMensal As New WelroRenTbFechamentoCaixaMensalDataTable
-
-    Public Class WelroRenTbFechamentoCaixaMensalDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbFechamentoCaixaMensal")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbFechamentoCaixaMensal As New Global.System.Data.DataTable("WelroRenTbFechamentoCaixaMensal")
 End Class

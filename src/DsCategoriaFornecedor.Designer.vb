@@ -7,12 +7,5 @@ Partial Public Class DsCategoriaFornecedor
         Me.Tables.Add(Me.WelroRenTbCategoriaFornecedor)
     End Sub
 
-    Public ReadOnly Property WelroRenTbCategoriaFornecedor As New WelroRenTbCategoriaFornecedorDataTable
-
-    Public Class WelroRenTbCategoriaFornecedorDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbCategoriaFornecedor")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbCategoriaFornecedor As New Global.System.Data.DataTable("WelroRenTbCategoriaFornecedor")
 End Class

@@ -7,12 +7,5 @@ Partial Public Class DsClienteAniversario
         Me.Tables.Add(Me.WelroRenTbCliente)
     End Sub
 
-    Public ReadOnly Property WelroRenTbCliente As New WelroRenTbClienteDataTable
-
-    Public Class WelroRenTbClienteDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbCliente")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbCliente As New Global.System.Data.DataTable("WelroRenTbCliente")
 End Class

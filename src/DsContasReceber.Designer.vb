@@ -7,12 +7,5 @@ Partial Public Class DsContasReceber
         Me.Tables.Add(Me.WelroRenTbReceber)
     End Sub
 
-    Public ReadOnly Property WelroRenTbReceber As New WelroRenTbReceberDataTable
-
-    Public Class WelroRenTbReceberDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbReceber")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbReceber As New Global.System.Data.DataTable("WelroRenTbReceber")
 End Class

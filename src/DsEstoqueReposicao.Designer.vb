@@ -7,12 +7,5 @@ Partial Public Class DsEstoqueReposicao
         Me.Tables.Add(Me.WelroRenVwEstoqueProdutosJuntos)
     End Sub
 
-    Public ReadOnly Property WelroRenVwEstoqueProdutosJuntos As New WelroRenVwEstoqueProdutosJuntosDataTable
-
-    Public Class WelroRenVwEstoqueProdutosJuntosDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenVwEstoqueProdutosJuntos")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenVwEstoqueProdutosJuntos As New Global.System.Data.DataTable("WelroRenVwEstoqueProdutosJuntos")
 End Class

@@ -7,12 +7,5 @@ Partial Public Class DsFechamentoMensal
         Me.Tables.Add(Me.WelroRenTbNomeCaixa)
     End Sub
 
-    Public ReadOnly Property WelroRenTbNomeCaixa As New WelroRenTbNomeCaixaDataTable
-
-    Public Class WelroRenTbNomeCaixaDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbNomeCaixa")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbNomeCaixa As New Global.System.Data.DataTable("WelroRenTbNomeCaixa")
 End Class

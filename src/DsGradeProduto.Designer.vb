@@ -7,12 +7,5 @@ Partial Public Class DsGradeProduto
         Me.Tables.Add(Me.WelroRentbGradeNumeroProdutos)
     End Sub
 
-    Public ReadOnly Property WelroRentbGradeNumeroProdutos As New WelroRentbGradeNumeroProdutosDataTable
-
-    Public Class WelroRentbGradeNumeroProdutosDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRentbGradeNumeroProdutos")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRentbGradeNumeroProdutos As New Global.System.Data.DataTable("WelroRentbGradeNumeroProdutos")
 End Class

@@ -7,12 +7,5 @@ Partial Public Class DsHistoricoVendasClientes
         Me.Tables.Add(Me.WelroRenTbHistoricoVendaCliente)
     End Sub
 
-    Public ReadOnly Property WelroRenTbHistoricoVendaCliente As New WelroRenTbHistoricoVendaClienteDataTable
-
-    Public Class WelroRenTbHistoricoVendaClienteDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbHistoricoVendaCliente")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbHistoricoVendaCliente As New Global.System.Data.DataTable("WelroRenTbHistoricoVendaCliente")
 End Class

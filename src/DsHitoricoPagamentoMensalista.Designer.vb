@@ -7,12 +7,5 @@ Partial Public Class DsHitoricoPagamentoMensalista
         Me.Tables.Add(Me.WelroRenTbHistoricoPagamento)
     End Sub
 
-    Public ReadOnly Property WelroRenTbHistoricoPagamento As New WelroRenTbHistoricoPagamentoDataTable
-
-    Public Class WelroRenTbHistoricoPagamentoDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbHistoricoPagamento")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbHistoricoPagamento As New Global.System.Data.DataTable("WelroRenTbHistoricoPagamento")
 End Class

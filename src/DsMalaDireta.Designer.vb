@@ -7,12 +7,5 @@ Partial Public Class DsMalaDireta
         Me.Tables.Add(Me.WelroRenTbMalaDireta)
     End Sub
 
-    Public ReadOnly Property WelroRenTbMalaDireta As New WelroRenTbMalaDiretaDataTable
-
-    Public Class WelroRenTbMalaDiretaDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbMalaDireta")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbMalaDireta As New Global.System.Data.DataTable("WelroRenTbMalaDireta")
 End Class

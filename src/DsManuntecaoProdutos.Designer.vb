@@ -8,12 +8,5 @@ Partial Public Class DsManuntecaoProdutos
         Me.Tables.Add(Me.WelroRenVwManutencaoProdutos)
     End Sub
 
-    Public ReadOnly Property WelroRenVwManutencaoProdutos As New WelroRenVwManutencaoProdutosDataTable
-
-    Public Class WelroRenVwManutencaoProdutosDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenVwManutencaoProdutos")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenVwManutencaoProdutos As New Global.System.Data.DataTable("WelroRenVwManutencaoProdutos")
 End Class

@@ -7,12 +7,5 @@ Partial Public Class DsOrcamentoAberto
         Me.Tables.Add(Me.WelroRenTbOrcamentoAberto)
     End Sub
 
-    Public ReadOnly Property WelroRenTbOrcamentoAberto As New WelroRenTbOrcamentoAbertoDataTable
-
-    Public Class WelroRenTbOrcamentoAbertoDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbOrcamentoAberto")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbOrcamentoAberto As New Global.System.Data.DataTable("WelroRenTbOrcamentoAberto")
 End Class

@@ -7,12 +7,5 @@ Partial Public Class DsPagamento
         Me.Tables.Add(Me.WelroRenTbPagamento)
     End Sub
 
-    Public ReadOnly Property WelroRenTbPagamento As New WelroRenTbPagamentoDataTable
-
-    Public Class WelroRenTbPagamentoDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbPagamento")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbPagamento As New Global.System.Data.DataTable("WelroRenTbPagamento")
 End Class

@@ -7,12 +7,5 @@ Partial Public Class DsPagamentoCaixa
         Me.Tables.Add(Me.WelroRenTbPagamentoAuxilixarCaixa)
     End Sub
 
-    Public ReadOnly Property WelroRenTbPagamentoAuxilixarCaixa As New WelroRenTbPagamentoAuxilixarCaixaDataTable
-
-    Public Class WelroRenTbPagamentoAuxilixarCaixaDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbPagamentoAuxilixarCaixa")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbPagamentoAuxilixarCaixa As New Global.System.Data.DataTable("WelroRenTbPagamentoAuxilixarCaixa")
 End Class

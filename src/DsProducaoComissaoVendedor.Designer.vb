@@ -7,12 +7,5 @@ Partial Public Class DsProducaoComissaoVendedor
         Me.Tables.Add(Me.WelroRenVwCalculoProducao)
     End Sub
 
-    Public ReadOnly Property WelroRenVwCalculoProducao As New WelroRenVwCalculoProducaoDataTable
-
-    Public Class WelroRenVwCalculoProducaoDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenVwCalculoProducao")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenVwCalculoProducao As New Global.System.Data.DataTable("WelroRenVwCalculoProducao")
 End Class

@@ -7,12 +7,5 @@ Partial Public Class DsProdutosVendidosAvista
         Me.Tables.Add(Me.WelroRenVwProdutosVendidosAvista)
     End Sub
 
-    Public ReadOnly Property WelroRenVwProdutosVendidosAvista As New WelroRenVwProdutosVendidosAvistaDataTable
-
-    Public Class WelroRenVwProdutosVendidosAvistaDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenVwProdutosVendidosAvista")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenVwProdutosVendidosAvista As New Global.System.Data.DataTable("WelroRenVwProdutosVendidosAvista")
 End Class

@@ -7,12 +7,5 @@ Partial Public Class DsRelatorioQuantidadeComprada
         Me.Tables.Add(Me.WelroRenTbHistoricoCompraProduto)
     End Sub
 
-    Public ReadOnly Property WelroRenTbHistoricoCompraProduto As New WelroRenTbHistoricoCompraProdutoDataTable
-
-    Public Class WelroRenTbHistoricoCompraProdutoDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbHistoricoCompraProduto")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbHistoricoCompraProduto As New Global.System.Data.DataTable("WelroRenTbHistoricoCompraProduto")
 End Class

@@ -7,12 +7,5 @@ Partial Public Class DsRetirada
         Me.Tables.Add(Me.WelroRenTbRetiradaCaixa)
     End Sub
 
-    Public ReadOnly Property WelroRenTbRetiradaCaixa As New WelroRenTbRetiradaCaixaDataTable
-
-    Public Class WelroRenTbRetiradaCaixaDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbRetiradaCaixa")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbRetiradaCaixa As New Global.System.Data.DataTable("WelroRenTbRetiradaCaixa")
 End Class

@@ -7,12 +7,5 @@ Partial Public Class DsSessaoProducaoVendas
         Me.Tables.Add(Me.WelroRenTbSessaoVendasDiaria)
     End Sub
 
-    Public ReadOnly Property WelroRenTbSessaoVendasDiaria As New WelroRenTbSessaoVendasDiariaDataTable
-
-    Public Class WelroRenTbSessaoVendasDiariaDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbSessaoVendasDiaria")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbSessaoVendasDiaria As New Global.System.Data.DataTable("WelroRenTbSessaoVendasDiaria")
 End Class

@@ -7,12 +7,5 @@ Partial Public Class DsTipoServiço
         Me.Tables.Add(Me.WelroRenTbTipoServico)
     End Sub
 
-    Public ReadOnly Property WelroRenTbTipoServico As New WelroRenTbTipoServicoDataTable
-
-    Public Class WelroRenTbTipoServicoDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbTipoServico")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbTipoServico As New Global.System.Data.DataTable("WelroRenTbTipoServico")
 End Class

@@ -8,12 +8,5 @@ Partial Public Class dsReciboImpresso
         Me.Tables.Add(Me.WelroRentbReciboImpresso)
     End Sub
 
-    Public ReadOnly Property WelroRentbReciboImpresso As New WelroRentbReciboImpressoDataTable
-
-    Public Class WelroRentbReciboImpressoDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRentbReciboImpresso")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRentbReciboImpresso As New Global.System.Data.DataTable("WelroRentbReciboImpresso")
 End Class

@@ -7,12 +7,5 @@ Partial Public Class dsSetorFuncionario
         Me.Tables.Add(Me.WelroRenTbSetorFuncionario)
     End Sub
 
-    Public ReadOnly Property WelroRenTbSetorFuncionario As New WelroRenTbSetorFuncionarioDataTable
-
-    Public Class WelroRenTbSetorFuncionarioDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbSetorFuncionario")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbSetorFuncionario As New Global.System.Data.DataTable("WelroRenTbSetorFuncionario")
 End Class

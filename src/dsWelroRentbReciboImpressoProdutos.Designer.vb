@@ -7,12 +7,5 @@ Partial Public Class dsWelroRentbReciboImpressoProdutos
         Me.Tables.Add(Me.WelroRentbReciboImpressoProdutos)
     End Sub
 
-    Public ReadOnly Property WelroRentbReciboImpressoProdutos As New WelroRentbReciboImpressoProdutosDataTable
-
-    Public Class WelroRentbReciboImpressoProdutosDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRentbReciboImpressoProdutos")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRentbReciboImpressoProdutos As New Global.System.Data.DataTable("WelroRentbReciboImpressoProdutos")
 End Class

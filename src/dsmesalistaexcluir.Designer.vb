@@ -7,12 +7,5 @@ Partial Public Class dsmesalistaexcluir
         Me.Tables.Add(Me.WelroRenTbMensalista)
     End Sub
 
-    Public ReadOnly Property WelroRenTbMensalista As New WelroRenTbMensalistaDataTable
-
-    Public Class WelroRenTbMensalistaDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbMensalista")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbMensalista As New Global.System.Data.DataTable("WelroRenTbMensalista")
 End Class

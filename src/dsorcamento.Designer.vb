@@ -7,12 +7,5 @@ Partial Public Class dsorcamento
         Me.Tables.Add(Me.WelroRenTbSessaoOrcamento)
     End Sub
 
-    Public ReadOnly Property WelroRenTbSessaoOrcamento As New WelroRenTbSessaoOrcamentoDataTable
-
-    Public Class WelroRenTbSessaoOrcamentoDataTable
-        Inherits Global.System.Data.DataTable
-        Public Sub New()
-            MyBase.New("WelroRenTbSessaoOrcamento")
-        End Sub
-    End Class
+    Public ReadOnly Property WelroRenTbSessaoOrcamento As New Global.System.Data.DataTable("WelroRenTbSessaoOrcamento")
 End Class
