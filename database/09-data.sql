@@ -89,3 +89,7 @@ INSERT INTO [dbo].[tbTipoLogradouro] ([descTipoLogradouro]) VALUES (N'Estrada')
 GO
 INSERT INTO [dbo].[WelroRentbPainel] ([Backcolor], [IdAdmin]) VALUES (N'Control', 1)
 GO
+INSERT INTO [dbo].[WelroRentbConfiguraImpressora] ([Categoria], [Impressora], [IdAdmin]) VALUES (N'Caixa', N'PDF', 1)
+GO
+INSERT INTO [dbo].[WelroRentbConfiguraImpressora] ([Categoria], [Impressora], [IdAdmin]) VALUES (N'Orcamento', N'PDF', 1)
+GO

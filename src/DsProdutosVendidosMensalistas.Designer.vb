@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' Typed DataSet read by its WelroRenTbMensalistaTableAdapter and filled by Configuracoes.7; the column
-' order is the one FrmPagamentoMensalista reads by index.
+' order is the one FrmProdutosVendidosMensalistas reads by index.
 
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
@@ -46,9 +46,9 @@ Partial Public Class DsProdutosVendidosMensalistas
             MyBase.Columns.Add(columnIdNumero)
             MyBase.Columns.Add(New Global.System.Data.DataColumn("data", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("produto", GetType(String), Nothing, Global.System.Data.MappingType.Element))
-            MyBase.Columns.Add(New Global.System.Data.DataColumn("CodigoBarras", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("quantidade", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("valor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("CodigoBarras", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("Total", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("Cliente", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("Empresa", GetType(String), Nothing, Global.System.Data.MappingType.Element))

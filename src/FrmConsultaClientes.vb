@@ -48,6 +48,7 @@ Public Class FrmConsultaClientes
         FrmCliente.txtmail.Text = linha.Cells("Email").Value.ToString
         FrmCliente.TXTObs.Text = linha.Cells("Obs").Value.ToString
         If IsDate(linha.Cells("DataNascimento").Value) Then FrmCliente.txtdatanascimento.Value = linha.Cells("DataNascimento").Value
+        FrmCliente.Button4.Enabled = True
         Me.Close()
     End Sub
 

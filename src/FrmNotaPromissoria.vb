@@ -51,7 +51,7 @@ Public Class FrmNotaPromissoria
 
         Dim acao As New Configuracoes
         Dim Codadmin = MDIprincipal.lblIdAdmin.Text
-        Dim Codigocli7 As Integer = acao.UltimoRegistroNotaPromissoria(Codadmin)
+        Dim Codigocli7 As Integer = Val(acao.UltimoRegistroNotaPromissoria(Codadmin))
         ' The next number is the last stored one plus 1. It is read once at load, is not refreshed
         ' after saving, and is only displayed and printed, not passed to CadastraNotaPROMISSORIA.
         txtNumeroDocumento.Text = Codigocli7 + 1

@@ -284,7 +284,7 @@ Public Class FrmRelatorioTroca
         Dim bc As New Configuracoes
         Dim cb As String = TextBox3.Text
         Dim f As String = MDIprincipal.lblIdAdmin.Text
-        VwTrocaMercadoriaDataGridView.DataSource = bc.BuscaTrocaNovoSegundaData(cb, f).WelroRenVwTrocaMovimentoNova
+        VwTrocaMercadoriaDataGridView.DataSource = bc.BuscaTrocaNovoIDSESSAO(cb, f).WelroRenVwTrocaMovimentoNova
         configuracaogv()
     End Sub
 End Class

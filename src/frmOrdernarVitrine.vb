@@ -49,11 +49,11 @@ Public Class frmOrdernarVitrine
         Dim resultado As Boolean
         Dim selecao As String
         Dim idAdmin As String
-        ' The category text is passed to the same search the name box uses.
+        ' The category text goes to the category search.
         selecao = cbocategoria.Text
         idAdmin = MDIprincipal.lblIdAdmin.Text
         With gv
-            .DataSource = cr.BuscaOrderVitrineProduto(selecao, idAdmin).WelroRenVwManutencaoProdutos
+            .DataSource = cr.BuscaManutencaoProdutoPOrCategoria(selecao, idAdmin).WelroRenVwManutencaoProdutos
             .Columns(0).Width = 40
             .Columns(0).HeaderText = "ID"
 
