@@ -114,6 +114,7 @@ Public Class ListScreensTests
         Product(324, "Bolo 324", "324001", "Doces", "Sim", "2")
         Product(324, "Torta 324", "324002", "Doces", "Sim", "1")
         Product(324, "Pudim 324", "324003", "Doces", "Não", "50000")
+        Product(324, "Coxinha 324", "324004", "Salgados", "Não", "50000")
         Ui.Run(Sub()
                    LogIn("324")
                    Dim f As New frmOrdernarVitrine
@@ -128,6 +129,9 @@ Public Class ListScreensTests
                    Assert.Equal("324001", f.txtCodigoBarrasSite.Text)
                    Assert.Equal("2", f.txtPosicao.Text)
                    Ui.Click(f.Button4)
+                   f.cbocategoria.Text = "Salgados"
+                   Ui.Click(f.Button6)
+                   Assert.Equal({"Coxinha 324"}, f.gv.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(1).Value).ToArray())
                    f.Dispose()
                End Sub)
         Dim positions = Sql("SELECT CodigoBarras, vitrine FROM WelroRentbNomeProduto WHERE IdAdmin = 324 ORDER BY CodigoBarras").Rows

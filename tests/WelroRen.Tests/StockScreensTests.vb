@@ -112,9 +112,12 @@ Public Class StockScreensTests
                        Ui.Click(f.Button1)
                        Assert.Equal("Rosa Lima", Forms.FrmCliente.txtnome.Text)
                        Assert.Equal("Rua B 4", Forms.FrmCliente.txtendereco.Text)
-                       Forms.FrmCliente.Close()
+                       Forms.FrmCliente.txtbairro.Text = "Vila Nova"
+                       Assert.True(Forms.FrmCliente.Button4.Enabled)
+                       Ui.Click(Forms.FrmCliente.Button4)
                    End Using
                End Sub)
+        Assert.Equal("Vila Nova", Sql("SELECT Bairro FROM WelroRentbCliente WHERE Nome = @p0 AND IdAdmin = 414", "Rosa Lima").Rows(0)(0))
     End Sub
 
     <Fact>
