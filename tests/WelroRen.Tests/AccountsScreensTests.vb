@@ -2,7 +2,7 @@ Imports System.Drawing
 Imports WelroRen
 
 ''' <summary>
-''' Screens that only MDIprincipal handlers without a menu open (tenants 851-858): payables,
+''' Screens that only MDIprincipal handlers without a menu open (tenants 851-859): payables,
 ''' receivables, plan of accounts, stock entry and reports, background colour.
 ''' </summary>
 Public Class AccountsScreensTests
@@ -197,5 +197,33 @@ Public Class AccountsScreensTests
                    Assert.Equal("380,00", f.lbllucro.Text)
                    f.Close()
                End Sub)
+    End Sub
+
+    ''' <summary>A tenant's first promissory note is number 1 and is saved in WelroRentbFatura.</summary>
+    <Fact>
+    Public Sub FirstPromissoryNoteIsNumberOneAndIsSaved()
+        Dim cr As New Configuracoes
+        Assert.True(cr.ModuloCadastrarCliente("", "1", "Rita 859", #2/3/1984#, "Rua E 5", "Centro", "Santos", "SP", "1", "2", "", "", "11000300", "859"))
+        Assert.True(cr.CadastroPlanodeConta("Vendas a prazo", "859"))
+        Ui.Run(Sub()
+                   LogIn("859")
+                   Dim f As New FrmNotaPromissoria
+                   f.Show()
+                   Assert.Equal("1", f.txtNumeroDocumento.Text)
+                   f.cboCliente.SelectedValue = "Rita 859"
+                   f.cboplano.SelectedValue = "Vendas a prazo"
+                   f.cboMes.Text = "Setembro"
+                   f.txtDescrição.Text = "Compra parcelada 859"
+                   f.txtData.Value = #9/5/2031#
+                   f.txtVALOR.Text = "150,00"
+                   Ui.Click(f.Button3)
+                   Assert.Contains("Cadastro Realizado com Sucesso!", Ui.Messages)
+                   f.Close()
+               End Sub)
+        Dim notas = Sql("SELECT Cliente, Valor, Vencimento FROM WelroRentbFatura WHERE IdAdmin = @p0", 859)
+        Assert.Equal(1, notas.Rows.Count)
+        Assert.Equal("Rita 859", notas.Rows(0)("Cliente"))
+        Assert.Equal(150D, CDec(notas.Rows(0)("Valor")))
+        Assert.Equal(#9/5/2031#, CDate(notas.Rows(0)("Vencimento")).Date)
     End Sub
 End Class

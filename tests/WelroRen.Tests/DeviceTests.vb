@@ -50,29 +50,62 @@ Public Class DeviceTests
         Return f
     End Function
 
+    Private Shared ReadOnly Pdfs As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+
+    Private Shared Function PdfsNow() As String()
+        Return If(Directory.Exists(Pdfs), Directory.GetFiles(Pdfs), {})
+    End Function
+
+    ' CUPS hands the job to its PDF printer, which writes the page to ~/PDF: the text of a page
+    ' printed since before that holds the mark, or "" when none comes.
+    Private Shared Function Printed(before As String(), mark As String) As String
+        For i = 1 To 150
+            For Each pdf In PdfsNow().Except(before)
+                Dim gs As New ProcessStartInfo("gs", "-q -sDEVICE=txtwrite -o - """ & pdf & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+                Dim text = Process.Start(gs).StandardOutput.ReadToEnd()
+                If text.Contains(mark) Then Return text
+            Next
+            Threading.Thread.Sleep(200)
+        Next
+        Return ""
+    End Function
+
     <Fact>
     Public Sub ClosingPrintsOnThePrinter()
-        Dim pdfs = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim before = If(Directory.Exists(pdfs), Directory.GetFiles(pdfs), {})
+        Dim before = PdfsNow()
         Ui.Run(Sub()
                    Dim f = ClosingScreen("601", "Pix601")
                    Assert.Equal("150,00", f.TotalGeralCAIXA.Text)
                    Ui.Click(f.Button5)
                    f.Dispose()
                End Sub)
-        ' CUPS hands the job to its PDF printer, which writes the page to ~/PDF.
-        Dim printed = ""
-        For i = 1 To 150
-            For Each pdf In If(Directory.Exists(pdfs), Directory.GetFiles(pdfs), {}).Except(before)
-                Dim gs As New ProcessStartInfo("gs", "-q -sDEVICE=txtwrite -o - """ & pdf & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-                Dim text = Process.Start(gs).StandardOutput.ReadToEnd()
-                If text.Contains("Pix601") Then printed = text
-            Next
-            If printed <> "" Then Exit For
-            Threading.Thread.Sleep(200)
-        Next
-        Assert.Contains("Fechamento", printed)
-        Assert.Contains("Valor Geral", printed)
+        Dim text = Printed(before, "Pix601")
+        Assert.Contains("Fechamento", text)
+        Assert.Contains("Valor Geral", text)
+    End Sub
+
+    ''' <summary>A new install's company (tenant 1) prints quotes and coupons on the seeded printer.</summary>
+    <Fact>
+    Public Sub SeededCompanyPrintsQuoteAndCoupon()
+        Dim before = PdfsNow()
+        Ui.Run(Sub()
+                   ShowMainWindow("1")
+                   RegisterProduct("1", "Caderno 603", "6030001", "12,50", 10)
+                   Dim q = QuoteTests.Orcamento("", "Caderno 603")
+                   Ui.Click(q.Button6)
+                   q.Dispose()
+               End Sub)
+        ' The quote's line: quantity, product, value.
+        TemLinha(Printed(before, "Caderno 603"), "1,00", "Caderno 603", "12,50")
+        Ui.Run(Sub()
+                   Call New Configuracoes().CadastraAbreCaixa("Ca" & Format(Now, "ddMMyyyy"), Format(Now, "ddMMyyyy"), Format(Now, "hhmm"), "False", "0,00", Format(Now, "dd/MM/yyyy"), 1, 1)
+                   LojaTest.IniciaCaixa()
+                   LojaTest.Passa("6030001")
+                   Ui.AnswerYes(LojaTest.Balcao())
+                   LojaTest.Balcao().FechaCompraF9ToolStripMenuItem.PerformClick()
+                   LojaTest.Fecha()
+               End Sub)
+        TemLinha(Printed(before, "Troco"), "6030001", "Caderno 603")
     End Sub
 
     <Fact>

@@ -124,4 +124,27 @@ Public Class ReportScreensTests
                    receber.Close()
                End Sub)
     End Sub
+
+    ''' <summary>Exchanges as FrmBalcao records them (ckTroca checked), each in its own sale session.</summary>
+    <Fact>
+    Public Sub ExchangesBySession()
+        Ui.Run(Sub()
+                   LogIn("217", user:="Vendedor 217")
+                   Dim cr As New Configuracoes
+                   Dim caixa = "Ca" & Format(Now, "ddMMyyyy"), sessoes As New List(Of String)
+                   For Each produto In {"Blusa 217", "Saia 217"}
+                       cr.CadastraSessaoMovimentoCaixaDiario(Today, caixa, "1", "Vendedor 217", 217, "217")
+                       cr.BuscaSessaoMovimentoCaixaDiario("1", "0", "217")
+                       sessoes.Add(cr.gidSessaoCaixa)
+                       Assert.True(cr.CadastraMovimentoCaixaDiario(produto, "789217", "30,00", 1D, caixa, Format(Now, "hh:mm:ss"), "Vendedor 217", cr.gidSessaoCaixa, "217", "217", "Troca"))
+                   Next
+                   Dim f As New FrmRelatorioTroca
+                   f.Show()
+                   f.TextBox3.Text = sessoes(0)
+                   Click(f.Button6)
+                   Assert.True(GridHas(f.VwTrocaMercadoriaDataGridView, 3, "Blusa 217"))
+                   Assert.False(GridHas(f.VwTrocaMercadoriaDataGridView, 3, "Saia 217"))
+                   f.Close()
+               End Sub)
+    End Sub
 End Class
