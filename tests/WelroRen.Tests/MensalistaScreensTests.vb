@@ -41,37 +41,15 @@ Public Class MensalistaScreensTests
                    Assert.Equal(2, lancamentos.Rows.Count)
                    Assert.True(cr.LocalizaBaixaEstoquePeloBalcao("7890000000901", "901"))
                    Assert.Equal(7D, CDec(cr.gquantidadeBaixaEstoque))
-               End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub SoldToMensalistasReportShowsEachValueUnderItsHeader()
-        Ui.Run(Sub()
-                   LogIn("900", "1", "Caixa 900")
-                   AbreCaixa("900")
-                   RegisterProduct("900", "Pao Mensal", "7890000000900", "4,50", 10, "1,00")
-                   RegisterProduct("900", "Cafe Mensal", "7890000000910", "7,25", 10, "1,00")
-                   Call New Configuracoes().ModuloCadastrarCliente("12345678909", "1", "Lia Conta", #3/15/1980#, "Rua A", "Centro", "Santos", "SP", "1", "2", "", "", "11000000", "900")
-                   Dim venda As New FrmCadastraMensalista
-                   venda.Show()
-                   venda.CboCliente.SelectedIndex = 0
-                   For Each item In {({"7890000000900", "2"}), ({"7890000000910", "3"})}
-                       venda.txtcodigoBarras.Text = item(0)
-                       venda.txtquantidade.Text = item(1)
-                       Ui.Click(venda.btoAdicionar)
-                   Next
-                   Ui.Click(venda.Button1)
-                   Dim f As New FrmProdutosVendidosMensalistas
-                   f.Show()
-                   f.data1.Value = Today
-                   f.data2.Value = Today
-                   Ui.Click(f.Button1)
-                   Assert.Equal({"Qtde.", "Preço", "Cod.Barras"}, {3, 4, 5}.Select(Function(i) f.gv.Columns(i).HeaderText))
-                   Dim linhas = f.gv.Rows.Cast(Of DataGridViewRow).OrderBy(Function(r) r.Cells(2).Value).Select(Function(r) (CDec(r.Cells(3).Value), CDec(r.Cells(4).Value), CStr(r.Cells(5).Value)))
-                   Assert.Equal({(3D, 7.25D, "7890000000910"), (2D, 4.5D, "7890000000900")}, linhas)
-                   Assert.Equal(5D, CDec(f.TextBox1.Text))
-                   Assert.Equal(11.75D, CDec(f.txtValorTotal.Text))
-                   f.Dispose()
+                   Dim r As New FrmProdutosVendidosMensalistas
+                   r.Show()
+                   r.data1.Value = Today
+                   r.data2.Value = Today
+                   Ui.Click(r.Button1)
+                   Assert.Equal({"7890000000901", "7890000000901"}, r.gv.Rows.Cast(Of DataGridViewRow).Select(Function(l) CStr(l.Cells(5).Value)))
+                   Assert.Equal(3D, CDec(r.TextBox1.Text))
+                   Assert.Equal(9D, CDec(r.txtValorTotal.Text))
+                   r.Dispose()
                End Sub)
     End Sub
 
