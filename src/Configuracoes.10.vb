@@ -125,6 +125,7 @@ Partial Public Class Configuracoes
             da.Fill(ds.WelroRenTbHistoricoCompraProduto)
             Return ds
         Catch ex As Exception
+            Throw
 
         Finally
             cn.Close()
@@ -179,10 +180,9 @@ Partial Public Class Configuracoes
             Dim da As SqlDataReader
             da = cm.ExecuteReader
             If da.Read = True Then
-                ' Assigning a DBNull column to these String fields throws; the exception is
-                ' swallowed, so CARENCIA may already be updated while TAXA keeps its old value.
-                gCarenciaPagamento = da("CARENCIA")
-                gtaxaPagamento = da("TAXA")
+                ' A DBNull column is stored in these String fields as an empty string.
+                gCarenciaPagamento = Convert.ToString(da("CARENCIA"))
+                gtaxaPagamento = Convert.ToString(da("TAXA"))
             End If
         Catch ex As Exception
 
@@ -274,6 +274,7 @@ Partial Public Class Configuracoes
             cm.Dispose()
             Return retorno
         Catch ex As Exception
+            Throw
 
         Finally
             cn.Close()
@@ -340,7 +341,7 @@ Partial Public Class Configuracoes
         'Abre conexao
         Try
             ' If Open fails, a message is shown and execution still reaches ExecuteReader, which
-            ' throws on a closed connection; that exception is swallowed and Nothing is returned.
+            ' throws on a closed connection; that exception reaches the caller.
             cn.Open()
         Catch ex As Exception
             MsgBox("Verifique a Conexao de Internet", MsgBoxStyle.Exclamation, "Conexao")
@@ -357,7 +358,7 @@ Partial Public Class Configuracoes
             ' values and the result is Nothing, not False.
             If da.Read = True Then
                 ' Any DBNull column throws on its assignment; fields set before it are updated,
-                ' those after it keep old values, and the function returns Nothing.
+                ' those after it keep old values, and the exception reaches the caller.
                 preclientecpf = da("cpf")
                 preclienterg = da("Rg")
                 preclientenome = da("nome")
@@ -373,6 +374,7 @@ Partial Public Class Configuracoes
                 Return True
             End If
         Catch ex As Exception
+            Throw
 
         Finally
             cn.Close()
@@ -449,6 +451,7 @@ Partial Public Class Configuracoes
             cm.Dispose()
             Return retorno
         Catch ex As Exception
+            Throw
 
         Finally
             cn.Close()
