@@ -36,6 +36,7 @@ Partial Public Class Configuracoes
             End While
 
         Catch ex As Exception
+            Throw
 
         Finally
             cnx.Close()
@@ -355,6 +356,7 @@ Partial Public Class Configuracoes
         Try
             sql = "Update WelroRentbNomeCaixa set DataFechamento=@DataFechamento,HoraFechamento=@HoraFechamento,flgStatusCaixa=@flgStatusCaixa WHERE IdNumero=@IdNumero AND IdAdmin=@IdAdmin"
             Dim comando As New SqlCommand(sql, cnx)
+            comando.Parameters.AddWithValue("@IdNumero", gidNumeroCaixa)
             comando.Parameters.AddWithValue("@DataFechamento", DataFechamento)
             comando.Parameters.AddWithValue("@HoraFechamento", horaFechamento)
             comando.Parameters.AddWithValue("@flgStatusCaixa", flgStatusCaixa)
