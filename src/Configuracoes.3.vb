@@ -317,6 +317,10 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
             Return False
+        Finally
+            Conn.Close()
+            Conn.Dispose()
+            Conn = Nothing
         End Try
     End Function
 
@@ -336,6 +340,10 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
             Return False
+        Finally
+            Conn.Close()
+            Conn.Dispose()
+            Conn = Nothing
         End Try
 
     End Function
@@ -393,6 +401,10 @@ Partial Public Class Configuracoes
             Return True
         Catch ex As Exception
 
+        Finally
+            Conn.Close()
+            Conn.Dispose()
+            Conn = Nothing
         End Try
 
     End Function
