@@ -9,7 +9,7 @@ Partial Public Class Configuracoes
     ''' <summary>
     ''' Looks up the active (Status='Sim') product with this exact name and barcode for the admin.
     ''' True stores its IdNumero in gidnumeroProduto and False means no match. An exception inside
-    ''' the Try also ends in False, the Boolean default.
+    ''' the Try is passed on to the caller.
     ''' </summary>
     Public Function ModuloCadastroEstoqueInicialBuscaIdProdutoMULTICADASTRO(ByVal Produto As String, ByVal CodigoBarras As String, ByVal LOJA As String, ByVal IdAdmin As String) As Boolean
         Dim ConsultaCadastro As New SqlConnection(dados)
@@ -33,6 +33,7 @@ Partial Public Class Configuracoes
             End If
 
         Catch ex As Exception
+            Throw
         Finally
             ConsultaCadastro.Close()
             ConsultaCadastro.Dispose()
@@ -42,7 +43,7 @@ Partial Public Class Configuracoes
     ''' <summary>
     ''' Inserts one stock row with the empresa column. Quantidade goes as a Decimal parameter,
     ''' unlike the String quantity in ModuloCadastroEstoqueInicial. The function has no declared
-    ''' type: it yields True after the insert and Nothing if the insert throws.
+    ''' type: it yields True after the insert, and an exception from the insert reaches the caller.
     ''' </summary>
     Public Function ModuloCadastroEstoqueInicialMULTICADASTRO(ByVal IdProduto As String, ByVal NomeProduto As String, ByVal Quantidade As Decimal, ByVal Categoria As String,
                                                   ByVal Fornecedor As String, ByVal PrecoCusto As String, ByVal PrecoVenda As String, ByVal PrecoPromocao As String, ByVal LOJA As String, ByVal empresa As String, ByVal IdAdmin As String)
@@ -66,6 +67,7 @@ Partial Public Class Configuracoes
             ' True means the INSERT ran; the row count from ExecuteNonQuery is not checked.
             Return True
         Catch ex As Exception
+            Throw
         Finally
             CadastroEstoqueInicial.Close()
             CadastroEstoqueInicial.Dispose()
@@ -74,7 +76,7 @@ Partial Public Class Configuracoes
     End Function
     ''' <summary>
     ''' Same query and result rules as ModuloCadastroEstoqueInicialBuscaIdProdutoMULTICADASTRO,
-    ''' including the first-row-only read.
+    ''' including the first-row-only read, except that an exception here ends in False.
     ''' </summary>
     Public Function ModuloCadastroEstoqueInicialBuscaIdProduto(ByVal Produto As String, ByVal CodigoBarras As String, ByVal IdAdmin As String) As Boolean
         Dim ConsultaCadastro As New SqlConnection(dados)
@@ -101,7 +103,7 @@ Partial Public Class Configuracoes
     End Function
     ''' <summary>
     ''' Stock insert without the empresa column, with Quantidade and prices passed as strings.
-    ''' Returns True, or Nothing if the insert throws.
+    ''' Returns True; an exception from the insert reaches the caller.
     ''' </summary>
     Public Function ModuloCadastroEstoqueInicial(ByVal IdProduto As String, ByVal NomeProduto As String, ByVal Quantidade As String, ByVal Categoria As String,
                                                   ByVal Fornecedor As String, ByVal PrecoCusto As String, ByVal PrecoVenda As String, ByVal PrecoPromocao As String, ByVal IdAdmin As String)
@@ -122,6 +124,7 @@ Partial Public Class Configuracoes
             Cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+            Throw
         Finally
             CadastroEstoqueInicial.Close()
             CadastroEstoqueInicial.Dispose()
@@ -146,6 +149,7 @@ Partial Public Class Configuracoes
             ' True even when no row has that name, since the affected count is ignored.
             Return True
         Catch ex As Exception
+            Throw
         Finally
             DevolverProdutoEstoque.Close()
             DevolverProdutoEstoque.Dispose()
@@ -375,6 +379,7 @@ Partial Public Class Configuracoes
             Cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+            Throw
         Finally
             AtualizaEstoque.Close()
             AtualizaEstoque.Dispose()
@@ -411,6 +416,7 @@ Partial Public Class Configuracoes
             Cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+            Throw
 
         Finally
             CadastraCompra.Close()
@@ -450,6 +456,7 @@ Partial Public Class Configuracoes
             Cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+            Throw
 
         Finally
             CadastraCompra.Close()
