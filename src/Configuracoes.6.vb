@@ -469,15 +469,17 @@ Partial Public Class Configuracoes
 
         Try
 
-            ' Every row of this admin with the same barcode and quantity is removed in one call.
-            ' Two identical sales therefore disappear together.
+            ' Every row of this admin with the same client, product, barcode and quantity is
+            ' removed in one call. Two identical sales therefore disappear together.
             sql = "delete  From WelroRentbHistoricoVendaCliente where quantidade=@quantidade " &
-                " and codigobarras=@codigobarras and IdAdmin=@IdAdmin"
+                " and codigobarras=@codigobarras and Cliente=@Cliente and Produto=@Produto and IdAdmin=@IdAdmin"
 
             Dim cmd As New SqlCommand(sql, conn)
 
             cmd.Parameters.AddWithValue("@codigobarras", codigobarras)
             cmd.Parameters.AddWithValue("@quantidade", quantidade)
+            cmd.Parameters.AddWithValue("@Cliente", Cliente)
+            cmd.Parameters.AddWithValue("@Produto", Produto)
             cmd.Parameters.AddWithValue("@IdAdmin", IdAdmin)
             cmd.ExecuteNonQuery()
 
@@ -644,7 +646,7 @@ Partial Public Class Configuracoes
 
             sql = "select nome, DataNascimento, Email" &
                 " FROM WelroRentbCliente" &
-                " where (IdAdmin=@IdAdmin) and (DATEPART(d,@DataNascimento)=DATEPART(d,GETDATE()) AND DATEPART(m,DataNascimento)=DATEPART(m,GETDATE()))"
+                " where (IdAdmin=@IdAdmin) and (DATEPART(d,DataNascimento)=DATEPART(d,GETDATE()) AND DATEPART(m,DataNascimento)=DATEPART(m,GETDATE()))"
             Dim cmd As New SqlCommand(sql, conn)
 
             cmd.Parameters.AddWithValue("@DataNascimento", DataNascimento)
