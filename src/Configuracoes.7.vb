@@ -123,7 +123,7 @@ Partial Public Class Configuracoes
                 sqlcomm.Parameters.AddWithValue("@atendente", Atendente)
                 sqlcomm.Parameters.AddWithValue("@IdAdmin", IdAdmin)
                 sqlcomm.ExecuteNonQuery()
-
+                Return True
             Catch ex As Exception
             Finally
                 sqlConn.Close()
@@ -147,6 +147,10 @@ Partial Public Class Configuracoes
             sqlcomm.Parameters.AddWithValue("@IdAdmin", IdAdmin)
             sqlcomm.ExecuteNonQuery()
         Catch ex As Exception
+        Finally
+            sqlConn.Close()
+            sqlConn.Dispose()
+            sqlConn = Nothing
         End Try
     End Function
 
@@ -299,16 +303,22 @@ Partial Public Class Configuracoes
         sqlComm.Parameters.AddWithValue("idnumero", idnumero)
         sqlComm.Parameters.AddWithValue("@IdAdmin", IdAdmin)
         Dim dr As SqlDataReader = sqlComm.ExecuteReader
-        ' The four mail fields are overwritten only when a row is found. Otherwise the method
-        ' returns False and the previous values stay.
-        If dr.Read Then
-            gMailaddress = dr("Mailaddress")
-            gsmtp = dr("smtp")
-            gcredencialnome = dr("credencialnome")
-            gcredencialsenha = dr("credencialsenha")
-            Return True
-        Else
-        End If
+        Try
+            ' The four mail fields are overwritten only when a row is found. Otherwise the method
+            ' returns False and the previous values stay.
+            If dr.Read Then
+                gMailaddress = dr("Mailaddress")
+                gsmtp = dr("smtp")
+                gcredencialnome = dr("credencialnome")
+                gcredencialsenha = dr("credencialsenha")
+                Return True
+            Else
+            End If
+        Finally
+            dr.Close()
+            sqlConn.Close()
+            sqlConn.Dispose()
+        End Try
     End Function
     Function BuscaProdutosVendidosAvISTA(ByVal data1 As Date, ByVal data2 As Date, ByVal NomeProduto As String, ByVal IdAdmin As String, ByVal TipoVenda As String) As DsProdutosVendidosAvista
         Dim item As New DsProdutosVendidosAvista
@@ -446,7 +456,7 @@ Partial Public Class Configuracoes
             sqlComm.Parameters.AddWithValue("@Vendedor", Vendedor)
             sqlComm.Parameters.AddWithValue("@IdAdmin", IdAdmin)
             Dim da As New SqlDataAdapter(sqlComm)
-            da.SelectCommand.CommandTimeout = TimeSpan.FromMinutes(120).Seconds
+            da.SelectCommand.CommandTimeout = CInt(TimeSpan.FromMinutes(120).TotalSeconds)
             da.Fill(itens.WelroRenVwCalculoProducao)
             Return itens
         Catch ex As Exception
