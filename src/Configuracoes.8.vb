@@ -3,8 +3,8 @@ Partial Public Class Configuracoes
 
     ''' <summary>
     ''' Returns the payment rows of one till movement for this store account, ordered by IdNumero.
-    ''' If the query throws, the Catch ends the function without a Return and the caller gets
-    ''' Nothing, not an empty dataset.
+    ''' If the query throws, the Catch passes the exception on to the caller, so the caller never
+    ''' gets Nothing.
     ''' </summary>
     Function BuscasPagamentosCaixaCancelar(ByVal idMovimento As String, ByVal IdAdmin As String) As DsPagamentoCaixa
         Dim ds As New DsPagamentoCaixa
@@ -22,6 +22,7 @@ Partial Public Class Configuracoes
             da.Fill(ds.WelroRenTbPagamentoAuxilixarCaixa)
             Return ds
         Catch ex As Exception
+            Throw
         Finally
             ' Finally runs after Return as well as after an exception, so the connection is closed
             ' in both cases. The filled dataset has already been handed back and needs no open
@@ -85,6 +86,7 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+            Throw
         Finally
             con.Close()
             con.Dispose()
@@ -435,6 +437,7 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+            Throw
         Finally
             con.Close()
             con.Dispose()
