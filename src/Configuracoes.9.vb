@@ -6,7 +6,7 @@ Partial Public Class Configuracoes
         Dim ds As New DsClienteNfe
 
         ' conn.Open() sits outside the Try, so a failure to connect reaches the caller as an
-        ' exception. Any error after that is caught, and the caller gets Nothing.
+        ' exception. Any error after that is passed on to the caller as well.
         Dim conn As New SqlConnection(dados)
         conn.Open()
         Try
@@ -21,6 +21,7 @@ Partial Public Class Configuracoes
             da.Fill(ds.WelroRenTbCliente)
             Return ds
         Catch ex As Exception
+            Throw
 
         Finally
             ' Finally runs after the Return in the Try, so the connection is closed on the success
@@ -47,8 +48,8 @@ Partial Public Class Configuracoes
             Dim da As SqlDataAdapter = New SqlDataAdapter(cmd)
             Dim dr As SqlDataReader = cmd.ExecuteReader
             ' If no client matches, the G...Cliente fields keep what an earlier call left in them.
-            ' If a column is DBNull, converting it to String throws. The Catch swallows that, so
-            ' the fields before it hold the new client and the rest hold old values.
+            ' If a column is DBNull, converting it to String throws. The error reaches the caller, but
+            ' the fields before it already hold the new client and the rest hold old values.
             If dr.Read Then
 
 
@@ -63,6 +64,7 @@ Partial Public Class Configuracoes
             End If
 
         Catch ex As Exception
+            Throw
 
         Finally
             conn.Close()
@@ -97,6 +99,7 @@ Partial Public Class Configuracoes
             End If
 
         Catch ex As Exception
+            Throw
 
         Finally
             conn.Close()
@@ -107,7 +110,7 @@ Partial Public Class Configuracoes
 
     ''' <summary>
     ''' Each call inserts one new quote line. Nothing checks for a repeat, so calling it twice with
-    ''' the same product adds two rows. It returns True on success and Nothing after a caught error.
+    ''' the same product adds two rows. It returns True on success and passes any error on to the caller.
     ''' </summary>
     Function CadastraOrcamentoAberto(IdSessao As String, Quantidade As Decimal, Produto As String, CodigoBarras As String, Valor As Decimal, uni As Decimal, IdAdmin As String)
         Dim conn As New SqlConnection(dados)
@@ -126,6 +129,7 @@ Partial Public Class Configuracoes
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
+            Throw
 
         Finally
             conn.Close()
@@ -329,7 +333,7 @@ Partial Public Class Configuracoes
     ''' <summary>
     ''' It fills the g...Compra fields, gCodigoBarras and gDescricaoProduto from the first active
     ''' product with this IdNumero. It returns True when a row was read. It returns Nothing when no
-    ''' row matched or an error was caught.
+    ''' row matched and passes any error on to the caller.
     ''' </summary>
     Function CarregaProdutoComprasNovos(IdNumero As String, loja As String, IdAdmin As String)
         Dim conn As New SqlConnection(dados)
@@ -340,8 +344,8 @@ Partial Public Class Configuracoes
             cmd.Parameters.AddWithValue("@IdNumero", IdNumero)
             cmd.Parameters.AddWithValue("@IdAdmin", IdAdmin)
             Dim dr As SqlDataReader = cmd.ExecuteReader
-            ' A DBNull column throws on the String conversion. The Catch hides it, which leaves
-            ' the fields partly from this product and partly from the last one loaded.
+            ' A DBNull column throws on the String conversion. The error reaches the caller, and
+            ' the fields are left partly from this product and partly from the last one loaded.
             If dr.Read Then
                 gCodigoBarras = dr("CodigoBarras")
                 gDescricaoProduto = dr("Descricao")
@@ -358,6 +362,7 @@ Partial Public Class Configuracoes
 
             End If
         Catch ex As Exception
+            Throw
 
         Finally
             conn.Close()
@@ -367,7 +372,7 @@ Partial Public Class Configuracoes
     End Function
 
     ''' <summary>
-    ''' This reads the same columns as CarregaProdutoComprasNovos and gives the same results. The
+    ''' This reads the same columns as CarregaProdutoComprasNovos and fills the same fields. The
     ''' only difference is that it takes no loja argument.
     ''' </summary>
     Function CarregaProdutoComprasExpress(IdNumero As String, IdAdmin As String)
@@ -461,6 +466,7 @@ Partial Public Class Configuracoes
             End If
 
         Catch ex As Exception
+            Throw
 
         Finally
             conn.Close()
