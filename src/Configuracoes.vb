@@ -107,7 +107,7 @@ Partial Public Class Configuracoes
     End Function
 
     ''' <summary>
-    ''' Shrinks the peldavio log file to 1 MB. Returns True on success and Nothing on any error
+    ''' Shrinks the peldavio log file to 1 MB. Returns True on success and False on any error
     ''' after the connection opens.
     ''' </summary>
     Public Function LimpaLogBanco()
@@ -125,7 +125,12 @@ Partial Public Class Configuracoes
             LimpaLogBanco = True
 
         Catch ex As Exception
-
+            Try
+                Dim restaura As New SqlCommand("ALTER DATABASE peldavio SET RECOVERY FULL", cn)
+                restaura.ExecuteNonQuery()
+            Catch
+            End Try
+            LimpaLogBanco = False
 
         Finally
 
@@ -224,6 +229,7 @@ Partial Public Class Configuracoes
         objReader = New StreamReader("C:\PeldavioSat\Welroren\config.txt")
 
         Dim LeTudo As String = objReader.ReadToEnd
+        objReader.Close()
 
         ' Environment.NewLine is a String and Split takes Chars, so this splits on its first
         ' character, the carriage return. A one-line file without a newline gives the whole text
