@@ -97,13 +97,13 @@ Public Class FrmAlteraPagamentosRealizadosCaizxa
         Dim idSessao = (gv.CurrentRow.Cells(0).Value.ToString)
         id2 = (gvPag.CurrentRow.Cells(0).Value.ToString)
     
-        ' Both updates run only after a Yes, and Confirmacao keeps just the seller update's
-        ' result, so the success message depends on that second call alone.
+        ' Both updates run only after a Yes, and Confirmacao is true only when both updates
+        ' succeed, so the success message depends on both calls.
         If MsgBox("Tem Certeza que deseja Trocar o Tipo de Pagamento?", MsgBoxStyle.YesNo, "Troca de Pagamento") = MsgBoxResult.Yes Then
             Dim idAdmin = MDIprincipal.lblIdAdmin.Text
             Confirmacao = CR.AtualizaPagamentoDiario(id2, SubTotal, Desconto, TodoValorPago, TodoTroco, TipoDePGt, Total, idAdmin)
 
-            Confirmacao = CR.AtualizaVendedorPagamento(idSessao, Vendedor, idAdmin)
+            Confirmacao = CR.AtualizaVendedorPagamento(idSessao, Vendedor, idAdmin) And Confirmacao
         End If
 
         If Confirmacao = True Then
@@ -151,8 +151,8 @@ Public Class FrmAlteraPagamentosRealizadosCaizxa
     End Sub
     ''' <summary>
     ''' Column map is gvPag 1 caixa, 3 subtotal, 4 discount, 5 paid, 6 change, 7 type, 8 total, and
-    ''' gv 1 date, 2 seller. Any exception, such as no current row or a non-numeric cell, is
-    ''' swallowed and leaves the fields partly filled.
+    ''' gv 1 date, 2 seller. Any exception, such as no current row or a non-numeric cell, clears
+    ''' the amount fields and disables the alter and cancel buttons.
     ''' </summary>
     Sub CarregaDados()
         Try
@@ -192,7 +192,13 @@ Public Class FrmAlteraPagamentosRealizadosCaizxa
                 Panel2.Enabled = True
             End If
         Catch ex As Exception
-
+            txtSubTotal.Text = ""
+            TxtDesconto.Text = ""
+            txtTroco.Text = ""
+            txtValorPago.Text = ""
+            txtTotal.Text = ""
+            Button1.Enabled = False
+            Button4.Enabled = False
         End Try
 
     End Sub
