@@ -71,14 +71,14 @@ Public Class FrmBaixaContasPagar2
     Private Sub txtvalorPago_LostFocus(sender As Object, e As EventArgs) Handles txtvalorPago.LostFocus
 
         If txtvalorPago.Text = "" Then
-            ' An empty box becomes "0,00", so the empty-field check then passes with a zero
-            ' amount.
-            txtvalorPago.Text = "0,00"
-        Else
-            ' Formats to two decimals in the current culture; text that is not a number throws
-            ' here.
+            ' An empty box stays empty, so the empty-field check still catches it.
+            txtvalorPago.Text = ""
+        ElseIf IsNumeric(txtvalorPago.Text) Then
+            ' Formats to two decimals in the current culture.
             txtvalorPago.Text = FormatNumber(txtvalorPago.Text, 2)
-
+        Else
+            ' Text that is not a number is cleared, so the empty-field check catches it.
+            txtvalorPago.Text = ""
         End If
 
     End Sub
