@@ -4,7 +4,7 @@ Partial Public Class FrmBalcao
     Inherits System.Windows.Forms.Form
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        lblhoraCaixa.Text = Format(Now, "hh:mm:ss")
+        lblhoraCaixa.Text = Format(Now, "HH:mm:ss")
     End Sub
 
     Private Sub QuantidadeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles QuantidadeToolStripMenuItem.Click
@@ -211,7 +211,9 @@ Partial Public Class FrmBalcao
         With txtdesconto
             .BackColor = Color.White
             .ForeColor = Color.Black
-            .Text = FormatNumber(txtdesconto.Text, 2)
+            If IsNumeric(txtdesconto.Text) Then
+                .Text = FormatNumber(txtdesconto.Text, 2)
+            End If
         End With
     End Sub
 
@@ -319,11 +321,11 @@ Partial Public Class FrmBalcao
             End If
             ' A name search always adds quantity 1, whatever was typed.
             txtquantidade.Text = "1"
-            AdicionaMovimentoNoCaixa()
-            subtotal()
             txtDescricao.Text = DescricaoProduto
             txtcodigoBarras.Text = Codigo
             txtpreco.Text = Preco
+            AdicionaMovimentoNoCaixa()
+            subtotal()
         Else
             MsgBox("Nenhum Produto Encontrado", 48, "Produto")
             txtDescricao.Text = ""
@@ -441,6 +443,7 @@ Partial Public Class FrmBalcao
                 .Columns(0).DisplayIndex = 0
             End With
         Catch ex As Exception
+            MsgBox(ex.Message, 48, "Erro")
         End Try
     End Sub
 
