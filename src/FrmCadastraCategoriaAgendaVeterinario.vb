@@ -29,6 +29,7 @@ Public Class FrmCadastraCategoriaAgendaVeterinario
         If escolha = MsgBoxResult.Yes Then
             Dim include As Configuracoes = New Configuracoes
             ' Needs a selected row; the first cell holds the ID.
+            If gv.CurrentRow Is Nothing Then Exit Sub
             Dim id As String = gv.CurrentRow.Cells(0).Value.ToString
             Dim excluir As Boolean = include.DeletaCategoriaAgendaVeterinario(id)
 
@@ -54,8 +55,11 @@ Public Class FrmCadastraCategoriaAgendaVeterinario
         idADM = MDIprincipal.lblIdAdmin.Text
         categoria = txttipopagamento.Text
         valor = txtvalor.Text
+        If Not IsNumeric(valor) Then
+            MsgBox("Informe um valor válido", MsgBoxStyle.Exclamation, "Cadastro")
+            Exit Sub
+        End If
 
-        ' CDec throws on empty or non-numeric text.
         Dim retorno As Boolean = dados.cadastrarCategoriaAgendaVeterinario(categoria, CDec(valor), CInt(idADM))
 
         If retorno = True Then
