@@ -6,17 +6,16 @@ Public Class FrmCaixaGeral
 
     Private Sub FrmCaixaGeral_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ' This string is converted to Date when assigned to Value, so it must parse in the
-            ' current culture.
+            ' Value takes the Date itself, so the regional settings do not affect which day is set.
             data = Format(Now, "dd/MM/yyyy")
-            DataSessaoToolStripTextBox.Value = data
+            DataSessaoToolStripTextBox.Value = Now.Date
             Me.VwCaixaDiarioTableAdapter.FillByBuscaData(Me.DsCaixaDiario.VwCaixaDiario, DataSessaoToolStripTextBox.Text)
             Me.TbSessaoMoviementoCaixaTableAdapter.FillBy1porData(Me.DsTipodePagamentos.TbSessaoMoviementoCaixa, DataSessaoToolStripTextBox.Text)
             Dim data1 As String
             ' The products query takes the date without slashes, so dd/MM/yyyy text becomes
             ' ddMMyyyy, while the other two queries get the picker's text as shown.
             data1 = Replace(DataSessaoToolStripTextBox.Text, "/", "")
-            DataSessaoToolStripTextBox.Value = data
+            DataSessaoToolStripTextBox.Value = Now.Date
             Me.VwProdutosVendidosnoCaixaTableAdapter.FillBypoData(Me.DsProdutosVendadosCaixa.VwProdutosVendidosnoCaixa, data1)
             ReportViewer1.RefreshReport()
             ReportViewer2.RefreshReport()
