@@ -57,7 +57,7 @@ Public Class FrmCalculoComissaoVendedor
 
             Contagem()
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
@@ -173,6 +173,8 @@ Public Class FrmCalculoComissaoVendedor
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            Imp_Pritator.Dispose()
+            Imp.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
@@ -228,6 +230,8 @@ Public Class FrmCalculoComissaoVendedor
         Dim RetAltCam As Rectangle = New Rectangle(CInt(MargemEsquerda - 40), 135, CInt(MargemDireita - 40), 30)
         Dim RegCam As New Region(RetAltCam)
         e.Graphics.FillRegion(RectBrush, RegCam)
+        RegCam.Dispose()
+        RectBrush.Dispose()
         e.Graphics.DrawRectangle(CanetaDaImpressora, MargemEsquerda - 40, 135, MargemDireita - 40, 30)
 
 
@@ -270,9 +274,13 @@ Public Class FrmCalculoComissaoVendedor
 
         PaginaActual += 1
 
-        ' A page that reaches the row limit asks for another page, and the rows still to print are
-        ' found by their Tag.
-        If LinhaAtual >= LinhasPorPagina Then
+        ' A page that reaches the row limit asks for another page only while rows are still to
+        ' print, found by their Tag.
+        Dim Restam As Boolean = False
+        For Each LinhaRestante As DataGridViewRow In gv.Rows
+            If LinhaRestante.Cells(0).Tag = 0 Then Restam = True
+        Next
+        If LinhaAtual >= LinhasPorPagina AndAlso Restam Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
