@@ -17,6 +17,7 @@ Public Class FrmCancelaVenda
         Dim retorno, retorno2 As Boolean
 
         ' This needs a current row; Button4 is enabled only after a cell click.
+        If gv.CurrentRow Is Nothing Then Exit Sub
         Dim codVenda As String = gv.CurrentRow.Cells(0).Value.ToString()
         inventario = gv.CurrentRow.Cells(4).Value.ToString()
         saldo_anterior = gv.CurrentRow.Cells(1).Value.ToString()
@@ -45,7 +46,6 @@ Public Class FrmCancelaVenda
         End If
 
         Dim idusu As String = MDIprincipal.lblIdAdmin.Text
-        cr.AtualizaCancelamentoVenda(txtidSessao.Text, NSubTOTAL, Total, txtitens.Text, idusu)
         retorno = cr.BuscaProdutoCadastradorProdutoCaixa(saldo_anterior, idusu)
 
         Dim total_estoque, varTotal As Integer
@@ -60,6 +60,7 @@ Public Class FrmCancelaVenda
         ' The sale row is deleted and the grid reloaded only when the stock write succeeded.
         If retorno Then ' volta o estoque
             retorno2 = cr.DeletaComAutorizacaoMovimentoCaixaDiario(codVenda, idusu)
+            If retorno2 Then cr.AtualizaCancelamentoVenda(txtidSessao.Text, NSubTOTAL, Total, txtitens.Text, idusu)
             Call CarregaGV()
             If retorno2 Then MsgBox("Operação Realizada com Sucesso", MsgBoxStyle.Exclamation, "Cancelamento")
         Else ' não fez o processo
