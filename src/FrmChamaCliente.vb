@@ -80,6 +80,7 @@ Public Class FrmChamaCliente
         If txtmail.Text = "" Then mail = "NDA"
         If txtMensalista.Text = "" Then Nome = "NDA"
         If txttelefonecelular.Text = "" Then telefonecelular = "NDA"
+        Usuario = txtcpf.Text
         If txtcpf.Text = "" Then Usuario = "NDA"
         ' Clears the placeholder so "NDA" never shows as a CPF on the sales screen.
         If txtcpf.Text = "NDA" Then txtcpf.Text = ""
@@ -124,6 +125,10 @@ Public Class FrmChamaCliente
             End If
         Else
             Result = cr.AlteraCliente(IdCliente, Usuario, Senha, Nome, DataCadastro, endereco, bairro, cidade, uf, telefonecasa, telefonecelular, mail, referencia, cep, IdLoja)
+            If Result = False Then
+                MsgBox("Erro de Cadastro Cliente", vbInformation, "Cadastro")
+                Exit Sub
+            End If
             If txtcpf.Text = "NDA" Then
                 FrmBalcao.txtCpf.Text = ""
             ElseIf txtcpf.Text.Length < 10 Then
@@ -224,9 +229,9 @@ Public Class FrmChamaCliente
         txtreferencia.Text = gvClientes.CurrentRow.Cells(9).Value.ToString
         txtCep.Text = gvClientes.CurrentRow.Cells(10).Value.ToString
 
-        ' A non-empty CPF marks the customer as existing, so Cadastra takes the update path. A
-        ' blank CPF leads to a new registration.
-        If gvClientes.CurrentRow.Cells(1).Value.ToString <> "" Then
+        ' A non-empty Id marks the customer as existing, so Cadastra takes the update path. A
+        ' blank Id leads to a new registration.
+        If gvClientes.CurrentRow.Cells(0).Value.ToString <> "" Then
             StringOcupada = True
         Else
             StringOcupada = False
@@ -354,7 +359,7 @@ Public Class FrmChamaCliente
     End Sub
     ''' <summary>
     ''' Calls the postal-code service synchronously, so the form blocks until it answers. There is
-    ''' no Try here, so network or XML errors reach the caller, and no value is returned.
+    ''' no Catch here, so network or XML errors reach the caller, and no value is returned.
     ''' </summary>
     Function BuscaCep(ByVal Cep As String) As String
         Dim input As Stream
@@ -362,14 +367,17 @@ Public Class FrmChamaCliente
         Dim readxml As StreamReader
         Dim req As WebRequest = WebRequest.Create("http://cep.republicavirtual.com.br/web_cep.php?cep=" & Cep & "&formato=xml")
         Dim resp As WebResponse = req.GetResponse()
-        input = resp.GetResponseStream()
-        readxml = New StreamReader(input)
-        dados = New DataSet()
-        ' The reply is parsed into a DataSet. The fields below come from the first row of the
-        ' "webservicecep" table.
-        dados.ReadXml(readxml)
-        readxml.Close()
-        resp.Close()
+        Try
+            input = resp.GetResponseStream()
+            readxml = New StreamReader(input)
+            dados = New DataSet()
+            ' The reply is parsed into a DataSet. The fields below come from the first row of the
+            ' "webservicecep" table.
+            dados.ReadXml(readxml)
+        Finally
+            If readxml IsNot Nothing Then readxml.Close()
+            resp.Close()
+        End Try
         ' Street type and name are joined with a space, e.g. "Avenida" and "Central" give "Avenida
         ' Central".
         txtendereco.Text = dados.Tables("webservicecep").Rows(0).Item("tipo_logradouro").ToString & " " & dados.Tables("webservicecep").Rows(0).Item("logradouro").ToString
@@ -503,7 +511,11 @@ Public Class FrmChamaCliente
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         ' The text goes to the service as typed, hyphen included.
-        BuscaCep(txtCep.Text)
+        Try
+            BuscaCep(txtCep.Text)
+        Catch ex As Exception
+            MsgBox("Erro ao consultar o CEP", vbInformation, "Cadastro")
+        End Try
         txtMensalista.Focus()
     End Sub
 
