@@ -19,15 +19,13 @@ Public Class FrmCliente
         'trata os dados
 
         cpf = txtCpf.Text
+        If txtIE.Text = "" Then txtIE.Text = "0"
         If ChecaCNPJ.Checked = True Then
             IE = txtIE.Text
 
         Else
             IE = "0"
         End If
-        ' This runs after IE was already read, so the "0" only changes the box; the value sent
-        ' stays what was captured above.
-        If txtIE.Text = "" Then txtIE.Text = "0"
         nome = txtnome.Text
         datanascimento = txtdatanascimento.Text
         ' The four parts are joined with single spaces, e.g. "Rua", "Flores", "10", "" gives "Rua
@@ -54,10 +52,23 @@ Public Class FrmCliente
         telefonecelular = Replace(telefonecelular, "-", "")
 
         'Validação dos campos
+        Dim campoVazio As Boolean = txtCpf.Text = "" Or
+            txtnome.Text = "" Or
+            txtlogradouro.Text = "" Or
+            txtendereco.Text = "" Or
+            txtendereconumero.Text = "" Or
+            txtbairro.Text = "" Or
+            txtcep.Text = "" Or
+            txtcidade.Text = "" Or
+            txttelefonecomercial.Text = "" Or
+            txttelefonecelular.Text = "" Or
+            txtmail.Text = "" Or
+            TXTObs.Text = "" Or
+            txtcep.Text = ""
         If txtCpf.Text = "" Then
-            ' Only the first empty field in this chain gets "NDA.". With exactly one empty field,
-            ' the check below then passes. With two or more, the message shows. The variables sent
-            ' were read earlier, so they still hold the empty text.
+            ' Only the first empty field in this chain gets "NDA.". The check below uses the
+            ' texts as they were before this chain, so any empty field shows the message. The
+            ' variables sent were read earlier, so they still hold the empty text.
             txtCpf.Text = "NDA."
         ElseIf txtnome.Text = "" Then
             txtnome.Text = "NDA."
@@ -85,20 +96,8 @@ Public Class FrmCliente
             txtcep.Text = "NDA."
         End If
 
-        ' This tests the control texts after the chain above, not the captured variables.
-        If txtCpf.Text = "" Or
-            txtnome.Text = "" Or
-            txtlogradouro.Text = "" Or
-            txtendereco.Text = "" Or
-            txtendereconumero.Text = "" Or
-            txtbairro.Text = "" Or
-            txtcep.Text = "" Or
-            txtcidade.Text = "" Or
-            txttelefonecomercial.Text = "" Or
-            txttelefonecelular.Text = "" Or
-            txtmail.Text = "" Or
-            TXTObs.Text = "" Or
-            txtcep.Text = "" Then
+        ' This tests the control texts as they were before the chain above.
+        If campoVazio Then
             MsgBox("Preencha todos os campos", MsgBoxStyle.Exclamation, "Validação de Campos")
         Else
             'varivável de retorno
@@ -223,8 +222,7 @@ Public Class FrmCliente
     End Sub
 
     ''' <summary>
-    ''' Checking CPF unchecks CNPJ, but checking CNPJ never unchecks CPF, so both can end up
-    ''' checked.
+    ''' Checking CPF unchecks CNPJ, and checking CNPJ unchecks CPF.
     ''' </summary>
     Private Sub ChecaCPF_Click(sender As Object, e As EventArgs) Handles ChecaCPF.Click
         If ChecaCPF.Checked = True Then
@@ -256,8 +254,6 @@ Public Class FrmCliente
         End If
         ' se clicou cpf
         If ChecaCPF.Checked = True Then
-            ' When both boxes are checked, both validations run, and this one runs second, so its
-            ' CPF message replaces the CNPJ one in lblmsg.
             ValidaCpf()
         End If
 
@@ -311,7 +307,11 @@ Public Class FrmCliente
 
         ' Every time the CEP box loses focus, a synchronous web lookup runs and the address fields
         ' are overwritten.
-        BuscaCep(txtcep.Text)
+        Try
+            BuscaCep(txtcep.Text)
+        Catch ex As Exception
+            'Mensagem de erro instrínseca
+        End Try
 
     End Sub
 
@@ -320,15 +320,18 @@ Public Class FrmCliente
         ' The masked text is sent as typed, hyphen included, e.g. "01001-000".
         Dim oReq As WebRequest = WebRequest.Create("http://cep.republicavirtual.com.br/web_cep.php?cep=" & Cep & "&formato=xml")
         Dim oRes As WebResponse = oReq.GetResponse()
-        Dim oSR As New StreamReader(oRes.GetResponseStream())
+        Dim oSR As StreamReader = Nothing
         Dim catalogoDS As New DataSet
 
-        catalogoDS.ReadXml(oSR)
+        Try
+            oSR = New StreamReader(oRes.GetResponseStream())
+            catalogoDS.ReadXml(oSR)
+        Finally
+            If oSR IsNot Nothing Then oSR.Close()
+            oRes.Close()
+        End Try
 
-        oSR.Close()
-        oRes.Close()
-
-        ' This assumes the reply held a "webservicecep" table with at least one row. No Try exists
+        ' This assumes the reply held a "webservicecep" table with at least one row. No Catch exists
         ' in this method, so a network error or a missing row goes up to the LostFocus handler.
         txtlogradouro.Text = catalogoDS.Tables("webservicecep").Rows(0)("tipo_logradouro").ToString()
         txtendereco.Text = catalogoDS.Tables("webservicecep").Rows(0)("logradouro").ToString()
@@ -459,6 +462,7 @@ Public Class FrmCliente
     Private Sub ChecaCNPJ_Click(sender As Object, e As EventArgs) Handles ChecaCNPJ.Click
 
         If ChecaCNPJ.Checked = True Then ' se o usuario selecionar CNPJ
+            ChecaCPF.Checked = False
             Panel2.Visible = True
         Else
             Panel2.Visible = False
@@ -492,8 +496,8 @@ Public Class FrmCliente
         ' pegando dados
         idCliente = txtID.Text
         cpf = txtCpf.Text
-        ' IE is always sent as "0" here, whatever txtIE holds.
-        IE = "0"
+        ' IE comes from txtIE for CNPJ clients, and is "0" otherwise or when the box is empty.
+        IE = If(ChecaCNPJ.Checked AndAlso txtIE.Text <> "", txtIE.Text, "0")
         nome = txtnome.Text
         datanascimento = txtdatanascimento.Text
         endereco = txtlogradouro.Text & " " & txtendereco.Text & " " & txtendereconumero.Text & " " & txtenderecocomplemento.Text
@@ -536,11 +540,11 @@ Public Class FrmCliente
 
         'trata os dados
 
-        IE = "NDA"
+        IE = If(ChecaCNPJ.Checked AndAlso txtIE.Text <> "", txtIE.Text, "0")
 
         nome = txtnome.Text
-        ' The birth date sent here is today's date, not the picker value.
-        datanascimento = FormatDateTime(Now, DateFormat.ShortDate)
+        ' The birth date sent here is the picker value.
+        datanascimento = txtdatanascimento.Text
         endereco = txtlogradouro.Text & " " & txtendereco.Text & " " & txtendereconumero.Text & " " & txtenderecocomplemento.Text
         bairro = txtbairro.Text
         cidade = txtcidade.Text
