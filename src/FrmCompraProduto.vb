@@ -47,7 +47,7 @@ Public Class FrmCompraProduto
     End Sub
 
     ''' <summary>
-    ''' Any query or binding failure is swallowed. The grid then keeps showing the previous results.
+    ''' Any query or binding failure is reported to the user. The grid then keeps showing the previous results.
     ''' </summary>
     Sub CarregaGVPorNomeAtivo()
         Dim obj As New Configuracoes()
@@ -82,6 +82,7 @@ Public Class FrmCompraProduto
             End With
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -238,8 +239,10 @@ Public Class FrmCompraProduto
         FrmCadastroEstoque.txtpromocao.Text = "0,00"
 
         'Somando o Total do Estoque
-        Dim x As Decimal = PrecoVendaTextBox.Text
-        Dim y As Decimal = EstoqueInicialTextBox.Text
+        Dim x As Decimal
+        Dim y As Decimal
+        Decimal.TryParse(PrecoVendaTextBox.Text, x)
+        Decimal.TryParse(EstoqueInicialTextBox.Text, y)
         Dim r1 As Decimal = x * y
         Dim Resultado As String = FormatNumber(r1, 2)
 
@@ -342,8 +345,8 @@ Public Class FrmCompraProduto
     End Sub
     ''' <summary>
     ''' Stock value is sale price times current quantity, e.g. 12,50 × 4 = 50,00. The strings
-    ''' convert to numbers with the current culture. Empty or non-numeric text throws, and the error
-    ''' is swallowed, leaving the previous total on screen.
+    ''' convert to numbers with the current culture. Empty or non-numeric text throws, and the total
+    ''' is cleared.
     ''' </summary>
     Sub SomaEstoque()
 
@@ -357,7 +360,7 @@ Public Class FrmCompraProduto
             ValorTotalEstoqueTextBox.Text = FormatNumber(resultado, 2)
 
         Catch ex As Exception
-
+            ValorTotalEstoqueTextBox.Text = ""
         End Try
     End Sub
 
@@ -382,7 +385,7 @@ Public Class FrmCompraProduto
     End Sub
 
     ''' <summary>
-    ''' Uses the same column layout as the general name search, hiding up to 16.
+    ''' Uses the same column layout as the main grid, hiding up to 18.
     ''' </summary>
     Sub CarregaGVCOdigo()
         Dim obj As New Configuracoes()
@@ -410,6 +413,8 @@ Public Class FrmCompraProduto
                 .Columns(14).Visible = False
                 .Columns(15).Visible = False
                 .Columns(16).Visible = False
+                .Columns(17).Visible = False
+                .Columns(18).Visible = False
 
             End With
 
