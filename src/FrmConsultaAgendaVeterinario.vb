@@ -1,4 +1,5 @@
 Public Class FrmConsultaAgendaVeterinario
+    Private filtroAtendente As Boolean
     Private Sub FrmConsultaAgenda_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         CarregaGrid()
         ' The grid is filled before the veterinarian list, and neither call depends on the other.
@@ -22,6 +23,7 @@ Public Class FrmConsultaAgendaVeterinario
     End Sub
     Sub CarregaGrid()
         Dim clsGV As New Configuracoes
+        filtroAtendente = False
         ' The selected day is converted to text in the current culture's date format before it is
         ' passed on.
         Dim gconfiguracaao As String = MonthCalendar1.SelectionRange.Start
@@ -122,9 +124,12 @@ Public Class FrmConsultaAgendaVeterinario
             If cad = True Then
 
                 MsgBox("Cadastro Excluido com Sucesso", MsgBoxStyle.Exclamation, "Excluir")
-                ' The reload filters by date only, so a veterinarian filter is dropped after a
-                ' delete.
-                CarregaGrid()
+                ' The reload keeps the veterinarian filter when one is active.
+                If filtroAtendente Then
+                    carregaagendaatendente()
+                Else
+                    CarregaGrid()
+                End If
                 txtdescricao.Text = ""
 
             End If
@@ -140,6 +145,7 @@ Public Class FrmConsultaAgendaVeterinario
     Public Sub carregaagendaatendente()
 
         Dim clscargrid As New Configuracoes
+        filtroAtendente = True
         Dim gconfiguracaao As String = MonthCalendar1.SelectionRange.Start
         Dim gconfiguraca As String = txtaten.Text
         Dim gidadmin As String = MDIprincipal.lblIdAdmin.Text

@@ -111,8 +111,7 @@ Public Class PetScreensTests
                    Ui.AnswerYes(agenda)
                    Ui.Click(agenda.Button2)
                    Assert.Contains("Cadastro Excluido com Sucesso", Ui.Messages)
-                   Assert.Equal("1", agenda.lbltotal.Text)
-                   Assert.Equal("Dr. Caio", agenda.gv.Rows(0).Cells("Atendente").Value)
+                   Assert.Equal("0", agenda.lbltotal.Text)
                    agenda.Close()
                End Sub)
     End Sub
