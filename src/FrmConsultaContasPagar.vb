@@ -33,9 +33,8 @@ Public Class FrmConsultaContasPagar
         Dim Total As Decimal
         Try
             For Each row As DataGridViewRow In TbContasPagarDataGridView.Rows
-                ' This relies on column 3 being ValorConta. A null or non-numeric cell throws, and
-                ' the catch below then leaves txttotal showing its previous text.
-                Total += row.Cells(3).Value
+                ' This relies on column 3 being ValorConta. Null or non-numeric cells are skipped.
+                If IsNumeric(row.Cells(3).Value) Then Total += row.Cells(3).Value
             Next
 
             txttotal.Text = Total
@@ -100,6 +99,8 @@ Public Class FrmConsultaContasPagar
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            PrévisualizarDocumento.Dispose()
+            Imprimir.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         End Try
@@ -126,7 +127,7 @@ Public Class FrmConsultaContasPagar
         ' top margin.
         LinhaAtual = 0
 
-        e.Graphics.DrawString("Total a pagar: " & " " & DataVencimentoToolStripTextBox.Text, FonteNegrito, Brushes.Black, Direita - 125, Baixo - 20, New StringFormat())
+        e.Graphics.DrawString("Total a pagar: " & " " & txttotal.Text, FonteNegrito, Brushes.Black, Direita - 125, Baixo - 20, New StringFormat())
 
         e.Graphics.DrawLine(CanetaDaImpressora, Esquerda - 40, Baixo + 15, Direita + 20, Baixo + 15)
         e.Graphics.DrawString("Impresso em " & DateTime.Now.ToString(), FonteRodape, Brushes.Black, Direita - 135, Baixo + 20, New StringFormat())
@@ -144,6 +145,8 @@ Public Class FrmConsultaContasPagar
         Dim R1 As New Rectangle(Esquerda - 40, 135, Direita - 40, 30)
         Dim r As New Region(R1)
         e.Graphics.FillRegion(b, r)
+        r.Dispose()
+        b.Dispose()
         e.Graphics.DrawRectangle(CanetaDaImpressora, Esquerda - 40, 135, Direita - 40, 30)
 
         e.Graphics.DrawString("Data", FonteNegrito, Brushes.Black, Esquerda - 35, 142, New StringFormat())
