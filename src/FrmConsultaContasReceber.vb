@@ -57,8 +57,8 @@ Public Class FrmConsultaContasReceber
     End Sub
 
     ''' <summary>
-    ''' Adds the Valor column (cell 3) of every grid row. If any value cannot convert, the empty
-    ''' catch leaves the earlier text in txttotal.
+    ''' Adds the Valor column (cell 3) of every grid row. If any value cannot convert, the
+    ''' catch clears txttotal and shows the error.
     ''' </summary>
     Sub SomaProdução()
         Try
@@ -75,7 +75,8 @@ Public Class FrmConsultaContasReceber
             txttotal.Text = FormatNumber(txttotal.Text, 2)
 
         Catch ex As Exception
-
+            Me.txttotal.Text = ""
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -93,7 +94,9 @@ Public Class FrmConsultaContasReceber
                 .PrintPreviewControl.Zoom = 1
                 .Text = RelatorioTitulo
                 .ShowDialog()
+                .Dispose()
             End With
+            documento.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         End Try
@@ -138,6 +141,8 @@ Public Class FrmConsultaContasReceber
         Dim retangulo As New Rectangle(LimiteEsquerdo - 40, 135, LimiteDireito - 40, 30)
         Dim Reg As New Region(retangulo)
         e.Graphics.FillRegion(pintar, Reg) 'pintura mais pra baixo
+        pintar.Dispose()
+        Reg.Dispose()
         e.Graphics.DrawRectangle(CanetaDaImpressora, LimiteEsquerdo - 40, 135, LimiteDireito - 40, 30)
         e.Graphics.DrawString("Data", FonteNegrito, Brushes.Black, LimiteEsquerdo - 35, 142, New StringFormat())
         e.Graphics.DrawString("Descrição", FonteNegrito, Brushes.Black, LimiteEsquerdo + 70, 142, New StringFormat())
@@ -172,9 +177,8 @@ Public Class FrmConsultaContasReceber
 
         PaginaActual += 1 ' Conta Páginas
 
-        ' LinhaAtual is a whole number and the budget may be fractional, so reaching the budget
-        ' usually sets HasMorePages and raises another PrintPage.
-        If LinhaAtual > LinhasPorPagina Then
+        ' Another PrintPage is raised only while some row is still unprinted (Tag 0).
+        If RestamLinhas() Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
@@ -182,6 +186,13 @@ Public Class FrmConsultaContasReceber
         '---------Fim de Relatório de fornecedor
 
     End Sub
+
+    Private Function RestamLinhas() As Boolean
+        For Each ROW As DataGridViewRow In TbReceberDataGridView.Rows
+            If ROW.Cells(0).Tag = 0 Then Return True
+        Next
+        Return False
+    End Function
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Imprimir_Fornecedores()
