@@ -39,7 +39,8 @@ Public Class FrmContasPagarData
 
 
         Catch ex As Exception
-
+            txttotal.Text = String.Empty
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -67,12 +68,12 @@ Public Class FrmContasPagarData
         Try
             RelatorioTitulo = "Contas a Pagar"
 
-            Dim LPrintDocument As New PrintDocument
+            Using LPrintDocument As New PrintDocument
 
             AddHandler LPrintDocument.PrintPage, AddressOf Relatorio
             AddHandler LPrintDocument.BeginPrint, AddressOf Inicio_Impressao
 
-            Dim VisualizacaoPrevia As New PrintPreviewDialog
+            Using VisualizacaoPrevia As New PrintPreviewDialog
 
             With VisualizacaoPrevia
                 .Document = LPrintDocument
@@ -81,6 +82,8 @@ Public Class FrmContasPagarData
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            End Using
+            End Using
 
         Catch Ex As Exception
             MsgBox(Ex.Message.ToString)
@@ -143,6 +146,8 @@ Public Class FrmContasPagarData
         regiao = New Region(area)
 
         e.Graphics.FillRegion(a, regiao)
+        regiao.Dispose()
+        a.Dispose()
 
 
         e.Graphics.DrawRectangle(CanetaDaImpressora, XX - 40, 135, X - 40, 30)
@@ -183,11 +188,10 @@ Public Class FrmContasPagarData
         Next
         PaginaActual += 1
 
-        If LinhaAtual > LinhasPorPagina Then
-            e.HasMorePages = True
-        Else
-            e.HasMorePages = False
-        End If
+        e.HasMorePages = False
+        For Each LinhasGrid As DataGridViewRow In TbContasPagarDataGridView.Rows
+            If LinhasGrid.Cells(0).Tag = 0 Then e.HasMorePages = True
+        Next
 
     End Sub
 
