@@ -128,8 +128,10 @@ Public Class FrmContasPagasPeriodo
                 .PrintPreviewControl.Zoom = 1
                 .Text = RelatorioTitulo
                 .ShowDialog()
+                .Dispose()
 
             End With
+            Doc.Dispose()
 
         Catch Excepção As Exception
             MsgBox(Excepção.Message.ToString)
@@ -178,6 +180,8 @@ Public Class FrmContasPagasPeriodo
         Dim rect As System.Drawing.Rectangle = New System.Drawing.Rectangle(CInt(Esquerda - 40), CInt(135), CInt(Direita - 40), CInt(30))
         Dim region As System.Drawing.Region = New System.Drawing.Region(rect)
         e.Graphics.FillRegion(BrushRect, region)
+        region.Dispose()
+        BrushRect.Dispose()
 
         e.Graphics.DrawRectangle(CanetaDaImpressora, Esquerda - 40, 135, Direita - 40, 30)
 
@@ -189,11 +193,14 @@ Public Class FrmContasPagasPeriodo
         e.Graphics.DrawString("Valor", FonteNegrito, Brushes.Black, Esquerda + 880, 142, New StringFormat())
 
 
-        ' This is the row limit for one page. With a margin height of 650 and a line height of 14,
-        ' it comes to 650 / 14 - 20 ≈ 26.4 rows.
-        LinhasPorPagina = e.MarginBounds.Height / FonteNormal.GetHeight(e.Graphics) - 20
+        ' This is the row limit for one page: the margin height below the 70-unit row offset, less one
+        ' line of text, divided by the row spacing. With a margin height of 650 it comes to
+        ' (650 - 70 - 14) / 24 ≈ 23.6 rows.
+        LinhasPorPagina = (e.MarginBounds.Height - 70 - FonteNormal.GetHeight(e.Graphics)) / EspacoEntreLinhas.GetHeight(e.Graphics)
 
         For Each Linha As DataGridViewRow In TbContasPagarDataGridView.Rows
+
+            If Linha.IsNewRow Then Continue For
 
             ' The Tag on the first cell marks a row as printed, so each row is drawn once across
             ' all pages.
@@ -204,16 +211,16 @@ Public Class FrmContasPagasPeriodo
 
                 ' Converting through ToString and CDate gives the date in short form, with no time
                 ' part.
-                Dim data_aula As Object = Linha.Cells(0).Value.ToString
+                Dim data_aula As Object = Convert.ToString(Linha.Cells(0).Value)
 
-                data_aula = FormatDateTime(CDate(data_aula), DateFormat.ShortDate)
+                If CStr(data_aula) <> "" Then data_aula = FormatDateTime(CDate(data_aula), DateFormat.ShortDate)
 
                 e.Graphics.DrawString(CStr(data_aula), FonteNormal, Brushes.Black, Esquerda - 33, PosicaoDaLinha + 70, New StringFormat())
                 e.Graphics.DrawString(Linha.Cells(1).Value.ToString, FonteNormal, Brushes.Black, Esquerda + 70, PosicaoDaLinha + 70, New StringFormat())
                 e.Graphics.DrawString(Linha.Cells(2).Value.ToString, FonteNormal, Brushes.Black, Esquerda + 500, PosicaoDaLinha + 70, New StringFormat())
                 e.Graphics.DrawString(Linha.Cells(3).Value.ToString, FonteNormal, Brushes.Black, Esquerda + 650, PosicaoDaLinha + 70, New StringFormat())
                 e.Graphics.DrawString(Linha.Cells(4).Value.ToString, FonteNormal, Brushes.Black, Esquerda + 720, PosicaoDaLinha + 70, New StringFormat())
-                e.Graphics.DrawString(Linha.Cells(5).Value.ToString, FonteNormal, Brushes.Black, Esquerda + 880, PosicaoDaLinha + 70, New StringFormat())
+                e.Graphics.DrawString(Convert.ToString(Linha.Cells(5).Value), FonteNormal, Brushes.Black, Esquerda + 880, PosicaoDaLinha + 70, New StringFormat())
 
                 e.Graphics.DrawLine(CanetaDaImpressora, Esquerda - 40, (PosicaoDaLinha + 65), Direita + 20, PosicaoDaLinha + 65)
                 LinhaAtual += 1
@@ -226,7 +233,7 @@ Public Class FrmContasPagasPeriodo
 
         PaginaActual += 1
 
-        If LinhaAtual > LinhasPorPagina Then  'se tivermos mais linhas para imprimir então:
+        If HaLinhasPorImprimir() Then  'se tivermos mais linhas para imprimir então:
             e.HasMorePages = True
         Else                                                         'se terminarmos a impressão dos registos
             e.HasMorePages = False
@@ -235,6 +242,13 @@ Public Class FrmContasPagasPeriodo
 
 
     End Sub
+
+    Private Function HaLinhasPorImprimir() As Boolean
+        For Each Linha As DataGridViewRow In TbContasPagarDataGridView.Rows
+            If Not Linha.IsNewRow AndAlso Linha.Cells(0).Tag = 0 Then Return True
+        Next
+        Return False
+    End Function
 
 #End Region
 
