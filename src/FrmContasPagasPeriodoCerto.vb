@@ -17,10 +17,11 @@ Public Class FrmContasPagasPeriodoCerto
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
-            ' Any failure here is swallowed without a message.
+            ' Any failure here is reported with a message.
             Me.TbContasPagarTableAdapter.Fill(Me.DsContasPagas.TbContasPagar, CType(data1.Text, Date?), CType(data2.Text, Date?))
             SomaProdução()
         Catch ex As Exception
+            MsgBox(ex.Message.ToString)
 
         End Try
     End Sub
@@ -33,9 +34,11 @@ Public Class FrmContasPagasPeriodoCerto
             For Each row In TbContasPagarDataGridView.Rows
                 ' Cells(5) is the ValorPago column because of its position in the designer's
                 ' AddRange. Reordering the columns changes what is summed and printed. An empty or
-                ' DBNull value throws, which is swallowed here and leaves txttotal showing the
-                ' previous total.
-                x += row.Cells(5).Value
+                ' DBNull value is skipped and adds nothing to the total.
+                If row.Cells(5).Value IsNot Nothing AndAlso Not IsDBNull(row.Cells(5).Value) _
+                    AndAlso row.Cells(5).Value.ToString() <> "" Then
+                    x += row.Cells(5).Value
+                End If
             Next
             ' FormatNumber keeps two decimals, e.g. 1234.5 shows as 1,234.50 under a culture with
             ' comma grouping. The footer prints this text unchanged.
@@ -100,6 +103,8 @@ Public Class FrmContasPagasPeriodoCerto
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            Visualizar.Dispose()
+            Relatorio.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
 
@@ -276,12 +281,19 @@ Public Class FrmContasPagasPeriodoCerto
         PaginaActual += 1
 
         'Verifica se existem Mais páginas para imprimir após esta
-        If LinhaAtual > LinhasPorPagina Then
+        If HaLinhasPendentes() Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
         End If
     End Sub
+
+    Private Function HaLinhasPendentes() As Boolean
+        For Each Linha As DataGridViewRow In TbContasPagarDataGridView.Rows
+            If Not Linha.IsNewRow AndAlso Linha.Cells(0).Tag = 0 Then Return True
+        Next
+        Return False
+    End Function
 #End Region
 
 
