@@ -72,18 +72,24 @@ Public Class FrmDelivery
                     End Select
 
                 Else
-                    ' Only these five fields are cleared. The code, state, postcode and tax id
-                    ' boxes keep what they held.
+                    ' All customer fields are cleared, including the code, state, postcode and
+                    ' tax id boxes.
                     txtnome.Text = ""
                     txtendereco.Text = ""
                     txtbairro.Text = ""
                     txtcidade.Text = ""
                     txtreferencia.Text = ""
+                    txtCodCliente.Text = ""
+                    txtuf.Text = ""
+                    txtCep.Text = ""
+                    txtcpf.Text = ""
+                    Button1.Enabled = False
                     Exit Sub
                 End If
 
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message.ToString, "Não foi possível buscar o Cliente")
         End Try
     End Sub
 
