@@ -150,7 +150,7 @@ Partial Class FrmEmpresa
         '
         Me.txttelefonecelular.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txttelefonecelular.Location = New System.Drawing.Point(187, 244)
-        Me.txttelefonecelular.Mask = "(##)####-####"
+        Me.txttelefonecelular.Mask = "(##)#####-####"
         Me.txttelefonecelular.Name = "txttelefonecelular"
         Me.txttelefonecelular.Size = New System.Drawing.Size(130, 21)
         Me.txttelefonecelular.TabIndex = 13
@@ -258,7 +258,7 @@ Partial Class FrmEmpresa
         'Label7
         '
         Me.Label7.AutoSize = True
-        Me.Label7.Location = New System.Drawing.Point(407, 139)
+        Me.Label7.Location = New System.Drawing.Point(492, 139)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(26, 13)
         Me.Label7.TabIndex = 12
@@ -267,7 +267,7 @@ Partial Class FrmEmpresa
         'Label6
         '
         Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(492, 139)
+        Me.Label6.Location = New System.Drawing.Point(407, 139)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(50, 13)
         Me.Label6.TabIndex = 11
@@ -338,7 +338,7 @@ Partial Class FrmEmpresa
         '
         Me.txtcnpj.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtcnpj.Location = New System.Drawing.Point(18, 28)
-        Me.txtcnpj.Mask = "###,###,###/####-##"
+        Me.txtcnpj.Mask = "##,###,###/####-##"
         Me.txtcnpj.Name = "txtcnpj"
         Me.txtcnpj.Size = New System.Drawing.Size(130, 21)
         Me.txtcnpj.TabIndex = 1
