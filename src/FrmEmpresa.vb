@@ -29,7 +29,7 @@ Public Class FrmEmpresa
         telefonecomercial = Me.txttelefonecomercial.Text
         telefoneCelular = Me.txttelefonecelular.Text
 
-        If Me.txtcnpj.Text = "" Or Me.txtie.Text = "" Or Me.txtnome.Text = "" Or Me.txtlogradouro.Text = "" Or Me.txtenderecocomplemento.Text = "" Or Me.txtendereconumero.Text = "" Or Me.txtbairro.Text = "" Or Me.txtcidade.Text = "" Or Me.txtcep.Text = "" Or Me.txtuf.Text = "" Or Me.txttelefonecomercial.Text = "" Or Me.txttelefonecelular.Text = "" Then
+        If Me.txtcnpj.Text = "" Or Me.txtie.Text = "" Or Me.txtnome.Text = "" Or Me.txtlogradouro.Text = "" Or Me.txtendereco.Text = "" Or Me.txtenderecocomplemento.Text = "" Or Me.txtendereconumero.Text = "" Or Me.txtbairro.Text = "" Or Me.txtcidade.Text = "" Or Me.txtcep.Text = "" Or Me.txtuf.Text = "" Or Me.txttelefonecomercial.Text = "" Or Me.txttelefonecelular.Text = "" Then
             MsgBox("Preencha todos os campos", MsgBoxStyle.Exclamation, "Validação de Campos")
             Exit Sub
         Else
