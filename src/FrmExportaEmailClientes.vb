@@ -54,9 +54,9 @@ Public Class FrmExportaEmailClientes
 
 
             For Each linha As DataGridViewRow In gv.Rows
-                email = linha.Cells(1).Value
-                ID = linha.Cells(0).Value
-                tel = linha.Cells(2).Value
+                email = Convert.ToString(linha.Cells(1).Value)
+                ID = Convert.ToString(linha.Cells(0).Value)
+                tel = Convert.ToString(linha.Cells(2).Value)
 
 
 
@@ -114,7 +114,7 @@ Public Class FrmExportaEmailClientes
 
         Catch EX As Exception
             ' Any failure lands here, and files written before it are kept.
-            MsgBox("Verifique a pasta e Arquivo - C:\ExportWelroRen\Email.txt- Estão Criadas no Computador ", MsgBoxStyle.Information, "VALIDAÇÃO")
+            MsgBox("Erro na Exportação: " & EX.Message & vbCrLf & "Verifique a pasta e Arquivo - C:\ExportWelroRen\Email.txt- Estão Criadas no Computador ", MsgBoxStyle.Critical, "VALIDAÇÃO")
         End Try
     End Sub
 
