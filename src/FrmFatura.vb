@@ -81,6 +81,9 @@ Public Class FrmFatura
         Dim conre As New Configuracoes
         idadm = MDIprincipal.lblIdAdmin.Text
         Dim resultado As Boolean = conre.PlanoRecebimento(data, cliente, forma, plano, tipo, valor, idadm)
+        If resultado = False Then
+            MsgBox("Cadastro do Contas a Receber Recusado!", vbExclamation, "Cadastro")
+        End If
     End Sub
     ''' <summary>
     ''' Saves the receipt. The receivable is recorded only after the save reports success, so a
@@ -154,6 +157,8 @@ Public Class FrmFatura
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            Print.Dispose()
+            PD.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
@@ -179,7 +184,9 @@ Public Class FrmFatura
         e.Graphics.DrawLine(CanetaDaImpressora, Esquerda - 50, 60, Direita + 50, 60)
         ' The logo is loaded from this fixed path each time a page is drawn. FromFile throws if
         ' the file is missing.
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile("C:\LogoSYS\Recibo.jpg"), 50, 50)
+        Using logo As System.Drawing.Image = System.Drawing.Image.FromFile("C:\LogoSYS\Recibo.jpg")
+            e.Graphics.DrawImage(logo, 50, 50)
+        End Using
 
         'MONTA PRIMEIRA METADE DA FOLHA
         '---------------------------------------------------------------------------------------------
@@ -291,7 +298,9 @@ Public Class FrmFatura
 
         PosicaoY += 40
 
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile("C:\LogoSYS\Recibo.jpg"), 50, PosicaoY)
+        Using logo As System.Drawing.Image = System.Drawing.Image.FromFile("C:\LogoSYS\Recibo.jpg")
+            e.Graphics.DrawImage(logo, 50, PosicaoY)
+        End Using
 
         PosicaoY += 150
 
@@ -502,13 +511,13 @@ Public Class FrmFatura
                     Dim value As Decimal
                     value = number Mod 1000
                     If (value = 0) Then
-                        ' The multiplier's words from the 1 to 19 branch end in a space, which
-                        ' separates them from "Mil": 2000 gives "Dois Mil".
-                        Return getInteger(number \ 1000) & "Mil"
+                        ' The multiplier's words are trimmed and joined to "Mil" by one space:
+                        ' 2000 gives "Dois Mil".
+                        Return getInteger(number \ 1000).TrimEnd() & " Mil"
                     ElseIf (value <= 100) Then
-                        Return getInteger(number \ 1000) & "Mil e " & getInteger(number Mod 1000)
+                        Return getInteger(number \ 1000).TrimEnd() & " Mil e " & getInteger(number Mod 1000)
                     Else
-                        Return getInteger(number \ 1000) & "Mil, " & getInteger(number Mod 1000)
+                        Return getInteger(number \ 1000).TrimEnd() & " Mil, " & getInteger(number Mod 1000)
                     End If
                 Case 1000000 To 1999999
                     Dim value As Decimal
@@ -528,9 +537,9 @@ Public Class FrmFatura
                     If (value = 0) Then
                         Return getInteger(number \ 1000000) & " Milhões"
                     ElseIf (value <= 100) Then
-                        Return getInteger(number \ 1000000) & "Milhões e " & getInteger(number Mod 1000000)
+                        Return getInteger(number \ 1000000).TrimEnd() & " Milhões e " & getInteger(number Mod 1000000)
                     Else
-                        Return getInteger(number \ 1000000) & "Milhões, " & getInteger(number Mod 1000000)
+                        Return getInteger(number \ 1000000).TrimEnd() & " Milhões, " & getInteger(number Mod 1000000)
                     End If
                 Case 1000000000 To 1999999999
                     Dim value As Decimal
@@ -549,9 +558,9 @@ Public Class FrmFatura
                     If (value = 0) Then
                         Return getInteger(number \ 1000000000) & " Bilhões"
                     ElseIf value <= 100 Then
-                        Return getInteger(number \ 1000000000) & "Bilhões e " & getInteger(number Mod 1000000000)
+                        Return getInteger(number \ 1000000000).TrimEnd() & " Bilhões e " & getInteger(number Mod 1000000000)
                     Else
-                        Return getInteger(number \ 1000000000) & "Bilhões, " & getInteger(number Mod 1000000000)
+                        Return getInteger(number \ 1000000000).TrimEnd() & " Bilhões, " & getInteger(number Mod 1000000000)
                     End If
             End Select
         Catch ex As Exception
