@@ -225,7 +225,7 @@ Public Class FrmFechamentoCaixaDiario
             For Each row As DataGridViewRow In TbSessaoMoviementoCaixaDataGridView.Rows
 
                 ' Column 2 holds the amount for each payment type. A DBNull or text cell throws,
-                ' and the Catch leaves the previous total on screen.
+                ' and the Catch reports it and disables closing, leaving the previous total on screen.
                 totalListBox1 += row.Cells(2).Value
 
             Next
@@ -233,7 +233,8 @@ Public Class FrmFechamentoCaixaDiario
             ' An empty grid gives "0".
             txtTotalCaixa.Text = totalListBox1
         Catch ex As Exception
-
+            Me.Button1.Enabled = False
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Fechamento")
         End Try
     End Sub
     Sub BuscaSaldoInicial()
@@ -469,6 +470,8 @@ Public Class FrmFechamentoCaixaDiario
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            VisPrevia.Dispose()
+            docToPrint.Dispose()
 
         Catch Ex As Exception
             MsgBox(Ex.Message.ToString)
@@ -593,6 +596,7 @@ Public Class FrmFechamentoCaixaDiario
         referencia = MDIprincipal.lblReferenciaCaixa.Text
         ' Reloads for whatever date is typed in txtdataAtual. The sangria grid is not reloaded
         ' here.
+        Me.Button1.Enabled = True
         Call CarregaGvTela()
         Try
 
@@ -730,7 +734,7 @@ Public Class FrmFechamentoCaixaDiario
 
     ''' <summary>
     ''' Sends the closing receipt to the thermal printer one piece at a time. Any exception stops
-    ''' the receipt partway through, with no message.
+    ''' the receipt partway through and shows its message.
     ''' </summary>
     Sub ImprimeCupom()
         Dim savedest As String
@@ -868,7 +872,7 @@ Public Class FrmFechamentoCaixaDiario
             DARUMA.iRetorno = DARUMA.iImprimirTexto_DUAL_DarumaFramework(valor, 0)
             SaldoInicial = txtsaldoInicial.Text
             Retiradas = txtretirada.Text
-            TotalVendas2 = TotalGeralCAIXA.Text
+            TotalVendas2 = txtTotalCaixa.Text
 
 
             valor = "Saldo Inicial"
@@ -885,7 +889,7 @@ Public Class FrmFechamentoCaixaDiario
 
             valor = "Total de Vendas"
             DARUMA.iRetorno = DARUMA.iImprimirTexto_DUAL_DarumaFramework(valor, 0)
-            ' This amount is TotalGeralCAIXA, the opening balance plus sales minus withdrawals.
+            ' This amount is txtTotalCaixa, the sales total.
             DARUMA.iRetorno = DARUMA.iImprimirTexto_DUAL_DarumaFramework(TotalVendas2, 0)
 
 
@@ -904,7 +908,7 @@ Public Class FrmFechamentoCaixaDiario
             DARUMA.iAcionarGaveta_DUAL_DarumaFramework()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Fechamento")
         End Try
 
 

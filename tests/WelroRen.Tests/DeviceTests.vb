@@ -118,7 +118,7 @@ Public Class DeviceTests
                End Sub)
         Dim roll = File.ReadAllText("daruma.txt")
         Assert.Contains("Pix602   -   50", roll)
-        Assert.Contains("Total de Vendas" & vbLf & "150,00", roll)
+        Assert.Contains("Total de Vendas" & vbLf & "50,00", roll)
         Assert.Equal(drawer + 1, File.ReadAllLines("gaveta.log").Length)
     End Sub
 
