@@ -366,7 +366,7 @@ Partial Class FrmFornecedor
         '
         Me.Label7.AutoSize = True
         Me.Label7.ForeColor = System.Drawing.Color.White
-        Me.Label7.Location = New System.Drawing.Point(495, 151)
+        Me.Label7.Location = New System.Drawing.Point(410, 151)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(50, 13)
         Me.Label7.TabIndex = 12
@@ -376,7 +376,7 @@ Partial Class FrmFornecedor
         '
         Me.Label6.AutoSize = True
         Me.Label6.ForeColor = System.Drawing.Color.White
-        Me.Label6.Location = New System.Drawing.Point(410, 151)
+        Me.Label6.Location = New System.Drawing.Point(495, 151)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(26, 13)
         Me.Label6.TabIndex = 11
