@@ -40,7 +40,7 @@ Public Class FrmFornecedor
         ' them.
         lojaCnpj = MDIprincipal.lblCNPJ.Text
 
-        If txtcnpj.Text = "" Or txtIE.Text = "" Or txtnome.Text = "" Or txtlogradouro.Text = "" Or txtenderecocomplemento.Text = "" Or txtendereconumero.Text = "" Or txtbairro.Text = "" Or txtcidade.Text = "" Or txtcep.Text = "" Or txtuf.Text = "" Or txttelefonecomercial.Text = "" Or txttelefonecelular.Text = "" Or txtcontato.Text = "" Or txtagencia.Text = "" Or txtcontacorrente.Text = "" Then
+        If txtcnpj.Text = "" Or txtIE.Text = "" Or txtnome.Text = "" Or txtlogradouro.Text = "" Or txtendereco.Text = "" Or txtenderecocomplemento.Text = "" Or txtendereconumero.Text = "" Or txtbairro.Text = "" Or txtcidade.Text = "" Or txtcep.Text = "" Or txtuf.Text = "" Or txttelefonecomercial.Text = "" Or txttelefonecelular.Text = "" Or txtcontato.Text = "" Or txtagencia.Text = "" Or txtcontacorrente.Text = "" Then
             MsgBox("Preencha todos os campos", MsgBoxStyle.Exclamation, "Validação de Campos")
             Exit Sub
         End If
