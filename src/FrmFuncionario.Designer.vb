@@ -461,7 +461,7 @@ Partial Class FrmFuncionario
         '
         'txtsalario
         '
-        Me.txtsalario.Location = New System.Drawing.Point(46, 424)
+        Me.txtsalario.Location = New System.Drawing.Point(259, 348)
         Me.txtsalario.Name = "txtsalario"
         Me.txtsalario.Size = New System.Drawing.Size(100, 20)
         Me.txtsalario.TabIndex = 18
