@@ -64,8 +64,8 @@ Public Class FrmHistoricoClientesVendas
             Dim total As Decimal
 
             For Each registro In gv.Rows
-                ' If any price cell fails to convert, the empty Catch leaves txttotal showing its
-                ' previous value.
+                ' If any price cell fails to convert, the Catch clears txttotal and shows the
+                ' error message.
                 total += registro.Cells(6).Value
             Next
             txttotal.Text = total
@@ -73,6 +73,8 @@ Public Class FrmHistoricoClientesVendas
             txttotal.Text = FormatNumber(txttotal.Text, 2)
 
         Catch ex As Exception
+            txttotal.Text = ""
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
@@ -128,6 +130,8 @@ Public Class FrmHistoricoClientesVendas
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            PreVisualizacao.Dispose()
+            Documento.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         End Try
@@ -177,6 +181,8 @@ Public Class FrmHistoricoClientesVendas
         Dim myRegion As Region = New Region(myRectangle)
 
         e.Graphics.FillRegion(myBrush, myRegion)
+        myRegion.Dispose()
+        myBrush.Dispose()
 
         e.Graphics.DrawRectangle(CanetaDaImpressora, Margem_Esquerda - 40, 30 + 105, Margem_Direita - 40, 30)
 
@@ -232,7 +238,7 @@ Public Class FrmHistoricoClientesVendas
         Next
         PaginaActual += 1
 
-        If LinhaAtual > LinhasPorPagina Then
+        If LinhaAtual >= LinhasPorPagina Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
