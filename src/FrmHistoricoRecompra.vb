@@ -1,4 +1,5 @@
 Imports System.Drawing.Printing
+Imports System.Linq
 
 Public Class FrmHistoricoRecompra
     Dim RelatorioTitulo As String
@@ -82,6 +83,8 @@ Public Class FrmHistoricoRecompra
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            vis.Dispose()
+            doc.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         End Try
@@ -123,6 +126,8 @@ Public Class FrmHistoricoRecompra
         Dim Meuretangulo As New Rectangle(Margem_Lateral - 40, 135, Margem_Direita - 40, 30)
         Dim MinhaRegion As New Region(Meuretangulo)
         e.Graphics.FillRegion(MeuPincel, MinhaRegion)
+        MinhaRegion.Dispose()
+        MeuPincel.Dispose()
         e.Graphics.DrawRectangle(CanetaDaImpressora, Margem_Lateral - 40, 135, Margem_Direita - 40, 30)
 
 
@@ -146,9 +151,9 @@ Public Class FrmHistoricoRecompra
                 PosicaoDaLinha = Margem_Esquerda + (LinhaAtual * EspacoEntreLinhas.GetHeight(e.Graphics))
                 e.Graphics.DrawLine(CanetaDaImpressora, Margem_Lateral - 40, PosicaoDaLinha + 65, Margem_Direita + 20, PosicaoDaLinha + 65)
 
-                Dim MyData As Object = Registro.Cells(0).Value.ToString
+                Dim MyData As Object = Registro.Cells(1).Value
 
-                MyData = Format(Now, "dd/MM/yyyy")
+                MyData = Format(MyData, "dd/MM/yyyy")
 
                 e.Graphics.DrawString(MyData, FonteNormal, Brushes.Black, Margem_Lateral - 35, PosicaoDaLinha + 70, New StringFormat) 'Data
                 e.Graphics.DrawString(Registro.Cells(3).Value.ToString, FonteNormal, Brushes.Black, Margem_Lateral + 70, PosicaoDaLinha + 70, New StringFormat) 'Cliente
@@ -164,7 +169,7 @@ Public Class FrmHistoricoRecompra
         ' The page number goes up after the footer is drawn, so each footer shows its own page.
         PaginaActual += 1
 
-        If LinhaAtual > LinhasPorPagina Then
+        If LinhaAtual >= LinhasPorPagina AndAlso gv.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells(0).Tag = 0) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
