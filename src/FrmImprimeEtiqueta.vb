@@ -73,4 +73,14 @@ Public Class FrmImprimeEtiqueta
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
 
     End Sub
+
+    Private Sub FrmImprimeEtiqueta_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        CanetaDaImpressora.Dispose()
+        FonteNegrito.Dispose()
+        FontePeldavio.Dispose()
+        FonteTitulo.Dispose()
+        FonteRodape.Dispose()
+        FonteNormal.Dispose()
+        EspacoEntreLinhas.Dispose()
+    End Sub
 End Class
