@@ -15,8 +15,12 @@ Public Class FrmMapa
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' BuscaCep must run first, because it fills endereço, cidade and uf and rewrites txtcep,
         ' which aparecenavegador reads to build the map query.
-        BuscaCep(txtcep.Text)
-        aparecenavegador()
+        Try
+            BuscaCep(txtcep.Text)
+            aparecenavegador()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message.ToString(), "Não foi possível consultar o CEP")
+        End Try
     End Sub
 
     ''' <summary>
@@ -32,13 +36,19 @@ Public Class FrmMapa
         MyReq = WebRequest.Create("http://cep.republicavirtual.com.br/web_cep.php?cep=" & Cep & "&formato=xml")
         'retorna resposta do webservice
         MyRes = MyReq.GetResponse
-        'recebe Resposta em Stream
-        MyStream = New StreamReader(MyRes.GetResponseStream)
-        'Carrega Stream para a DataSet 
-        RetornoDataSet = New DataSet
-        RetornoDataSet.ReadXml(MyStream)
-        MyStream.Close()
-        MyRes.Close()
+        Try
+            'recebe Resposta em Stream
+            MyStream = New StreamReader(MyRes.GetResponseStream)
+            Try
+                'Carrega Stream para a DataSet 
+                RetornoDataSet = New DataSet
+                RetornoDataSet.ReadXml(MyStream)
+            Finally
+                MyStream.Close()
+            End Try
+        Finally
+            MyRes.Close()
+        End Try
 
         ' This needs a "webservicecep" table with at least one row in the response; without it
         ' this line throws, and nothing here catches it. For example, "Rua" plus "das Flores"
