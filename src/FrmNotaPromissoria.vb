@@ -52,8 +52,8 @@ Public Class FrmNotaPromissoria
         Dim acao As New Configuracoes
         Dim Codadmin = MDIprincipal.lblIdAdmin.Text
         Dim Codigocli7 As Integer = Val(acao.UltimoRegistroNotaPromissoria(Codadmin))
-        ' The next number is the last stored one plus 1. It is read once at load, is not refreshed
-        ' after saving, and is only displayed and printed, not passed to CadastraNotaPROMISSORIA.
+        ' The next number is the last stored one plus 1. It is read at load and again after each
+        ' successful save, and is only displayed and printed, not passed to CadastraNotaPROMISSORIA.
         txtNumeroDocumento.Text = Codigocli7 + 1
 
     End Sub
@@ -101,6 +101,9 @@ Public Class FrmNotaPromissoria
 
         'CADASTRO NA TABELA TbContasAReceber
         Controle = carrega.PlanoRecebimento(VencimentoR, Cliente, MeioPagamento, PlanoDeContas, TipoDeDocumento, Valor, Codadmin)
+        If Controle = False Then
+            MsgBox("Cadastro da Conta a Receber Recusado!", MsgBoxStyle.Exclamation, "Cadastro")
+        End If
 
     End Sub
 
@@ -128,8 +131,9 @@ Public Class FrmNotaPromissoria
         'Verifica Cadastro foi feito com sucesso
         If Controle = True Then
             MsgBox("Cadastro Realizado com Sucesso!", MsgBoxStyle.Exclamation, "Cadastro")
-            ' The receivable's own result is assigned to Controle and never reported.
+            ' The receivable's own result is checked and reported inside CadastraContasReveber.
             CadastraContasReveber()
+            CarregaCodigo()
         Else
             MsgBox("Cadastro Recusado!", MsgBoxStyle.Exclamation, "Cadastro")
         End If
@@ -144,14 +148,14 @@ Public Class FrmNotaPromissoria
     Private Sub Imprimir_Fornecedores()
         Try
 
-            Dim doc As New PrintDocument
+            Using doc As New PrintDocument
             AddHandler doc.PrintPage, New PrintPageEventHandler(AddressOf Relatorio)
             AddHandler doc.BeginPrint, New PrintEventHandler(AddressOf Inicio_Impressao)
 
             '*******
             ' exibe
             '*******
-            Dim pre As New PrintPreviewDialog
+            Using pre As New PrintPreviewDialog
             With pre
                 .Document = doc
                 .WindowState = FormWindowState.Maximized
@@ -159,6 +163,8 @@ Public Class FrmNotaPromissoria
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            End Using
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
@@ -198,7 +204,9 @@ Public Class FrmNotaPromissoria
 
         ' The logo is read from this fixed path every time a page is rendered, so the file must
         ' exist there.
-        e.Graphics.DrawImage(Image.FromFile("C:\LogoSYS\Recibo.jpg"), 50, 50)
+        Using logo As Image = Image.FromFile("C:\LogoSYS\Recibo.jpg")
+            e.Graphics.DrawImage(logo, 50, 50)
+        End Using
 
         Dim PosicaoY As Single = 200
         ' 241.66 is about 725 / 3. Each box is drawn from x = 50 with growing widths (241.66,
@@ -264,8 +272,12 @@ Public Class FrmNotaPromissoria
 
             ' Valorr is converted implicitly to Decimal with the current culture, so "1.234,56" is
             ' read as 1234.56. Text that does not convert throws here, not inside the function's
-            ' Try.
-            resExt = NumeroToExtenso(Valorr)
+            ' Try, and is caught below so the line prints blank.
+            Try
+                resExt = NumeroToExtenso(Valorr)
+            Catch ex As InvalidCastException
+                resExt = ""
+            End Try
 
         End If
 
@@ -293,7 +305,9 @@ Public Class FrmNotaPromissoria
 
 
         ' The next 150 units below this point are left free for the second logo.
-        e.Graphics.DrawImage(Image.FromFile("C:\LogoSYS\Recibo.jpg"), 50, PosicaoY)
+        Using logo2 As Image = Image.FromFile("C:\LogoSYS\Recibo.jpg")
+            e.Graphics.DrawImage(logo2, 50, PosicaoY)
+        End Using
 
         'PARA DESCER E ADICIONAR O PROXIMO LOGO ABAIXO
         PosicaoY += 150
@@ -351,7 +365,11 @@ Public Class FrmNotaPromissoria
             MsgBox("Informe um valor válido. Ex: 123.456.258,99")
         Else
 
-            resExt = NumeroToExtenso(Valorr)
+            Try
+                resExt = NumeroToExtenso(Valorr)
+            Catch ex As InvalidCastException
+                resExt = ""
+            End Try
 
         End If
 
