@@ -87,7 +87,7 @@ Partial Public Class FrmOrcamentoProdutos
                     ' created.
                     wsaldoativo = FormatNumber(wsaldoativo, 2)
                     DataSistema = Format(Now, "ddMMyyyy")
-                    Dim horaFechamento As String = Format(Now, "hhmm")
+                    Dim horaFechamento As String = Format(Now, "HHmm")
                     ' "False" is the value that the check at 34 treats as an open register.
                     Dim flgStatusCaixa As String = "False"
                     ' The register name is "Ca" followed by the eight date digits from 83.
@@ -184,7 +184,7 @@ Partial Public Class FrmOrcamentoProdutos
 
                 wchave = CType(row.Cells(0).Value, String)
                 wNomeProduto = CType(row.Cells(1).Value, String)
-                wid2 = CType(row.Cells(2).Value, String)
+                wid2 = CType(row.Cells(4).Value, String)
                 wvalor = CType(row.Cells(3).Value, String)
 
                 FrmBalcao.txtcodigoBarras.Text = wid2
