@@ -152,7 +152,7 @@ Partial Public Class FrmOrcamentoProdutos
 
         Dim max As String
         Dim nota As String 'gerador numerao da nota
-        max = Format(Now, "MMddHHss")
+        max = Format(Now, "ddHHmmss")
         ' A leading 7 plus eight date-time digits always gives a 9-digit nNF, the width the key
         ' expects.
         nota = "7" + max
@@ -218,12 +218,12 @@ Partial Public Class FrmOrcamentoProdutos
         Dim segundo As String
         segundo = Format(Now, "ss")
         Dim UTC As String
-        UTC = ano + "-" + mes + "-" + dia + "T" + hora + ":" + minuto + ":" + segundo + "-" + "00:00"
+        UTC = ano + "-" + mes + "-" + dia + "T" + hora + ":" + minuto + ":" + segundo + DateTimeOffset.Now.ToString("zzz")
         ide.infNFE.Ide.dhEmi = UTC.Trim()
         ide.infNFE.Ide.dhSaiEnt = UTC.Trim()
         ide.infNFE.Ide.tpNF = 1 'Signature cf-e ref 11.3.10 Utilizar 0-entrada/1-saída Tipo de Operação (0-entrada / 1-saída)
         ide.infNFE.Ide.idDest = "1" 'Signature cf-e ref 11.3.11 Identificador de Destino
-        ' CarregaCodigoCidade stores its result in the cMun field. Every read of cMun below
+        ' CarregaCodigoCidade stores its result in the cMun field. Every issuer read of cMun below
         ' depends on this call coming first.
         CarregaCodigoCidade(CidadeEmpresa, UFEmpresa)
         Dim Codigo_estado As String
@@ -302,6 +302,8 @@ Partial Public Class FrmOrcamentoProdutos
         cidadecliente = cr.preclientecidade
         ufcliente = cr.preclienteuf
         cepcliente = cr.preclientecep
+        cepcliente = cepcliente.Replace("-", "")
+        CarregaCodigoCidade(cidadecliente, ufcliente)
         telefonecliente = cr.preclientetelefone1
         telefonecliente = telefonecliente.Replace("()", "")
         telefonecliente = telefonecliente.Replace("-", "")
@@ -321,8 +323,8 @@ Partial Public Class FrmOrcamentoProdutos
             ide.infNFE.Dest.EnderDest.xBairro = bairrocliente
             ide.infNFE.Dest.EnderDest.cMun = cMun
             ide.infNFE.Dest.EnderDest.xMun = cidadecliente
-            ide.infNFE.Dest.EnderDest.UF = "SP"
-            ide.infNFE.Dest.EnderDest.CEP = "11700000"
+            ide.infNFE.Dest.EnderDest.UF = ufcliente
+            ide.infNFE.Dest.EnderDest.CEP = cepcliente
             ide.infNFE.Dest.EnderDest.cPais = 1058
             ide.infNFE.Dest.EnderDest.xPais = "Brasil"
             ide.infNFE.Dest.indIEDest = "1"
@@ -342,8 +344,8 @@ Partial Public Class FrmOrcamentoProdutos
             ide.infNFE.Dest.EnderDest.xBairro = bairrocliente
             ide.infNFE.Dest.EnderDest.cMun = cMun
             ide.infNFE.Dest.EnderDest.xMun = cidadecliente
-            ide.infNFE.Dest.EnderDest.UF = "SP"
-            ide.infNFE.Dest.EnderDest.CEP = "11700000"
+            ide.infNFE.Dest.EnderDest.UF = ufcliente
+            ide.infNFE.Dest.EnderDest.CEP = cepcliente
             ide.infNFE.Dest.EnderDest.cPais = 1058
             ide.infNFE.Dest.EnderDest.xPais = "Brasil"
             ide.infNFE.Dest.indIEDest = "2"
