@@ -51,6 +51,7 @@ Public Class FrmOrdemServico
     Dim Cliente As String
     Dim total As Decimal
     Dim ValorCliente As String
+    Dim salvoComSucesso As Boolean
 
     Private Sub FrmOrdemServico_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim cr As New Configuracoes
@@ -95,13 +96,13 @@ Public Class FrmOrdemServico
             End Try
         End With
 
-        ' Any failure while loading clients is swallowed, leaving the client list empty with no
+        ' Any failure while loading clients leaves the client list empty and is shown in a
         ' message.
         Try
             Dim IDAdmin As String = MDIprincipal.lblIdAdmin.Text
             carregaCliente()
         Catch ex As Exception
-
+            MessageBox.Show("Erro" & ex.Message)
         End Try
     End Sub
 
@@ -121,6 +122,10 @@ Public Class FrmOrdemServico
         Dim ServicoFatura As String = txtProcuraProduto.Text
         Dim ValorFatura As String = txtValorFatura.Text
         Dim ccodigo As String = txtcodigoBarras.Text
+        If Not IsNumeric(ValorFatura) Then
+            MsgBox("Informe um valor numérico para o produto", 48, "Produto")
+            Exit Sub
+        End If
 
         ' Cells hold the typed strings in the order code, description, price. Saving, printing and
         ' SomaProdução read them by index 0, 1 and 2.
@@ -158,12 +163,15 @@ Public Class FrmOrdemServico
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         salva()
-        ' Runs after salva whatever its outcome, so the form closes even when the title is missing
+        ' Runs only when salva stored the order, so the form stays open when the title is missing
         ' or the save is refused.
-        Dispose()
-        Close()
+        If salvoComSucesso Then
+            Dispose()
+            Close()
+        End If
     End Sub
     Sub salva()
+        salvoComSucesso = False
 
         ' An empty discount is set to zero and the total recomputed before txttotal is read below,
         ' so the saved total is subtotal minus discount. "0,00" assumes a comma decimal separator.
@@ -219,6 +227,7 @@ Public Class FrmOrdemServico
 
                 'se o cadastro Principal gravar!
                 'inicia o GRavando os Produtos
+                Dim itensGravados As Boolean = True
                 For Each linhas As DataGridViewRow In GV.Rows
                     'buscando os dados na data grid
                     Dim ccodigo As String = linhas.Cells(0).Value
@@ -227,9 +236,15 @@ Public Class FrmOrdemServico
 
                     'Gravando O sistema com os dados da data grid
                     RESULTADO = cr.gravarReciboPRodutos(Numero, ccodigo, produto, preco)
+                    If RESULTADO = False Then itensGravados = False
                 Next
 
-                MsgBox("Cadastro de Recibo Realizado com  Sucesso", 64, "Cadastro")
+                If itensGravados Then
+                    salvoComSucesso = True
+                    MsgBox("Cadastro de Recibo Realizado com  Sucesso", 64, "Cadastro")
+                Else
+                    MsgBox("Falha ao gravar os produtos do Recibo", 48, "Cadastro")
+                End If
             Else
                 MsgBox("Cadastro Recusado", 64, "Cadastro")
             End If
@@ -300,7 +315,7 @@ Public Class FrmOrdemServico
     Private Sub txtValorFatura_LostFocus(sender As Object, e As EventArgs) Handles txtValorFatura.LostFocus
         Try
             ' Reformats the typed price to two decimals. A non-numeric entry is left as typed and
-            ' then fails the conversion in SomaProdução.
+            ' is then refused by Button2.
             txtValorFatura.Text = FormatNumber(txtValorFatura.Text, 2)
         Catch ex As Exception
 
@@ -332,7 +347,7 @@ Public Class FrmOrdemServico
         Dim DocPrint As System.Drawing.Printing.PrintDocument
         'Configurando a impresora
 
-        PrintDialog1.ShowDialog()
+        If PrintDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         Try
 
             DocPrint = New System.Drawing.Printing.PrintDocument()
@@ -400,7 +415,9 @@ Public Class FrmOrdemServico
         ' FromFile throw and ends the print.
         LinhaAtual = 0
         'Imprimindo na impressora
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile("C:\LogoSYS\logoJalrariaMini.jpg"), 20, 20)
+        Using logo As System.Drawing.Image = System.Drawing.Image.FromFile("C:\LogoSYS\logoJalrariaMini.jpg")
+            e.Graphics.DrawImage(logo, 20, 20)
+        End Using
         e.Graphics.DrawString("www.oficina.example  ", FonteNegrito, System.Drawing.Brushes.Black, 550, 60, New StringFormat)
         e.Graphics.DrawString("(00)90000-0000  ", FonteNegrito, System.Drawing.Brushes.Black, 550, 80, New StringFormat)
         e.Graphics.DrawString("Rua Exemplo 100 Loja 1", FonteNormal, System.Drawing.Brushes.Black, 550, 100, New StringFormat)
@@ -481,6 +498,7 @@ Public Class FrmOrdemServico
         LinhasPorPagina = e.MarginBounds.Height / FonteNormal.GetHeight(e.Graphics) - 30
 
         'Ciclo entre as linhas do produtoTx
+        PosicaoDaLinha = marginSuperior
         For Each linhas As DataGridViewRow In GV.Rows
             ' The inner While runs at most once per row, because it sets the row's Tag to 1. Tag 0
             ' means not yet printed, so rows still at 0 when the limit is reached are the ones a
@@ -489,8 +507,8 @@ Public Class FrmOrdemServico
             ' EspacoEntreLinhas font.
             While LinhaAtual < LinhasPorPagina AndAlso linhas.Cells(0).Tag = 0
                 ' PosicaoDaLinha is a form field, not a local. The totals block below starts from
-                ' its last value, so with an empty grid it keeps what the previous print left, or
-                ' 0 on the first print. Row y = top margin + row index × line height + header
+                ' its last value, or the top margin when this page prints no rows. Row y = top
+                ' margin + row index × line height + header
                 ' position − 65; with top 100, height 23 and header 470, row 0 lands at 505 and
                 ' row 1 at 528.
                 PosicaoDaLinha = marginSuperior + (LinhaAtual * EspacoEntreLinhas.GetHeight(e.Graphics))
@@ -529,7 +547,9 @@ Public Class FrmOrdemServico
         PosicaoDaColuna += 75
         e.Graphics.DrawLine(CanetaDaImpressora, PosicaoDaColuna2, PosicaoDaColuna - 10, marginDireita + 20, PosicaoDaColuna - 10)
 
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile("C:\LogoSYS\atencao.jpg"), 20, PosicaoDaColuna + 10)
+        Using atencao As System.Drawing.Image = System.Drawing.Image.FromFile("C:\LogoSYS\atencao.jpg")
+            e.Graphics.DrawImage(atencao, 20, PosicaoDaColuna + 10)
+        End Using
         e.Graphics.DrawString("Atenção ao Cliente: (Entrada de equipamento pelo Cliente e aceitando condições abaixo)", FonteNegrito, System.Drawing.Brushes.Black, 150, PosicaoDaColuna, New StringFormat)
         PosicaoDaColuna += 20
         e.Graphics.DrawString("Se a solução prevista constar orçamento e durante o levantamento das informações o equipamento", FonteNormal, System.Drawing.Brushes.Black, 150, PosicaoDaColuna, New StringFormat)
@@ -555,12 +575,15 @@ Public Class FrmOrdemServico
         PosicaoDaColuna += 50
         e.Graphics.DrawLine(CanetaDaImpressora, PosicaoDaColuna2, PosicaoDaColuna - 10, marginDireita + 20, PosicaoDaColuna - 10)
 
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile("C:\LogoSYS\logoCiminomini.jpg"), 20, PosicaoDaColuna + 10)
+        Using logoMini As System.Drawing.Image = System.Drawing.Image.FromFile("C:\LogoSYS\logoCiminomini.jpg")
+            e.Graphics.DrawImage(logoMini, 20, PosicaoDaColuna + 10)
+        End Using
         e.Graphics.DrawString("Protocolo: " & txtNos.Text, FonteTitulo, System.Drawing.Brushes.Black, 300, PosicaoDaColuna, New StringFormat)
 
         PosicaoDaColuna += 30
 
         e.Graphics.DrawImage(codebar, PosicaoDaColuna2 + 580, PosicaoDaColuna)
+        codebar.Dispose()
         e.Graphics.DrawString("Para retirada do Equipamento, é necessário deste comprovante ", FonteNormal, System.Drawing.Brushes.Black, 150, PosicaoDaColuna, New StringFormat)
         PosicaoDaColuna += 15
         e.Graphics.DrawString("junto com um documento com foto ", FonteNormal, System.Drawing.Brushes.Black, 150, PosicaoDaColuna, New StringFormat)
@@ -572,14 +595,21 @@ Public Class FrmOrdemServico
         e.Graphics.DrawLine(CanetaDaImpressora, PosicaoDaColuna2, PosicaoDaColuna, marginDireita + 20, PosicaoDaColuna)
 
         PaginaActual += 1
-        ' A further page is requested only when LinhaAtual ends above LinhasPorPagina. LinhaAtual
+        ' A further page is requested only while some row still has Tag 0. LinhaAtual
         ' is reset to 0 at the start of each page.
-        If LinhaAtual > LinhasPorPagina Then
+        If HaLinhasPorImprimir() Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
         End If
     End Sub
+
+    Private Function HaLinhasPorImprimir() As Boolean
+        For Each linhas As DataGridViewRow In GV.Rows
+            If linhas.Cells(0).Tag = 0 Then Return True
+        Next
+        Return False
+    End Function
 
     Private Sub Imprimir_FornecedoresCupom()
         Try
@@ -643,7 +673,9 @@ Public Class FrmOrdemServico
         Dim marginEsquerda As Single = e.MarginBounds.Left
 
         LinhaAtual = 0
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile("C:\LogoSYS\logo.jpg"), 20, 20)
+        Using logo As System.Drawing.Image = System.Drawing.Image.FromFile("C:\LogoSYS\logo.jpg")
+            e.Graphics.DrawImage(logo, 20, 20)
+        End Using
         'fim logomarca
         Dim PosicaoDaColuna As Single = 190
         Dim PosicaoDaColuna2 As Single = 20
@@ -680,13 +712,14 @@ Public Class FrmOrdemServico
         LinhasPorPagina = e.MarginBounds.Height / FonteNormal.GetHeight(e.Graphics) - 30
 
         'Ciclo entre as linhas do produtoTx
+        PosicaoDaLinha = marginSuperior
         For Each linhas As DataGridViewRow In GV.Rows
             While LinhaAtual < LinhasPorPagina AndAlso linhas.Cells(0).Tag = 0
                 PosicaoDaLinha = marginSuperior + (LinhaAtual * EspacoEntreLinhas.GetHeight(e.Graphics))
-                ' The receipt lists the code (cell 0) and the description (cell 1). Prices appear
-                ' only in the totals below.
-                e.Graphics.DrawString(linhas.Cells(0).Value.ToString(), FonteNormal, System.Drawing.Brushes.Black, PosicaoDaColuna2, PosicaoDaLinha + PosicaoDaColuna - 65, New StringFormat)
-                e.Graphics.DrawString(linhas.Cells(1).Value.ToString(), FonteNormal, System.Drawing.Brushes.Black, 300, PosicaoDaLinha + PosicaoDaColuna - 65, New StringFormat)
+                ' The receipt lists the description (cell 1) and the price (cell 2) under their
+                ' headers.
+                e.Graphics.DrawString(linhas.Cells(1).Value.ToString(), FonteNormal, System.Drawing.Brushes.Black, PosicaoDaColuna2, PosicaoDaLinha + PosicaoDaColuna - 65, New StringFormat)
+                e.Graphics.DrawString(linhas.Cells(2).Value.ToString(), FonteNormal, System.Drawing.Brushes.Black, 300, PosicaoDaLinha + PosicaoDaColuna - 65, New StringFormat)
                 e.Graphics.DrawLine(CanetaDaImpressora, PosicaoDaColuna2, PosicaoDaLinha + PosicaoDaColuna - 70, 350, PosicaoDaLinha + PosicaoDaColuna - 70)
                 LinhaAtual += 1
                 linhas.Cells(0).Tag = 1
@@ -715,7 +748,7 @@ Public Class FrmOrdemServico
         e.Graphics.DrawString(txtobs.Text, FonteNormal, System.Drawing.Brushes.Black, PosicaoDaColuna2, PosicaoDaColuna, New StringFormat)
 
         PaginaActual += 1
-        If LinhaAtual > LinhasPorPagina Then
+        If HaLinhasPorImprimir() Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
@@ -907,8 +940,8 @@ Public Class FrmOrdemServico
                     SaldoCaixa = FormatNumber(SaldoCaixa, 2)
                     DataSistema = Format(Now, "ddMMyyyy")
                     Dim horaSistema As String
-                    ' "hh" is the 12-hour clock, so 14:05 is stored as 0205.
-                    horaSistema = Format(Now, "hhmm")
+                    ' "HH" is the 24-hour clock, so 14:05 is stored as 1405.
+                    horaSistema = Format(Now, "HHmm")
                     flgStatusCaixa = "False"
                     ' The register name is "Ca" followed by the ddMMyyyy date.
                     Dim NomeCaixa2 As String = "Ca" & DataSistema
