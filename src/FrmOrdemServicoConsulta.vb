@@ -33,7 +33,7 @@ Public Class FrmOrdemServicoConsulta
             With Me.gv
 
                 ' A date that CDate cannot parse, or any failed query, is caught below. The grid
-                ' and totals then keep their previous contents.
+                ' and totals are then cleared and the user is told.
                 .DataSource = cl.BuscaOrdemServiço(CDate(t), CDate(t2), t3, COD).WelroRentbReciboImpresso
                 ' Columns are addressed by position, so this code relies on the column order of
                 ' the returned table. Column 15 is the order total, 12 the subtotal, 14 the
@@ -69,6 +69,10 @@ Public Class FrmOrdemServicoConsulta
             lbltotal.Text = gv.Rows.Count.ToString
 
         Catch ex As Exception
+            gv.DataSource = Nothing
+            lbltotal.Text = "0"
+            TextBox1.Text = FormatNumber(0, 2)
+            MsgBox("Erro ao consultar as ordens de serviço: " & ex.Message, vbExclamation, "Consulta")
         End Try
     End Sub 'Populador do datagridview
 
@@ -76,9 +80,8 @@ Public Class FrmOrdemServicoConsulta
         Dim soma As Decimal
         Try
             For Each Dr As DataGridViewRow In gv.Rows
-                ' A null or non-numeric total cell stops the loop. TextBox1 then keeps its
-                ' previous sum.
-                soma += Dr.Cells(15).Value
+                ' A null or non-numeric total cell is left out of the sum.
+                If IsNumeric(Dr.Cells(15).Value) Then soma += CDec(Dr.Cells(15).Value)
             Next
             TextBox1.Text = FormatNumber(soma, 2)
         Catch ex As Exception
@@ -105,7 +108,7 @@ Public Class FrmOrdemServicoConsulta
             Dim cl As New Configuracoes
             Dim COD As String = MDIprincipal.lblIdAdmin.Text
             ' The current row's column 19 selects the items. With no current row this throws, and
-            ' the items grid stays as it was.
+            ' the items grid and totals are cleared.
             Dim Linha As String = gv.CurrentRow.Cells(19).Value.ToString
             With Me.DataGridView1
 
@@ -124,6 +127,10 @@ Public Class FrmOrdemServicoConsulta
 
 
         Catch ex As Exception
+            DataGridView1.DataSource = Nothing
+            txttotalOSRegistrado.Text = ""
+            Me.txtSubTotal.Text = ""
+            Me.txtDesconto.Text = ""
         End Try
     End Sub 'Populador do datagridview
     Private Sub gv_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles gv.CellContentClick
@@ -157,8 +164,6 @@ Public Class FrmOrdemServicoConsulta
             ResultadoTrue()
         Else
         End If
-        ' Runs whether or not an open register was found.
-        Me.Hide()
     End Sub
     Sub ResultadoTrue()
 
@@ -193,6 +198,7 @@ Public Class FrmOrdemServicoConsulta
             FrmBalcao.cboPagamento.Text = "Dinheiro"
             FrmBalcao.txtvalorPago.Focus()
             FrmBalcao.txtvalorPago.SelectAll()
+            Me.Hide()
             Dispose()
             Me.Close()
             Exit Sub
@@ -208,9 +214,8 @@ Public Class FrmOrdemServicoConsulta
                     ' error message below is shown and no register is created.
                     SaldoAnterior = FormatNumber(SaldoAnterior, 2)
                     DataSistema = Format(Now, "ddMMyyyy")
-                    ' "hh" is the 12-hour clock with no AM/PM, so 14:05 and 02:05 both give
-                    ' "0205".
-                    Dim horaSistema As String = Format(Now, "hhmm")
+                    ' "HH" is the 24-hour clock, so 14:05 gives "1405".
+                    Dim horaSistema As String = Format(Now, "HHmm")
                     ' "False" is the value the check above treats as an open register.
                     flgStatusCaixa = "False"
                     ' "Ca" followed by the eight ddMMyyyy digits, so only one name exists per day.
@@ -224,6 +229,8 @@ Public Class FrmOrdemServicoConsulta
                     Dim DataCaixa As String = cr.gIdDataCaixa
                     FrmBalcao.lbldataCaixa.Text = Format(Now, "dd/MM/yyyy")
                     FrmBalcao.lblIdCaixa.Text = idNumero
+                    ' With the register now open, the items are sent to the counter.
+                    If resultado = True Then ResultadoTrue()
                 End If
             Catch ex As Exception
                 MsgBox("Ocorreu um Erro em Criar um Caixa,Contate o suporte", vbExclamation, "Criação Caixa")
