@@ -96,6 +96,7 @@ Public Class FrmPagamentoAuxiliar
         Dim TipoOperacao As String = Sessao
         Dim Vlrsub As String = FrmBalcao.txtsubtotal.Text
         Dim Vlrdesconto As String = FrmBalcao.txtdesconto.Text
+        If TextBox1.Text = "" Then TextBox1.Text = FormatNumber(0, 2)
         Dim ValorTotal As String = TextBox1.Text
         Dim id As String = "*"
         Dim TipoPgto As String = cbopag.Text
