@@ -136,6 +136,8 @@ Public Class FrmPagamentoMensalista
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            preview.Dispose()
+            Impresso.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
@@ -183,6 +185,8 @@ Public Class FrmPagamentoMensalista
         Dim rg As Region = New Region(r1)
 
         e.Graphics.FillRegion(br, rg)
+        rg.Dispose()
+        br.Dispose()
         e.Graphics.DrawRectangle(CanetaDaImpressora, esquerda - 40, 135, direita - 40, 30)
 
         e.Graphics.DrawString("Data", FonteNegrito, Brushes.Black, esquerda - 35, 142, New StringFormat)
@@ -220,15 +224,22 @@ Public Class FrmPagamentoMensalista
         Next
 
         PaginaActual += 1
-        ' Another page is requested only when this one filled up; a partly filled page ends the
-        ' document.
-        If LinhaAtual >= LinhasPorPagina Then
+        ' Another page is requested only when this one filled up and rows remain; otherwise the
+        ' document ends.
+        If LinhaAtual >= LinhasPorPagina AndAlso HaLinhasPorImprimir() Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
         End If
 
     End Sub
+
+    Private Function HaLinhasPorImprimir() As Boolean
+        For Each l As DataGridViewRow In TbMensalistaDataGridView.Rows
+            If l.Cells(0).Tag = 0 Then Return True
+        Next
+        Return False
+    End Function
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Imprimir_Fornecedores()
