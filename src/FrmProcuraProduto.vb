@@ -32,6 +32,7 @@ Public Class FrmProcuraProduto
             End With
 
         Catch ex As Exception
+            MessageBox.Show("Erro ao buscar produtos: " & ex.Message)
         End Try
 
     End Sub
@@ -57,6 +58,7 @@ Public Class FrmProcuraProduto
             End With
 
         Catch ex As Exception
+            MessageBox.Show("Erro ao carregar produtos: " & ex.Message)
         End Try
 
     End Sub
