@@ -49,10 +49,10 @@ Public Class FrmProdutoMedia
             .Columns(11).Width = 80
 
         End With
-        ColoreGrid()
         TiraMedia()
         CalculaLucro()
         ContaDIas()
+        ColoreGrid()
 
 
     End Sub
@@ -131,6 +131,7 @@ Public Class FrmProdutoMedia
                 row.Cells(10).Value = FormatNumber(lucro, 2)
             Else
                 row.Cells(10).Value = "0,00"
+                lucro = 0
                 row.Cells(10).Value = FormatNumber(lucro, 2)
             End If
 
@@ -258,6 +259,8 @@ Public Class FrmProdutoMedia
         Dim rect As Rectangle = New Rectangle((EsquerdaDaMargem1 - 70), 138, (DireitaDaMargem + 50), 30)
         Dim regiao As Region = New Region(rect)
         e.Graphics.FillRegion(pincel, regiao)
+        regiao.Dispose()
+        pincel.Dispose()
         'cabeçalho
         e.Graphics.DrawString("Produto", FonteNegrito, Brushes.Black, (EsquerdaDaMargem1 - 60), EsquerdaDaMargem + 140, New StringFormat)
         e.Graphics.DrawString("Qdte.", FonteNegrito, Brushes.Black, (EsquerdaDaMargem1 + 295), EsquerdaDaMargem + 140, New StringFormat)
@@ -292,7 +295,7 @@ Public Class FrmProdutoMedia
             End While
         Next
         PaginaActual += 1
-        If LinhaAtual > LinhasPorPagina Then
+        If LinhaAtual >= LinhasPorPagina Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
