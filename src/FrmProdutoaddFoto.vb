@@ -93,6 +93,21 @@ Public Class FrmProdutoaddFoto
 
     Private Sub CAPTURAR(sender As Object, eventArgs As NewFrameEventArgs)
 
+        ' Frames arrive on the capture thread; a copy is handed to the UI thread, which runs the
+        ' rest of this handler.
+        If picImagem.InvokeRequired Then
+            Dim quadro As Bitmap = DirectCast(eventArgs.Frame.Clone(), Bitmap)
+            Try
+                picImagem.BeginInvoke(New Action(Of Bitmap)(AddressOf MostrarQuadro), quadro)
+            Catch ex As Exception
+                quadro.Dispose()
+            End Try
+            Return
+        End If
+
+        Dim antigoBMP As Bitmap = BMP
+        Dim antigaImagem As System.Drawing.Image = picImagem.Image
+
         ' ButtonVIDEO's back colour is the recording flag: Black means idle, Red means recording.
         If ButtonVIDEO.BackColor = Color.Black Then
 
@@ -113,6 +128,15 @@ Public Class FrmProdutoaddFoto
 
         End If
 
+        If antigoBMP IsNot Nothing AndAlso antigoBMP IsNot BMP Then antigoBMP.Dispose()
+        If antigaImagem IsNot Nothing AndAlso antigaImagem IsNot picImagem.Image AndAlso antigaImagem IsNot picFoto.Image Then antigaImagem.Dispose()
+
+    End Sub
+
+    Private Sub MostrarQuadro(ByVal quadro As Bitmap)
+        Using quadro
+            CAPTURAR(Me, New NewFrameEventArgs(quadro))
+        End Using
     End Sub
 
 
@@ -123,6 +147,10 @@ Public Class FrmProdutoaddFoto
 
         If video.ShowDialog() = DialogResult.OK Then
 
+            If CAMARA IsNot Nothing Then
+                RemoveHandler CAMARA.NewFrame, AddressOf CAPTURAR
+                CAMARA.Stop()
+            End If
             CAMARA = video.VideoDevice
             AddHandler CAMARA.NewFrame, New NewFrameEventHandler(AddressOf CAPTURAR)
             CAMARA.Start()
@@ -136,6 +164,11 @@ Public Class FrmProdutoaddFoto
 
         If ButtonVIDEO.BackColor = Color.Black Then
 
+
+            If CAMARA Is Nothing Then
+                MsgBox("Selecione a câmera antes de gravar o vídeo", MsgBoxStyle.Information, "")
+                Return
+            End If
 
             SaveFileDialog1.DefaultExt = ".avi"
 
@@ -294,9 +327,9 @@ Public Class FrmProdutoaddFoto
             For Each Files In OpenFileDialog1.FileNames
                 ' With several files selected, each replaces the previous one and the last file is
                 ' what remains.
-                picFoto.ImageLocation = Files
 
                 Try
+                    picFoto.Load(Files)
 
                 Catch se As Security.SecurityException
                     MessageBox.Show("Erro de segurança Contate o administrador de segurança da rede." & vbLf & vbLf & _
