@@ -55,6 +55,8 @@ Public Class FrmProdutosVendidosMensalistas
 
             End With
         Catch ex As Exception
+            gv.DataSource = Nothing
+            MsgBox(ex.Message.ToString)
         End Try
         ' The totals run after the Try even when loading fails, so they sum whatever rows the grid
         ' still holds.
@@ -70,14 +72,15 @@ Public Class FrmProdutosVendidosMensalistas
         Dim Soma As Decimal
         Try
             For Each linha As DataGridViewRow In (Me.gv.Rows)
-                ' A cell that does not convert to a number stops the loop, and the Catch leaves
-                ' TextBox1 as it was.
+                ' A cell that does not convert to a number stops the loop, and the Catch clears
+                ' TextBox1.
                 Soma += linha.Cells(3).Value
             Next
             TextBox1.Text = Soma
 
         Catch ex As Exception
-
+            TextBox1.Text = ""
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
@@ -101,7 +104,8 @@ Public Class FrmProdutosVendidosMensalistas
             txtValorTotal.Text = Soma
 
         Catch ex As Exception
-
+            txtValorTotal.Text = ""
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
@@ -147,6 +151,8 @@ Public Class FrmProdutosVendidosMensalistas
                 '-------------------
                 .ShowDialog()
             End With
+            relatório.Dispose()
+            documento.Dispose()
 
         Catch ex As Exception
             ' em caso de erro indica qual foi o erro
@@ -268,7 +274,12 @@ Public Class FrmProdutosVendidosMensalistas
 
         Me.PaginaActual += 1
 
-        If Me.LinhaAtual > Me.LinhasPorPagina Then
+        Dim restamLinhas As Boolean = False
+        For Each linha As DataGridViewRow In gv.Rows
+            If linha.Cells(0).Tag = 0 Then restamLinhas = True
+        Next linha
+
+        If restamLinhas Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
