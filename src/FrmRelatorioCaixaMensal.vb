@@ -19,7 +19,6 @@ Public Class FrmRelatorioCaixaMensal
             MessageBox.Show(ex.Message)
         End Try
 
-        Me.TbNomeCaixaTableAdapter.FillBy1Betwen(Me.DsTipodePagamentos.TbNomeCaixa, CDate(Data1ToolStripTextBox.Text), CDate(Data2ToolStripTextBox.Text))
         Me.ReportViewer1.RefreshReport()
     End Sub
 
