@@ -143,6 +143,8 @@ Public Class FrmRelatorioEstoqueOnline
                 .ShowDialog()
 
             End With
+            Visualizar.Dispose()
+            Docto.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
@@ -184,6 +186,8 @@ Public Class FrmRelatorioEstoqueOnline
 
         Dim minhaRegiaoRetangular As New Region(retangulo)
         e.Graphics.FillRegion(meuBrush, minhaRegiaoRetangular)
+        minhaRegiaoRetangular.Dispose()
+        meuBrush.Dispose()
         e.Graphics.DrawRectangle(CanetaDaImpressora, limiteEsquerdo - 40, 135, limiteDreito - 40, 30)
 
         ' These x offsets must stay in step with the row text offsets below, or headings drift
@@ -222,11 +226,11 @@ Public Class FrmRelatorioEstoqueOnline
 
         Next
         PaginaActual += 1
-        If LinhaAtual > LinhasPorPagina Then
-            e.HasMorePages = True
-        Else
-            e.HasMorePages = False
-        End If
+        Dim restamLinhas As Boolean = False
+        For Each row As DataGridViewRow In GV.Rows
+            If row.Cells(0).Tag = 0 Then restamLinhas = True
+        Next
+        e.HasMorePages = restamLinhas
 
     End Sub
 
@@ -275,6 +279,7 @@ Public Class FrmRelatorioEstoqueOnline
             ' number of products.
             lbltotal.Text = GV.Rows.Count.ToString
         Catch ex As Exception
+            MsgBox(ex.Message.ToString)
 
         End Try
 
@@ -316,6 +321,7 @@ Public Class FrmRelatorioEstoqueOnline
 
             lbltotal.Text = GV.Rows.Count.ToString
         Catch ex As Exception
+            MsgBox(ex.Message.ToString)
 
         End Try
 
