@@ -138,6 +138,7 @@ Public Class FrmRelatorioMesalGeralCaixa
             txtTotalVendas.Text = FormatNumber(total, 2)
 
         Catch ex As Exception
+            txtTotalVendas.Text = ""
             MsgBox("Escolha uma data que não tenha caixa aberto !", MsgBoxStyle.Exclamation, "Tem Caixa Aberto")
 
         End Try
@@ -157,6 +158,7 @@ Public Class FrmRelatorioMesalGeralCaixa
             txtSaldoInical.Text = FormatNumber(total, 2)
 
         Catch ex As Exception
+            txtSaldoInical.Text = ""
             MsgBox("Escolha uma data que não tenha caixa aberto !", MsgBoxStyle.Exclamation, "Tem Caixa Aberto")
 
         End Try
@@ -176,6 +178,7 @@ Public Class FrmRelatorioMesalGeralCaixa
             txtRetirada.Text = FormatNumber(total, 2)
 
         Catch ex As Exception
+            txtRetirada.Text = ""
             MsgBox("Escolha uma data que não tenha caixa aberto !", MsgBoxStyle.Exclamation, "Tem Caixa Aberto")
 
         End Try
@@ -195,6 +198,7 @@ Public Class FrmRelatorioMesalGeralCaixa
             txttotalCaixa.Text = FormatNumber(total, 2)
 
         Catch ex As Exception
+            txttotalCaixa.Text = ""
             MsgBox("Escolha uma data que não tenha caixa aberto !", MsgBoxStyle.Exclamation, "Tem Caixa Aberto")
 
         End Try
@@ -221,6 +225,8 @@ Public Class FrmRelatorioMesalGeralCaixa
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            preview.Dispose()
+            doc.Dispose()
         Catch EX As Exception
             MsgBox(EX.Message.ToString)
         End Try
@@ -265,6 +271,8 @@ Public Class FrmRelatorioMesalGeralCaixa
         Dim local As New Rectangle((MargemEsquerda - 40), 135, (MargemDireita - 40), 30)
         Dim regiao As New Region(local)
         e.Graphics.FillRegion(pincel, regiao)
+        regiao.Dispose()
+        pincel.Dispose()
         e.Graphics.DrawRectangle(CanetaDaImpressora, MargemEsquerda - 40, 135, MargemDireita - 40, 30)
 
 
@@ -275,9 +283,9 @@ Public Class FrmRelatorioMesalGeralCaixa
         e.Graphics.DrawString("TotalCaixa", FonteNegrito, Brushes.Black, MargemEsquerda + 450, 142, New StringFormat)
 
 
-        ' Rows per page is the margin height over the 9 pt line height, minus 30 for the header
-        ' and summary. Example: 900 / 15 - 30 = 30 rows.
-        LinhasPorPagina = e.MarginBounds.Height / FonteNormal.GetHeight(e.Graphics) - 30
+        ' Rows per page: the margin height less 30 lines of the 9 pt font for the header and
+        ' summary, over the 15 pt row spacing. Example: (900 - 30 * 14) / 24 = 20 rows.
+        LinhasPorPagina = (e.MarginBounds.Height - 30 * FonteNormal.GetHeight(e.Graphics)) / EspacoEntreLinhas.GetHeight(e.Graphics)
         For Each linha As DataGridViewRow In gv.Rows
             ' The Tag test makes this loop run at most once per row. Once LinhaAtual reaches
             ' LinhasPorPagina, later rows keep Tag 0 and wait for the next page.
@@ -339,8 +347,8 @@ Public Class FrmRelatorioMesalGeralCaixa
         e.Graphics.DrawLine(CanetaDaImpressora, MargemEsquerda - 40, PosicaoDaLinha + 65, MargemDireita + 20, PosicaoDaLinha + 65)
 
         PaginaActual += 1
-        ' Another page is requested only when LinhaAtual ends above LinhasPorPagina.
-        If LinhaAtual > LinhasPorPagina Then
+        ' Another page is requested only when LinhaAtual reaches LinhasPorPagina.
+        If LinhaAtual >= LinhasPorPagina Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
