@@ -8,14 +8,14 @@ Public Class FrmRelatorioProducaoVendas
         d1 = Format(Now, "dd")
         mes = Format(Now, "MM")
         ano = Format(Now, "yyyy")
-        ' CDate reads this string with the current culture, so it only gives today's date where
-        ' that culture puts the day first.
-        data2.Value = CDate(d1 & "/" & mes & "/" & ano)
+        ' The date is taken from Now directly, so it gives today's date under any
+        ' culture.
+        data2.Value = Now.Date
         Dim d2 As String
         d2 = "01"
         mes = Format(Now, "MM")
         ano = Format(Now, "yyyy")
-        data1.Value = CDate(d2 & "/" & mes & "/" & ano)
+        data1.Value = New Date(Now.Year, Now.Month, 1)
 
         Try
             ' Dates reach the query as the pickers' short-date text, not Value. The adapter clears
