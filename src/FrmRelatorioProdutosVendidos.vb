@@ -61,6 +61,7 @@ Public Class FrmRelatorioProdutosVendidos
                 .Columns(5).HeaderText = "Cod.Barras"
             End With
         Catch ex As Exception
+            MsgBox(ex.Message.ToString)
         End Try
         ' Totals are recomputed from the grid rows after each load.
         SomaProdução()
@@ -174,6 +175,8 @@ Public Class FrmRelatorioProdutosVendidos
                 .Text = RelatorioTitulo
                 .ShowDialog()
             End With
+            PreView.Dispose()
+            doc.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
@@ -219,6 +222,8 @@ Public Class FrmRelatorioProdutosVendidos
         Dim Retangulo2 As New Rectangle(MargemEsquerda - 40, 135, MargemDireita - 40, 30)
         Dim Regiao2 As Region = New Region(Retangulo2)
         e.Graphics.FillRegion(CorDeFundo2, Regiao2)
+        Regiao2.Dispose()
+        CorDeFundo2.Dispose()
         e.Graphics.DrawRectangle(CanetaDaImpressora, MargemEsquerda - 40, 135, MargemDireita - 40, 30)
         e.Graphics.DrawString("Data", FonteNegrito, System.Drawing.Brushes.Black, MargemEsquerda - 35, 142, New System.Drawing.StringFormat)
         e.Graphics.DrawString("Produto", FonteNegrito, System.Drawing.Brushes.Black, MargemEsquerda + 70, 142, New System.Drawing.StringFormat)
@@ -255,12 +260,19 @@ Public Class FrmRelatorioProdutosVendidos
         ' before the increment.
         PaginaActual += 1
         'configurar pagina e desenhar o relatorio
-        If LinhaAtual > LinhasPorPagina Then
+        If HaLinhasPendentes() Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
         End If
     End Sub
+
+    Private Function HaLinhasPendentes() As Boolean
+        For Each row As DataGridViewRow In gv.Rows
+            If row.Cells(0).Tag = 0 Then Return True
+        Next
+        Return False
+    End Function
 
     Private Sub ckvender_CheckedChanged(sender As Object, e As EventArgs) Handles ckvender.CheckedChanged
 
