@@ -60,8 +60,8 @@ Public Class FrmRelatorioQuantidadeEstoqueJuntos
             For Each linha As DataGridViewRow In GV.Rows
                 ' CInt rounds half to even, so a quantity of 2.5 counts as 2. For example, 3 ×
                 ' 12.50 gives 37.50 in the sale subtotal.
-                quantidade = CInt(linha.Cells(2).Value)
-                preco = CDec(linha.Cells(4).Value)
+                quantidade = CInt(ValorOuZero(linha.Cells(2).Value))
+                preco = CDec(ValorOuZero(linha.Cells(4).Value))
                 resultado = quantidade * preco
                 linha.Cells(7).Value = resultado
                 linha.Cells(7).Style.ForeColor = Color.Green
@@ -80,8 +80,8 @@ Public Class FrmRelatorioQuantidadeEstoqueJuntos
         Dim Baixa_acao As String
         Try
             For Each linha As DataGridViewRow In GV.Rows
-                quantidade = CInt(linha.Cells(2).Value)
-                preco = CDec(linha.Cells(3).Value)
+                quantidade = CInt(ValorOuZero(linha.Cells(2).Value))
+                preco = CDec(ValorOuZero(linha.Cells(3).Value))
                 resultado = quantidade * preco
                 linha.Cells(6).Value = resultado
             Next
@@ -166,6 +166,8 @@ Public Class FrmRelatorioQuantidadeEstoqueJuntos
                 ' Amostra o relatório  
                 .ShowDialog()
             End With
+            ImprimirPreview.Dispose()
+            ImprimirRelatorio.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         End Try
@@ -201,6 +203,8 @@ Public Class FrmRelatorioQuantidadeEstoqueJuntos
         Dim Retangulo As Rectangle = New Rectangle(CInt(BordaSuperior - 40), 135, CInt(DireitaMD - 40), 30)
         Dim Regiao As Region = New Region(Retangulo)
         e.Graphics.FillRegion(Sombreado, Regiao)
+        Regiao.Dispose()
+        Sombreado.Dispose()
         e.Graphics.DrawRectangle(CanetaDaImpressora, BordaSuperior - 40, 135, DireitaMD - 40, 30)
         e.Graphics.DrawString("Produto", FonteNegrito, System.Drawing.Brushes.Black, BordaSuperior - 35, 142, New StringFormat())
         e.Graphics.DrawString("Quant", FonteNegrito, System.Drawing.Brushes.Black, BordaSuperior + 300, 142, New StringFormat())
@@ -231,7 +235,7 @@ Public Class FrmRelatorioQuantidadeEstoqueJuntos
             End While
         Next
         PaginaActual += 1
-        If LinhaAtual > LinhasPorPagina Then
+        If HaLinhasPendentes() Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
@@ -261,6 +265,20 @@ Public Class FrmRelatorioQuantidadeEstoqueJuntos
 
         End Try
     End Sub
+    Private Function ValorOuZero(ByVal valor As Object) As Object
+        If valor Is Nothing OrElse IsDBNull(valor) OrElse valor.ToString = "" Then
+            Return 0
+        End If
+        Return valor
+    End Function
+    Private Function HaLinhasPendentes() As Boolean
+        For Each linha As DataGridViewRow In GV.Rows
+            If linha.Cells(0).Tag = 0 Then
+                Return True
+            End If
+        Next
+        Return False
+    End Function
     Sub gravaLog()
     End Sub
 End Class
