@@ -119,6 +119,8 @@ Public Class FrmRelatorioReposicao
                 .Text = (RelatorioTitulo)
                 .ShowDialog()
             End With
+            PreDoc.Dispose()
+            DocumentoParaImprimir.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         End Try
@@ -161,6 +163,8 @@ Public Class FrmRelatorioReposicao
         Dim Desenho As New Rectangle(LimiteEsquerdo - 40, 135, LimiteDireito - 40, 30)
         Dim RegiaoRec As New Region(Desenho)
         e.Graphics.FillRegion(MeuBrush, RegiaoRec)
+        RegiaoRec.Dispose()
+        MeuBrush.Dispose()
         e.Graphics.DrawRectangle(CanetaDaImpressora, LimiteEsquerdo - 40, 135, LimiteDireito - 40, 30)
 
         e.Graphics.DrawString("Produto", FonteNegrito, Brushes.Black, LimiteEsquerdo - 35, 142, New StringFormat)
@@ -168,10 +172,10 @@ Public Class FrmRelatorioReposicao
         e.Graphics.DrawString("Categoria", FonteNegrito, Brushes.Black, LimiteEsquerdo + 300, 142, New StringFormat)
         e.Graphics.DrawString("CodigoBarras", FonteNegrito, Brushes.Black, LimiteEsquerdo + 500, 142, New StringFormat)
 
-        ' Rows per page come from the 7pt font height, less 30 reserved lines. For example, a
-        ' margin height of 900 and a font height of 11 give 900 / 11 - 30 ≈ 51.8, so rows 0 to 51
-        ' fit.
-        LinhasPorPagina = e.MarginBounds.Height / FonteNormal.GetHeight(e.Graphics) - 30
+        ' Rows per page come from the 15pt line spacing, after reserving 30 lines of the 7pt font.
+        ' For example, a margin height of 900, a 7pt height of 11 and a spacing of 24 give
+        ' (900 - 330) / 24 ≈ 23.8, so rows 0 to 23 fit.
+        LinhasPorPagina = (e.MarginBounds.Height - 30 * FonteNormal.GetHeight(e.Graphics)) / EspacoEntreLinhas.GetHeight(e.Graphics)
 
         For Each DataGV As DataGridViewRow In GV.Rows
             ' Tag 1 marks a row as already drawn, so this loop draws each row at most once. Rows
@@ -233,6 +237,7 @@ Public Class FrmRelatorioReposicao
             DisparaNetMail()
 
         Catch ex As Exception
+            MsgBox(ex.Message.ToString)
         End Try
 
     End Sub
@@ -271,10 +276,10 @@ Public Class FrmRelatorioReposicao
         mail.SubjectEncoding = System.Text.Encoding.GetEncoding("ISO-8859-1")
         mail.BodyEncoding = System.Text.Encoding.GetEncoding("ISO-8859-1")
 
-        ' Cancel returns an empty string. The MailAddress constructor then throws, and the empty
-        ' Catch in Button2_Click ends the send with no message.
+        ' Cancel returns an empty string, which ends the send with no message.
         destinatario = InputBox("Digite o Email para Reposição", "Reposição Estoque")
         destinatario = destinatario.Trim
+        If destinatario = "" Then Exit Sub
 
 
         mail.From = New MailAddress("welroren@empresa.example")
@@ -324,8 +329,8 @@ Public Class FrmRelatorioReposicao
         Dim sentido As Boolean = CR.ExisteConexaoInternet()
         ' Without a connection nothing is sent, and the form and txtCompra stay as they were.
         If sentido = True Then
-            ' Any send failure is swallowed: the form stays open and txtCompra keeps the request
-            ' text.
+            ' Any send failure is shown to the user: the form stays open and txtCompra keeps the
+            ' request text.
             Try
                 'Enviando Email
                 smtp.Send(mail)
@@ -334,6 +339,7 @@ Public Class FrmRelatorioReposicao
                 Close()
 
             Catch ex As Exception
+                MsgBox(ex.Message.ToString)
             End Try
 
         Else
