@@ -119,6 +119,8 @@ Public Class FrmRelatorioTroca
                 ' Blocks until the preview window is closed.
                 .ShowDialog()
             End With
+            PrintPreview.Dispose()
+            Relatorio.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         End Try
@@ -179,24 +181,26 @@ Public Class FrmRelatorioTroca
         Dim rect As New Drawing.Rectangle(CInt(z - 40), 135, CInt(Y - 40), 30)
         Dim area As New Drawing.Region(rect)
         e.Graphics.FillRegion(preenchimento, area)
+        area.Dispose()
+        preenchimento.Dispose()
         e.Graphics.DrawRectangle(CanetaDaImpressora, z - 40, 135, Y - 40, 30)
-        e.Graphics.DrawString("CodBarras", FonteNegrito, Brushes.Black, z - 35, 142, New StringFormat)
-        e.Graphics.DrawString("Produto", FonteNegrito, Brushes.Black, z + 80, 142, New StringFormat)
+        e.Graphics.DrawString("ID", FonteNegrito, Brushes.Black, z - 35, 142, New StringFormat)
+        e.Graphics.DrawString("Caixa", FonteNegrito, Brushes.Black, z + 80, 142, New StringFormat)
 
-        e.Graphics.DrawString("Qt.", FonteNegrito, Brushes.Black, z + 280, 142, New StringFormat)
-        e.Graphics.DrawString("PV", FonteNegrito, Brushes.Black, z + 320, 142, New StringFormat)
-        e.Graphics.DrawString("ST", FonteNegrito, Brushes.Black, z + 375, 142, New StringFormat)
-        e.Graphics.DrawString("DESC", FonteNegrito, Brushes.Black, z + 430, 142, New StringFormat)
-        e.Graphics.DrawString("TOT", FonteNegrito, Brushes.Black, z + 485, 142, New StringFormat)
-        e.Graphics.DrawString("VP", FonteNegrito, Brushes.Black, z + 540, 142, New StringFormat)
-        e.Graphics.DrawString("TR", FonteNegrito, Brushes.Black, z + 595, 142, New StringFormat)
-        e.Graphics.DrawString("Tip.Pag", FonteNegrito, Brushes.Black, z + 650, 142, New StringFormat)
-        e.Graphics.DrawString("Vend", FonteNegrito, Brushes.Black, z + 800, 142, New StringFormat)
-        e.Graphics.DrawString("Caixa", FonteNegrito, Brushes.Black, z + 880, 142, New StringFormat)
-        e.Graphics.DrawString("OP", FonteNegrito, Brushes.Black, z + 950, 142, New StringFormat)
+        e.Graphics.DrawString("Data", FonteNegrito, Brushes.Black, z + 280, 142, New StringFormat)
+        e.Graphics.DrawString("Produto", FonteNegrito, Brushes.Black, z + 320, 142, New StringFormat)
+        e.Graphics.DrawString("CodBarras", FonteNegrito, Brushes.Black, z + 375, 142, New StringFormat)
+        e.Graphics.DrawString("PV", FonteNegrito, Brushes.Black, z + 430, 142, New StringFormat)
+        e.Graphics.DrawString("Qt.", FonteNegrito, Brushes.Black, z + 485, 142, New StringFormat)
+        e.Graphics.DrawString("ST", FonteNegrito, Brushes.Black, z + 540, 142, New StringFormat)
+        e.Graphics.DrawString("DESC", FonteNegrito, Brushes.Black, z + 595, 142, New StringFormat)
+        e.Graphics.DrawString("VP", FonteNegrito, Brushes.Black, z + 650, 142, New StringFormat)
+        e.Graphics.DrawString("TR", FonteNegrito, Brushes.Black, z + 800, 142, New StringFormat)
+        e.Graphics.DrawString("Tip.Pag", FonteNegrito, Brushes.Black, z + 880, 142, New StringFormat)
+        e.Graphics.DrawString("TOT", FonteNegrito, Brushes.Black, z + 950, 142, New StringFormat)
 
         'preparar para imprimir as linhas da grelha'
-        LinhasPorPagina = e.MarginBounds.Height / (FonteNormal.GetHeight(e.Graphics)) - 30
+        LinhasPorPagina = CSng(Math.Floor((e.MarginBounds.Height - 70) / (EspacoEntreLinhas.GetHeight(e.Graphics))))
         str1 = ""
         str2 = ""
         str3 = ""
@@ -232,8 +236,8 @@ Public Class FrmRelatorioTroca
             ' Since the body sets the Tag to 1, this loop runs at most once per row and acts as an
             ' If.
             While LinhaAtual < LinhasPorPagina AndAlso DGVLinhas.Cells(0).Tag = 0
-                ' Rows are spaced by the height of the 15-point font, while LinhasPorPagina was
-                ' counted with the 7-point font. With a top margin of 100, the first row's line
+                ' Rows are spaced by the height of the 15-point font, and LinhasPorPagina is
+                ' counted with the same height. With a top margin of 100, the first row's line
                 ' falls at 165 and its text at 170, just below the header box drawn from 135 to
                 ' 165.
                 PosicaoDaLinha = x + (LinhaAtual * EspacoEntreLinhas.GetHeight(e.Graphics))
@@ -261,11 +265,10 @@ Public Class FrmRelatorioTroca
         ' The footer already used the current number, so this increment only affects the next
         ' page.
         PaginaActual += 1
-        If LinhaAtual > LinhasPorPagina Then
-            e.HasMorePages = True
-        Else
-            e.HasMorePages = False
-        End If
+        e.HasMorePages = False
+        For Each DGVLinhas As DataGridViewRow In VwTrocaMercadoriaDataGridView.Rows
+            If DGVLinhas.Cells(0).Tag = 0 Then e.HasMorePages = True
+        Next
 
 
     End Sub
