@@ -13,7 +13,7 @@ Public Class FrmSaidaEquipe
         cbofuncionario.DisplayMember = "Nome"
     End Sub
     Sub carregagrid()
-        ' Any exception is caught and ignored, so the grid keeps whatever state it had reached.
+        ' Any exception is caught and shown to the user; the grid keeps whatever state it had reached.
         Try
             Dim usuario As String = MDIprincipal.lblIdAdmin.Text
             Dim crr As New Configuracoes
@@ -41,6 +41,7 @@ Public Class FrmSaidaEquipe
                 .Columns(16).Visible = False
             End With
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Ordem de Serviço")
         End Try
     End Sub
 
