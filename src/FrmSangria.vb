@@ -57,7 +57,8 @@ Public Class FrmSangria
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "")
+            Button1.Enabled = False
         End Try
     End Sub
 
@@ -112,10 +113,10 @@ Public Class FrmSangria
         Dim IdAdmin As Integer = MDIprincipal.lblIdAdmin.Text
         Dim IdRespAtual As String = MDIprincipal.lblReferenciaCaixa.Text
 
-        ' A field left empty never passes through LostFocus, so its conversion fails here.
-        Dim CampoDinheiro As Decimal = txtDinheiro.Text
-        Dim CampoDebito As Decimal = txtDebito.Text
-        Dim CampoCredito As Decimal = txtCredito.Text
+        ' A field left empty never passes through LostFocus, so it is taken as zero here.
+        Dim CampoDinheiro As Decimal = If(txtDinheiro.Text.Trim() = "", 0D, CDec(txtDinheiro.Text))
+        Dim CampoDebito As Decimal = If(txtDebito.Text.Trim() = "", 0D, CDec(txtDebito.Text))
+        Dim CampoCredito As Decimal = If(txtCredito.Text.Trim() = "", 0D, CDec(txtCredito.Text))
         ' Always sent as zero; the cash taken out travels in CampoDinheiro.
         Dim Dinheiro As Decimal = "0,00"
         Dim Usuario As String = txtUserAtual.Text
