@@ -77,7 +77,11 @@ Public Class FrmValidaCaixa
                             ' ResultadoTrue.
                             flgstatus = "False"
                             Resultado = cr.ReabreCaixa(idNumero, statusfechado, statusendertreco, flgstatus, BuscaIdAdmin)
-                            MsgBox("Caixa Reaberto Com Sucesso!", MsgBoxStyle.Exclamation, "Reabertura Caixa")
+                            If Resultado = True Then
+                                MsgBox("Caixa Reaberto Com Sucesso!", MsgBoxStyle.Exclamation, "Reabertura Caixa")
+                            Else
+                                MsgBox("Não foi possível reabrir o Caixa!", MsgBoxStyle.Exclamation, "Reabertura Caixa")
+                            End If
                             Me.Dispose()
                         End If
                     End If
@@ -122,7 +126,11 @@ Public Class FrmValidaCaixa
                             Dim statusendertreco As String = "Reaberto"
                             flgstatus = "False"
                             Resultado = cr.ReabreCaixa(idNumero, statusfechado, statusendertreco, flgstatus, BuscaIdAdmin)
-                            MsgBox("Caixa Reaberto Com Sucesso!", MsgBoxStyle.Exclamation, "Reabertura Caixa")
+                            If Resultado = True Then
+                                MsgBox("Caixa Reaberto Com Sucesso!", MsgBoxStyle.Exclamation, "Reabertura Caixa")
+                            Else
+                                MsgBox("Não foi possível reabrir o Caixa!", MsgBoxStyle.Exclamation, "Reabertura Caixa")
+                            End If
                             Me.Dispose()
                         End If
                     End If
@@ -218,8 +226,10 @@ Public Class FrmValidaCaixa
                     Dim SaudoAnterior As String
                     Dim Status As String
                     SaudoAnterior = InputBox("Qual O Saldo Atual do Seu Caixa?", "Saldo anterior", "")
-                    ' No empty default here, unlike ResultadoFalse; an empty answer throws and
-                    ' ends in the Catch.
+                    ' An empty answer becomes zero, as in ResultadoFalse.
+                    If SaudoAnterior = "" Then
+                        SaudoAnterior = "0,00"
+                    End If
                     SaudoAnterior = FormatNumber(SaudoAnterior, 2)
                     DataSistema = Format(Now(), "ddMMyyyy")
                     Dim DataHora As String = Format(Now(), "hhmm")
