@@ -154,5 +154,5 @@ Partial Public Class MDIprincipal
     ''' </summary>
     Private Declare Function WNetAddConnection Lib "mpr.dll" Alias _
    "WNetAddConnectionA" (ByVal lpszNetPath As String, ByVal _
-   lpszstrPassword As String, ByVal lpszLocalName As String) As Long
+   lpszstrPassword As String, ByVal lpszLocalName As String) As Integer
 End Class
