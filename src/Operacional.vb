@@ -6,6 +6,8 @@ Public Class Operacional
         Dim dataatual As Date
         dataatual = FormatDateTime(Now, DateFormat.ShortDate)
 
+        Me.TbContasPagarTableAdapter.FillByHoje(Me.DsContasPagar.TbContasPagar, dataatual)
+
         SomaProdução()
         Dim data As String
         data = Format(Now, "dd/MM/yyyy")
@@ -67,8 +69,9 @@ Public Class Operacional
 
 
         Catch k As Exception
-
-
+            Timer1.Stop()
+            MessageBox.Show(k.Message)
+            Timer1.Start()
         End Try
     End Sub
 
