@@ -16,7 +16,7 @@ Module UpdatePeldavio
         Console.WriteLine("Iniciando Update .....")
         Console.WriteLine("BAIXANDO ARQUIVOS AGUARDE .....")
         If IO.File.Exists("WelroRen.exe") Then
-            IO.File.Copy("WelroRen.exe", "BackupExe.exe")
+            IO.File.Copy("WelroRen.exe", "BackupExe.exe", True)
             IO.File.Delete("WelroRen.exe")
             Try
                 My.Computer.Network.DownloadFile("http://www.peldavio.example/Updater/WelroRen/WelroRen.zip", "WelroRen.exe")
@@ -48,6 +48,9 @@ Module UpdatePeldavio
 
             Catch ex As Exception
                 Console.WriteLine(ex.Message)
+                If IO.File.Exists("BackupExe.exe") Then
+                    IO.File.Copy("BackupExe.exe", "WelroRen.exe", True)
+                End If
             End Try
 
         End If
@@ -57,7 +60,11 @@ Module UpdatePeldavio
         Dim myproc() As Process = Process.GetProcessesByName("WelroRen")
         Try
             For Each proc As Process In myproc
-                proc.Kill()
+                Try
+                    proc.Kill()
+                Catch
+
+                End Try
             Next
         Catch
 
