@@ -53,7 +53,11 @@ Public Class frmImportaXmlProdutos
         Dim noProdutov As String
         Dim nocodbarras As String
 
-        Dim XmlnodeList = xmlDocument.DocumentElement.ChildNodes
+        Dim XmlnodeList = If(xmlDocument.DocumentElement.Name = "NFe", xmlDocument.SelectNodes("/*"), xmlDocument.DocumentElement.ChildNodes)
+        ListBox1.Items.Clear()
+        ListBox2.Items.Clear()
+        ListBox3.Items.Clear()
+        ListBox4.Items.Clear()
         If Len(xmlDocument.OuterXml) > 0 Then
             ' Each child is cast to XmlElement, so a comment or other non-element node directly
             ' under these parents throws InvalidCastException.
@@ -96,9 +100,8 @@ Public Class frmImportaXmlProdutos
                                             ' The four list boxes are filled in parallel and
                                             ' ListBox1_Click pairs them by index, so each prod
                                             ' must hold exactly one cProd, xProd, qCom and vProd
-                                            ' or the rows drift out of step. The lists are never
-                                            ' cleared, so reading a second file appends to the
-                                            ' first.
+                                            ' or the rows drift out of step. The lists are
+                                            ' cleared before each file is read.
                                             For Each noxmlprodutos In noMediCorrecao
                                                 If noxmlprodutos.Name = "cProd" Then
                                                     nocodbarras = noxmlprodutos.InnerText
@@ -211,10 +214,12 @@ Public Class frmImportaXmlProdutos
         file.Filter = "Arquivos Xml | *.xml"
         file.Multiselect = False
 
-        file.ShowDialog()
+        If file.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
 
 
-        ' FileName is empty when the dialog is cancelled, and Button1 is enabled either way.
+        ' A cancelled dialog leaves the path and Button1 as they were.
         lblcaminhoXmld.Text = file.FileName
 
         Me.Button1.Enabled = True
@@ -226,7 +231,7 @@ Public Class frmImportaXmlProdutos
 
             Dim custo, porcento, frete, preco, valorporcento, precofinal As Decimal
             ' The form is shown before any conversion, so a failure later in this block leaves it
-            ' open with only some fields filled; the empty Catch hides the error.
+            ' open with only some fields filled; the Catch shows the error message.
             FrmCadastroEstoque.Show()
             FrmCadastroEstoque.txtproduto.Text = ListBox1.SelectedItem
             FrmCadastroEstoque.txtdescricao.Text = ListBox1.SelectedItem
@@ -238,9 +243,7 @@ Public Class frmImportaXmlProdutos
 
             Dim Quantidade As Decimal
             Quantidade = ListBox2.SelectedItem
-            ' The quantity is rounded to two decimals before dividing, so a quantity below 0,005
-            ' becomes zero and the division throws.
-            Quantidade = FormatNumber(Quantidade, 2)
+            ' The quantity is used as read, with all its decimals.
 
             ' txtCusto holds the line total from ListBox3, so dividing by quantity gives the unit
             ' cost. For example 120,00 / 10 = 12; 30% gives 3,60; freight 2,00 is added whole, not
@@ -275,7 +278,7 @@ Public Class frmImportaXmlProdutos
             FrmCadastroEstoque.txtprecoCusto.Text = FormatNumber(FrmCadastroEstoque.txtprecoCusto.Text, 2)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -314,9 +317,9 @@ Public Class frmImportaXmlProdutos
         With txtCusto
             If txtCusto.Text = "" Then
                 txtCusto.Text = "0,00"
-            Else
+            ElseIf IsNumeric(txtCusto.Text) Then
                 ' Empty input becomes "0,00"; text that is not a number under the current culture
-                ' makes FormatNumber throw, and nothing catches it.
+                ' is left as typed.
                 txtCusto.Text = FormatNumber(txtCusto.Text, 2)
             End If
             .BackColor = Color.White
