@@ -98,11 +98,12 @@ Public Class frmOrdernarVitrine
                 pcFoto.Image = My.Resources.foto
             Else
                 Dim request As HttpWebRequest = WebRequest.Create(strFotoEstoque)
-                Dim response As HttpWebResponse = request.GetResponse()
-                Dim image1 As Image = New Bitmap(response.GetResponseStream())
-                response.Close()
-                pcFoto.SizeMode = PictureBoxSizeMode.StretchImage
-                pcFoto.Image = image1
+                Using response As HttpWebResponse = request.GetResponse()
+                    Dim image1 As Image = New Bitmap(response.GetResponseStream())
+                    response.Close()
+                    pcFoto.SizeMode = PictureBoxSizeMode.StretchImage
+                    pcFoto.Image = image1
+                End Using
             End If
         Catch ex As Exception
         End Try
@@ -178,6 +179,7 @@ Public Class frmOrdernarVitrine
         Categoria = gv.CurrentRow.Cells(11).Value.ToString
 
         txtProdutos.Text = NomeProduto
+        codigoBarras = gv.CurrentRow.Cells(2).Value.ToString
         txtCodigoBarras.Text = codigoBarras
         CarregaFotoNovo()
     End Sub
@@ -273,11 +275,12 @@ Public Class frmOrdernarVitrine
                 pcFoto.Image = My.Resources.foto
             Else
                 Dim request As HttpWebRequest = WebRequest.Create(strFotoSite)
-                Dim response As HttpWebResponse = request.GetResponse()
-                Dim image1 As Image = New Bitmap(response.GetResponseStream())
-                response.Close()
-                pcFoto.SizeMode = PictureBoxSizeMode.StretchImage
-                pcFoto.Image = image1
+                Using response As HttpWebResponse = request.GetResponse()
+                    Dim image1 As Image = New Bitmap(response.GetResponseStream())
+                    response.Close()
+                    pcFoto.SizeMode = PictureBoxSizeMode.StretchImage
+                    pcFoto.Image = image1
+                End Using
             End If
 
         Catch ex As Exception
