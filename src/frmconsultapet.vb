@@ -50,6 +50,7 @@ Public Class frmconsultapet
     ''' </summary>
     Private Sub GV_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles GV.CellEnter
 
+        If GV.CurrentRow Is Nothing OrElse GV.CurrentRow.IsNewRow Then Exit Sub
         txtnomePet.Text = GV.CurrentRow.Cells(1).Value.ToString
         txtespecie.Text = GV.CurrentRow.Cells(2).Value.ToString
         txtraca.Text = GV.CurrentRow.Cells(3).Value.ToString
@@ -96,6 +97,7 @@ Public Class frmconsultapet
         If resposta = vbYes Then
             Dim t As New Configuracoes
             ' Deletes by the ID in column 0 of the current row, which needs a row to be selected.
+            If GV.CurrentRow Is Nothing OrElse GV.CurrentRow.IsNewRow Then Exit Sub
             Dim idd As String = GV.CurrentRow.Cells(0).Value.ToString
             Dim apagar As Boolean = t.DeletaPet(idd)
             If apagar = True Then
