@@ -24,6 +24,7 @@ Partial Public Class login
         Dim credencialnome As String
     Dim credencialsenha As String
     Dim resultado As Boolean
+    Private Shared SingleAppMutex As System.Threading.Mutex
 
 
     Public Class Singleton
@@ -49,7 +50,7 @@ Partial Public Class login
     ''' </summary>
     Public Sub mutex()
         ' Gera uma mutex com o nome "SINGLE_INSTANCE_APP_MUTEX"
-        Dim SingleAppMutex As New System.Threading.Mutex(False, "SINGLE_INSTANCE_APP_MUTEX")
+        SingleAppMutex = New System.Threading.Mutex(False, "SINGLE_INSTANCE_APP_MUTEX")
 
         ' Verifica se a aplicação já esta rodando
         If SingleAppMutex.WaitOne(0, False) = False Then
@@ -89,9 +90,12 @@ Partial Public Class login
 
             Dim idCliente As String
             Dim v As Boolean = cl.LocalizarLogin(lg, sn, cnpj)
+            If v = False Then
+                MsgBox("Senha Incorreta", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Validação de Senha")
+                Label1.Text = ""
+                Exit Sub
+            End If
 
-            ' These lines run whatever v holds. Only the block under If v = True depends on a
-            ' successful login.
             Dim id_ID_Usuario As String = cl.Gidadmin
 
             cl.GravaIDCliente(id_ID_Usuario)
@@ -119,14 +123,10 @@ Partial Public Class login
                 MDIprincipal.lblReferenciaCaixa.Text = RespCodItem
                 MDIprincipal.lblIdAdmin.Text = id_ID_Usuario
                 txtIdAdmin.Text = id_ID_Usuario
-            Else
-                MsgBox("Senha Incorreta", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Validação de Senha")
-                Label1.Text = ""
-
             End If
 
         Catch ex As Exception
-            MsgBox("Senha Incorreta", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Validação de Senha")
+            MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Erro")
 
         End Try
 
