@@ -37,6 +37,7 @@ Public Class FrmConsultaClientes
         FrmCliente.Show()
         FrmCliente.txtID.Text = linha.Cells("IdNumero").Value.ToString
         FrmCliente.txtCpf.Text = linha.Cells("cpf").Value.ToString
+        FrmCliente.txtIE.Text = linha.Cells("Rg").Value.ToString
         FrmCliente.txtnome.Text = linha.Cells("Nome").Value.ToString
         FrmCliente.txtendereco.Text = linha.Cells("Endereco").Value.ToString
         FrmCliente.txtbairro.Text = linha.Cells("Bairro").Value.ToString
