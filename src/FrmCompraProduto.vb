@@ -88,7 +88,7 @@ Public Class FrmCompraProduto
     End Sub
 
     ''' <summary>
-    ''' Hides columns up to 16 only, while the active-name search hides up to 18.
+    ''' Uses the same column layout as the active-name search, hiding up to 18.
     ''' </summary>
     Sub CarregaGVPorNomeGeral()
         Dim obj As New Configuracoes()
@@ -116,6 +116,8 @@ Public Class FrmCompraProduto
                 .Columns(14).Visible = False
                 .Columns(15).Visible = False
                 .Columns(16).Visible = False
+                .Columns(17).Visible = False
+                .Columns(18).Visible = False
 
             End With
 
