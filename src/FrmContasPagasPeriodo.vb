@@ -60,12 +60,12 @@ Public Class FrmContasPagasPeriodo
 
             For Each row As DataGridViewRow In TbContasPagarDataGridView.Rows
                 ' Cells(5) is the ValorPago column because it is sixth in the grid's AddRange
-                ' order, so reordering the grid columns changes what gets summed and printed.
-                total_itens += row.Cells(5).Value
+                ' order, so reordering the grid columns changes what gets summed and printed. A
+                ' value that is not a number (empty, DBNull) is skipped and adds nothing.
+                If IsNumeric(row.Cells(5).Value) Then total_itens += row.Cells(5).Value
 
             Next
 
-            ' Any exception in the loop is swallowed, and txttotal keeps its previous text.
             txttotal.Text = CStr(total_itens)
 
             ' With two decimals, a sum of 1234.5 is shown as 1,234.50 under the current culture's
