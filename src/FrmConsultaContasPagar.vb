@@ -183,12 +183,11 @@ Public Class FrmConsultaContasPagar
         Next
 
         PaginaActual += 1
-        ' Another page is requested only when this page's line count is above LinhasPorPagina.
-        If LinhaAtual > LinhasPorPagina Then
-            e.HasMorePages = True
-        Else
-            e.HasMorePages = False
-        End If
+        ' Another page is requested only while some row is still unprinted (Tag 0).
+        e.HasMorePages = False
+        For Each Mostrar As DataGridViewRow In TbContasPagarDataGridView.Rows
+            If Mostrar.Cells(0).Tag = 0 Then e.HasMorePages = True
+        Next
     End Sub
 
 End Class
