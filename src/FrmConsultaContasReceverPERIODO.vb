@@ -195,11 +195,11 @@ Public Class FrmConsultaContasReceverPERIODO
             End While
         Next
         PaginaActual += 1
-        If LinhaAtual > LinhasPorPagina Then
-            e.HasMorePages = True
-        Else
-            e.HasMorePages = False
-        End If
+        ' Another page is requested only while some row is still unprinted (Tag 0).
+        e.HasMorePages = False
+        For Each LinhaGrid As DataGridViewRow In gv.Rows
+            If LinhaGrid.Cells(0).Tag = 0 Then e.HasMorePages = True
+        Next
     End Sub
 
 #End Region
