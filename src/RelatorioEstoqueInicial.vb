@@ -290,14 +290,11 @@ Public Class RelatorioEstoqueInicial
 
         PaginaActual += 1
 
-        ' Decides whether to ask for another page by comparing the rows drawn on this page with
-        ' the page limit.
-        If LinhaAtual > LinhasPorPagina Then
-            e.HasMorePages = True
-        Else
-            e.HasMorePages = False
-
-        End If
+        ' Another page is requested only while some row is still unprinted (Tag 0).
+        e.HasMorePages = False
+        For Each Linha As DataGridViewRow In GV.Rows
+            If Linha.Cells(0).Tag = 0 Then e.HasMorePages = True
+        Next
 
     End Sub
 
