@@ -124,7 +124,10 @@ Public Class FrmChamaCliente
                 Exit Sub
             End If
         Else
-            Result = cr.AlteraCliente(IdCliente, Usuario, Senha, Nome, DataCadastro, endereco, bairro, cidade, uf, telefonecasa, telefonecelular, mail, referencia, cep, IdLoja)
+            ' Rg and birth date are not on this screen, so the stored ones are sent back unchanged.
+            Dim Atual As DataRow = cr.ModuloConsultaClienteSimples(IdLoja).WelroRenTbCliente.Select("IdNumero = " & Val(IdCliente))(0)
+            If Not IsDBNull(Atual("DataNascimento")) Then DataCadastro = FormatDateTime(Atual("DataNascimento"), DateFormat.ShortDate)
+            Result = cr.AlteraCliente(IdCliente, Usuario, Atual("Rg").ToString, Nome, DataCadastro, endereco, bairro, cidade, uf, telefonecasa, telefonecelular, mail, referencia, cep, IdLoja)
             If Result = False Then
                 MsgBox("Erro de Cadastro Cliente", vbInformation, "Cadastro")
                 Exit Sub
