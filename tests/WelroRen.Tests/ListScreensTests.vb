@@ -32,8 +32,13 @@ Public Class ListScreensTests
                    Assert.Equal("Ana Lima 320", f.txtMensalista.Text)
                    Assert.Equal("portao azul", f.txtreferencia.Text)
                    Assert.Equal("11000100", f.txtCep.Text)
+                   f.txtreferencia.Text = "portao verde"
+                   Ui.Click(f.Button1)
                    f.Dispose()
                End Sub)
+        Dim saved = Sql("SELECT cpf, Obs FROM WelroRentbCliente WHERE Nome = @p0", "Ana Lima 320").Rows
+        Assert.Equal(1, saved.Count)
+        Assert.Equal({"11122233396", "portao verde"}, {saved(0)("cpf"), saved(0)("Obs")})
     End Sub
 
     <Fact>

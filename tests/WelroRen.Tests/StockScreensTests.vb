@@ -117,7 +117,9 @@ Public Class StockScreensTests
                        Ui.Click(Forms.FrmCliente.Button4)
                    End Using
                End Sub)
-        Assert.Equal("Vila Nova", Sql("SELECT Bairro FROM WelroRentbCliente WHERE Nome = @p0 AND IdAdmin = 414", "Rosa Lima").Rows(0)(0))
+        Dim saved = Sql("SELECT Bairro, DataNascimento FROM WelroRentbCliente WHERE Nome = @p0 AND IdAdmin = 414", "Rosa Lima").Rows(0)
+        Assert.Equal("Vila Nova", saved("Bairro"))
+        Assert.Equal(#7/9/1970#, CDate(saved("DataNascimento")).Date)
     End Sub
 
     <Fact>
