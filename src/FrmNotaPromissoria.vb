@@ -532,7 +532,7 @@ Public Class FrmNotaPromissoria
 
                 ' Exactly 100 is "Cem", while 101 to 199 use "Cento", so 100 needs its own case.
                 Case 100
-                    Return "Cem"
+                    Return "Cem "
                 Case 101 To 999
 
                     Dim arr() As String = {"Cento", "Duzentos", "Trezentos", "Quatrocentos", "Quinhentos", "Seiscentos", "Setecentos", "Oitocentos", "Novecentos"}
