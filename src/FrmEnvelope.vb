@@ -92,7 +92,9 @@ Public Class FrmEnvelope
         altura += 3
         Dim y1 As Single = altura + 30
         Dim x1 As Single = 241.66
-        e.Graphics.DrawImage(Image.FromFile("C:\LogoSYS\selo1.jpg"), 130, y1)
+        Using selo As Image = Image.FromFile("C:\LogoSYS\selo1.jpg")
+            e.Graphics.DrawImage(selo, 130, y1)
+        End Using
         altura += 6
         e.Graphics.DrawString(Strnome, FonteNormal, Brushes.Black, 30, y1, New StringFormat)
         y1 += 3
