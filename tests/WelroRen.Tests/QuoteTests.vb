@@ -134,6 +134,7 @@ Public Class QuoteTests
                    Assert.Equal("3548500", v("emit/n:enderEmit/n:cMun"))
                    Assert.Equal("12345678909", v("dest/n:CPF"))
                    Assert.Equal("Rui 508", v("dest/n:xNome"))
+                   Assert.Equal("11000000", v("dest/n:enderDest/n:CEP"))
                    Assert.Equal(2, xml.GetElementsByTagName("det").Count)
                    Assert.Equal("15.50", v("ICMSTot/n:vProd"))
                    Assert.Equal("15.50", v("ICMSTot/n:vNF"))
