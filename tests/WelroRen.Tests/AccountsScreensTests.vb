@@ -218,6 +218,7 @@ Public Class AccountsScreensTests
                    f.txtVALOR.Text = "150,00"
                    Ui.Click(f.Button3)
                    Assert.Contains("Cadastro Realizado com Sucesso!", Ui.Messages)
+                   Assert.Equal("2", f.txtNumeroDocumento.Text)
                    f.Close()
                End Sub)
         Dim notas = Sql("SELECT Cliente, Valor, Vencimento FROM WelroRentbFatura WHERE IdAdmin = @p0", 859)
