@@ -878,9 +878,6 @@ Public Class FrmOrdemServico
             ResultadoTrue()
         Else
         End If
-        ' The form is hidden in every case, including when no register was found and the user
-        ' declines to open one.
-        Me.Hide()
 
 
     End Sub
@@ -946,8 +943,8 @@ Public Class FrmOrdemServico
                     ' The register name is "Ca" followed by the ddMMyyyy date.
                     Dim NomeCaixa2 As String = "Ca" & DataSistema
                     Dim IdAdmin As String = MDIprincipal.lblIdAdmin.Text
-                    ' Opens the register with status "False", then reads it back for its id. This
-                    ' branch does not show FrmBalcao or pass on the items.
+                    ' Opens the register with status "False", then reads it back for its id and
+                    ' passes the items on to FrmBalcao.
                     cr.CadastraAbreCaixa(NomeCaixa2, DataSistema, horaSistema, flgStatusCaixa, SaldoCaixa, SegundaData, IdResp, IdAdmin)
                     FrmBalcao.lblNomeCaixa.Text = NomeCaixa2
                     resultado = cr.BuscaCaixaAberto(DataSistema, IdResp, IdAdmin)
@@ -955,7 +952,7 @@ Public Class FrmOrdemServico
                     Dim Data As String = cr.gIdDataCaixa
                     FrmBalcao.lbldataCaixa.Text = Format(Now, "dd/MM/yyyy")
                     FrmBalcao.lblIdCaixa.Text = idNumero
-
+                    If resultado = True Then ResultadoTrue()
                 End If
 
             Catch ex As Exception
