@@ -79,6 +79,7 @@ Public Class ConfiguracoesMethodsTests
     <Fact>
     Public Sub AveragePriceReportGivesMeanMarginAndDays()
         RegisterProduct("402", "Caneca Media", "4020001", "16,00", 4D, "10,00", Today.AddDays(-100), "Não")
+        RegisterProduct("402", "Copo Media", "4020002", "5,00", 1D)
         Ui.Run(Sub()
                    LogIn("402", "4020")
                    Using f As New FrmProdutoMedia
@@ -90,6 +91,7 @@ Public Class ConfiguracoesMethodsTests
                        Assert.Equal("13,00", row.Cells(9).Value)
                        Assert.Equal("30,00", row.Cells(10).Value)
                        Assert.Equal(100, CInt(row.Cells(11).Value))
+                       Assert.Equal("0,00", f.GV.Rows(1).Cells(10).Value)
                    End Using
                End Sub)
     End Sub

@@ -195,6 +195,22 @@ Public Class ListScreensTests
     End Sub
 
     <Fact>
+    Public Sub ServiceOrderWithoutTitleStaysOpen()
+        Ui.Run(Sub()
+                   LogIn("332")
+                   Dim f As New FrmOrdemServico
+                   f.Show()
+                   f.txtProcuraProduto.Text = "Pintura"
+                   f.txtValorFatura.Text = "50,00"
+                   Ui.Click(f.Button2)
+                   Ui.Click(f.Button4)
+                   Assert.Contains("Preencha na segunda tela o titulo da Ordem de Serviço", Ui.Messages)
+                   Assert.False(f.IsDisposed)
+                   f.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EmployeeRegisteredInASectorThenSentToAnOrder()
         Dim cr As New Configuracoes
         cr.ModuloCadastroSetorFuncionario("Entregas 327", "1500", "Loja", "327")
