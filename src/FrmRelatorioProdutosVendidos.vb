@@ -142,6 +142,7 @@ Public Class FrmRelatorioProdutosVendidos
                 .Columns(5).HeaderText = "Cod.Barras"
             End With
         Catch ex As Exception
+            MsgBox(ex.Message.ToString)
         End Try
         SomaProdução()
         SomaProduçãoValorVendido()
