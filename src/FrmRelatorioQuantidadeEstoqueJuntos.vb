@@ -96,7 +96,7 @@ Public Class FrmRelatorioQuantidadeEstoqueJuntos
         Dim valor As Decimal
         Try
             For Each linha As DataGridViewRow In GV.Rows
-                valor = CDec(linha.Cells(2).Value)
+                valor = CDec(ValorOuZero(linha.Cells(2).Value))
                 resultado = resultado + valor
                 ' The box is rewritten on every row and ends with the running total. With no rows
                 ' it keeps its previous text.
