@@ -335,9 +335,9 @@ Public Class frmImportaXmlProdutos
         With txtPorcento
             If txtPorcento.Text = "" Then
                 txtPorcento.Text = "0,00"
-            Else
+            ElseIf IsNumeric(txtPorcento.Text) Then
                 ' Empty input becomes "0,00"; text that is not a number under the current culture
-                ' makes FormatNumber throw, and nothing catches it.
+                ' is left as typed.
                 txtPorcento.Text = FormatNumber(txtPorcento.Text, 2)
             End If
             .BackColor = Color.White
@@ -353,9 +353,9 @@ Public Class frmImportaXmlProdutos
         With txtFrete
             If txtFrete.Text = "" Then
                 txtFrete.Text = "0,00"
-            Else
+            ElseIf IsNumeric(txtFrete.Text) Then
                 ' Empty input becomes "0,00"; text that is not a number under the current culture
-                ' makes FormatNumber throw, and nothing catches it.
+                ' is left as typed.
                 txtFrete.Text = FormatNumber(txtFrete.Text, 2)
             End If
             .BackColor = Color.White
