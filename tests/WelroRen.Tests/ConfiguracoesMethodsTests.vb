@@ -29,6 +29,15 @@ Public Class ConfiguracoesMethodsTests
                        Assert.Equal(10D, CDec(fechamento.txtDebito.Text))
                        Assert.Equal(40D, CDec(fechamento.txtValorTotalSangria.Text))
                    End Using
+
+                   ' Debit and credit left empty count as zero.
+                   Ui.Messages.Clear()
+                   Using sangria As New FrmSangria
+                       sangria.Show()
+                       sangria.txtDinheiro.Text = "5,00"
+                       Ui.Click(sangria.Button1)
+                       Assert.Contains("Cadastro Realizado", Ui.Messages)
+                   End Using
                End Sub)
     End Sub
 
