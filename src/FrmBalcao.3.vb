@@ -20,7 +20,7 @@ Partial Public Class FrmBalcao
         txtStatusCatIMP.Text = "Caixa"
         If lblatendente.Text = "Vend" Or lblatendente.Text = "" Then lblatendente.Text = MDIprincipal.lblUser.Text
         If lbldataCaixa.Text = "data" Then lbldataCaixa.Text = Format(Now, "dd/MM/yyyy")
-        lblhoraCaixa.Text = Format(Now, "hh:mm:ss")
+        lblhoraCaixa.Text = Format(Now, "HH:mm:ss")
         NovaVenda()
     End Sub
 
