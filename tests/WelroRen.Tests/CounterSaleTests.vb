@@ -194,4 +194,22 @@ Public Class CounterSaleTests
                    Assert.Equal(0, Balcao().GV.Rows.Count)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ProductFoundByNameIsAddedWithItsOwnBarcodeAndPrice()
+        Ui.Run(Sub()
+                   ShowMainWindow("510")
+                   RegisterProduct("510", "Caderno 510", "5100001", "12,50", 10)
+                   RegisterProduct("510", "Caneta 510", "5100002", "3,00", 20)
+                   AbreCaixa(510)
+                   IniciaCaixa()
+                   Passa("5100001")
+                   Dim h = Forms.FrmHelpCaixaNomedosProdutos
+                   h.Show()
+                   h.NomeProdutoTextBox.Text = "Caneta 510"
+                   h.AdicionaF3ToolStripMenuItem.PerformClick()
+                   Assert.Equal("15,50", Balcao().txtsubtotal.Text)
+                   Assert.Equal(19D, StockOf("510", "5100002"))
+               End Sub)
+    End Sub
 End Class
