@@ -113,8 +113,11 @@ Public Class RegisterScreensTests
                    b.cboBanco.SelectedIndex = b.cboBanco.FindStringExact("Banco Baixa 304")
                    Assert.Equal("0304", b.AgenciaTextBox1.Text)
                    Assert.Equal("304", b.NumeroBancoTextBox1.Text)
-                   b.txtvalorPago.Text = "120,50"
                    b.txtNumeroLancamento.Text = "L304"
+                   LostFocus(b.txtvalorPago)
+                   Ui.Click(b.Button4)
+                   Assert.Contains("Tem Campo Vazio", Ui.Messages)
+                   b.txtvalorPago.Text = "120,50"
                    Ui.Click(b.Button4)
                    Assert.Contains("Baixa da conta feita com sucesso !", Ui.Messages)
                    Assert.Equal(-1, f.TbContasPagarBindingSource.Find("DescricaoConta", "Luz fevereiro 304"))
