@@ -162,8 +162,8 @@ Public Class FrmValidaCaixa
                 End If
                 SaudoAnterior = FormatNumber(SaudoAnterior, 2)
                 DataSistema = Format(Now(), "ddMMyyyy")
-                ' Twelve-hour clock: 14:05 gives "0205".
-                Dim DataHora As String = Format(Now(), "hhmm")
+                ' Twenty-four-hour clock: 14:05 gives "1405".
+                Dim DataHora As String = Format(Now(), "HHmm")
                 Status = "False"
                 ' "Ca" plus the eight-digit day, so the name repeats for every register opened
                 ' that day.
@@ -232,7 +232,7 @@ Public Class FrmValidaCaixa
                     End If
                     SaudoAnterior = FormatNumber(SaudoAnterior, 2)
                     DataSistema = Format(Now(), "ddMMyyyy")
-                    Dim DataHora As String = Format(Now(), "hhmm")
+                    Dim DataHora As String = Format(Now(), "HHmm")
                     Status = "False"
                     Dim IdCaixa As String = "Ca" & DataSistema
                     Dim IdAdmin As String = MDIprincipal.lblIdAdmin.Text
