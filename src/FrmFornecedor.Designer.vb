@@ -254,7 +254,7 @@ Partial Class FrmFornecedor
         Me.txttelefonecelular.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txttelefonecelular.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txttelefonecelular.Location = New System.Drawing.Point(154, 266)
-        Me.txttelefonecelular.Mask = "(##)####-####"
+        Me.txttelefonecelular.Mask = "(##)#####-####"
         Me.txttelefonecelular.Name = "txttelefonecelular"
         Me.txttelefonecelular.Size = New System.Drawing.Size(111, 23)
         Me.txttelefonecelular.TabIndex = 13
