@@ -1,4 +1,4 @@
--- Tables read and written only by the Configuracoes methods in src/Configuracoes.13.vb
+-- Tables read and written only by the Configuracoes methods in src/Configuracoes.Pet.vb
 -- (login version check, sangria, pet and veterinary agenda, bank register).
 
 CREATE TABLE [dbo].[WelroRentbVersao] (

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet of the chart of accounts. Configuracoes.10 fills it as WelroRenTbPlanodeContas; its TableName
+' Typed DataSet of the chart of accounts. Configuracoes.Consultas fills it as WelroRenTbPlanodeContas; its TableName
 ' is TbPlanodeContas, the DataMember in FrmContasPagasPeriodo. Its adapters namespace is spelt
 ' DsPalnodeContasTableAdapters, as the form names it.
 

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet read by its WelroRenTbMensalistaTableAdapter and filled by Configuracoes.7; the column
+' Typed DataSet read by its WelroRenTbMensalistaTableAdapter and filled by Configuracoes.Relatorios; the column
 ' order is the one FrmProdutosVendidosMensalistas reads by index.
 
 '''<summary>

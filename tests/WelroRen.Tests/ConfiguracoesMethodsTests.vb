@@ -1,7 +1,7 @@
 Imports WelroRen
 
 ''' <summary>
-''' The Configuracoes methods of Configuracoes.13.vb, each through the screen that uses it, on rows
+''' The Configuracoes methods of Configuracoes.Pet.vb, each through the screen that uses it, on rows
 ''' the test writes under its own IdAdmin (400-409).
 ''' </summary>
 Public Class ConfiguracoesMethodsTests
