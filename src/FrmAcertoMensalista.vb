@@ -60,7 +60,7 @@ Public Class FrmAcertoMensalista
         Catch ex As Exception
         End Try
         If gv.CurrentRow Is Nothing Or Valor <= 0 Then
-            MsgBox("Escolha o cliente e informe o valor pago", 48, "Validação")
+            MsgBox("Escolha o cliente e informe o valor pago", MsgBoxStyle.Exclamation, "Validação")
             Return False
         End If
         Dim IdAdmin As String = MDIprincipal.lblIdAdmin.Text

@@ -123,7 +123,7 @@ Partial Public Class FrmBalcao
     ''' </summary>
     Private Sub btoAdicionar_Click(sender As Object, e As EventArgs) Handles btoAdicionar.Click
         If txtcodigoBarras.Text = "" Then
-            MsgBox("Digite um codigo de barras ou selecione o produto", 48, "Validação")
+            MsgBox("Digite um codigo de barras ou selecione o produto", MsgBoxStyle.Exclamation, "Validação")
         Else
 
             If txtquantidade.Text = "" Then
@@ -258,7 +258,7 @@ Partial Public Class FrmBalcao
             txtcodigoBarras.Focus()
             txtquantidade.Text = "1"
         Else
-            MsgBox("Nenhum Produto Encontrado", 48, "Produto")
+            MsgBox("Nenhum Produto Encontrado", MsgBoxStyle.Exclamation, "Produto")
             txtDescricao.Text = ""
             txtProduto.Text = ""
             txtpreco.Text = ""
@@ -327,7 +327,7 @@ Partial Public Class FrmBalcao
             AdicionaMovimentoNoCaixa()
             subtotal()
         Else
-            MsgBox("Nenhum Produto Encontrado", 48, "Produto")
+            MsgBox("Nenhum Produto Encontrado", MsgBoxStyle.Exclamation, "Produto")
             txtDescricao.Text = ""
             txtcodigoBarras.Text = ""
             txtpreco.Text = ""
@@ -361,7 +361,7 @@ Partial Public Class FrmBalcao
             txtcodigoBarras.Text = Codigo
             txtpreco.Text = Preco
         Else
-            MsgBox("Nenhum Produto Encontrado", 48, "Produto")
+            MsgBox("Nenhum Produto Encontrado", MsgBoxStyle.Exclamation, "Produto")
             txtDescricao.Text = ""
             txtcodigoBarras.Text = ""
             txtpreco.Text = ""
@@ -443,7 +443,7 @@ Partial Public Class FrmBalcao
                 .Columns(0).DisplayIndex = 0
             End With
         Catch ex As Exception
-            MsgBox(ex.Message, 48, "Erro")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Erro")
         End Try
     End Sub
 

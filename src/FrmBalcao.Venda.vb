@@ -154,14 +154,14 @@ Partial Public Class FrmBalcao
     ''' </summary>
     Function VendaPronta() As Boolean
         If ItensVenda() = 0 Then
-            MsgBox("Nenhum Item na Venda", 48, "Validação")
+            MsgBox("Nenhum Item na Venda", MsgBoxStyle.Exclamation, "Validação")
             Return False
         End If
         subtotal()
         If txtvalorPago.Text = "" Then txtvalorPago.Text = txttotal.Text
         CalculaTroco()
         If Valor(txtvalorPago.Text) < Valor(txttotal.Text) Then
-            MsgBox("Valor Pago menor que o Total da Venda", 48, "Validação")
+            MsgBox("Valor Pago menor que o Total da Venda", MsgBoxStyle.Exclamation, "Validação")
             Return False
         End If
         Return True
@@ -217,13 +217,13 @@ Partial Public Class FrmBalcao
     ''' <summary>Canc.Item: the item is asked by its number on the coupon, the last one offered.</summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         If ItensVenda() = 0 Then
-            MsgBox("Nenhum Item na Venda", 48, "Cancelamento")
+            MsgBox("Nenhum Item na Venda", MsgBoxStyle.Exclamation, "Cancelamento")
             Exit Sub
         End If
         Dim Item As Integer = Val(InputBox("Número do Item a Cancelar:", "Cancelamento de Item", GV.Rows.Count))
         If Item < 1 OrElse Item > GV.Rows.Count Then Exit Sub
         If GV.Rows(Item - 1).Tag = "Cancelado" Then
-            MsgBox("Item já Cancelado", 48, "Cancelamento")
+            MsgBox("Item já Cancelado", MsgBoxStyle.Exclamation, "Cancelamento")
             Exit Sub
         End If
         CancelaItem(GV.Rows(Item - 1))
@@ -250,7 +250,7 @@ Partial Public Class FrmBalcao
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If ItensVenda() = 0 Then
-            MsgBox("Nenhum Item na Venda", 48, "Validação")
+            MsgBox("Nenhum Item na Venda", MsgBoxStyle.Exclamation, "Validação")
             Exit Sub
         End If
         subtotal()
@@ -276,7 +276,7 @@ Partial Public Class FrmBalcao
         ListBox1.Items.Clear()
         ListBox1.Items.AddRange(Resposta)
         If Resposta(1) <> "06000" Then
-            MsgBox(Resposta(3), 48, "S@T")
+            MsgBox(Resposta(3), MsgBoxStyle.Exclamation, "S@T")
             Exit Sub
         End If
         ListBox1.SelectedIndex = 8

@@ -46,7 +46,7 @@ Public Class FrmCadastraMensalista
             produtos = cr.CarregaprodutosMensalistaProduto(codigo, IdAdmin).WelroRenVwEstoqueProdutosCaixa
         End If
         If codigo = "" Or produtos.Rows.Count = 0 Then
-            MsgBox("Nenhum Produto Encontrado", 48, "Produto")
+            MsgBox("Nenhum Produto Encontrado", MsgBoxStyle.Exclamation, "Produto")
             Exit Sub
         End If
         Dim produto As DataRow = produtos.Rows(0)
@@ -84,11 +84,11 @@ Public Class FrmCadastraMensalista
     ''' </summary>
     Public Function Gravar() As Boolean
         If lblid.Text = "" Then
-            MsgBox("Nenhum caixa aberto hoje", 48, "Caixa")
+            MsgBox("Nenhum caixa aberto hoje", MsgBoxStyle.Exclamation, "Caixa")
             Return False
         End If
         If CboCliente.Text = "" Or gv.Rows.Count = 0 Then
-            MsgBox("Escolha o cliente e os produtos", 48, "Validação")
+            MsgBox("Escolha o cliente e os produtos", MsgBoxStyle.Exclamation, "Validação")
             Return False
         End If
         Dim IdAdmin As String = MDIprincipal.lblIdAdmin.Text

@@ -123,7 +123,7 @@ Public Class FrmOrdemServico
         Dim ValorFatura As String = txtValorFatura.Text
         Dim ccodigo As String = txtcodigoBarras.Text
         If Not IsNumeric(ValorFatura) Then
-            MsgBox("Informe um valor numérico para o produto", 48, "Produto")
+            MsgBox("Informe um valor numérico para o produto", MsgBoxStyle.Exclamation, "Produto")
             Exit Sub
         End If
 
@@ -185,7 +185,7 @@ Public Class FrmOrdemServico
         End If
         ' Without a title nothing is written, and focus goes back to the field on the second tab.
         If txttituloServiço.Text = "" Then
-            MsgBox("Preencha na segunda tela o titulo da Ordem de Serviço", 64, "Titulo O.S.")
+            MsgBox("Preencha na segunda tela o titulo da Ordem de Serviço", MsgBoxStyle.Information, "Titulo O.S.")
             txttituloServiço.Focus()
         Else
 
@@ -241,12 +241,12 @@ Public Class FrmOrdemServico
 
                 If itensGravados Then
                     salvoComSucesso = True
-                    MsgBox("Cadastro de Recibo Realizado com  Sucesso", 64, "Cadastro")
+                    MsgBox("Cadastro de Recibo Realizado com  Sucesso", MsgBoxStyle.Information, "Cadastro")
                 Else
-                    MsgBox("Falha ao gravar os produtos do Recibo", 48, "Cadastro")
+                    MsgBox("Falha ao gravar os produtos do Recibo", MsgBoxStyle.Exclamation, "Cadastro")
                 End If
             Else
-                MsgBox("Cadastro Recusado", 64, "Cadastro")
+                MsgBox("Cadastro Recusado", MsgBoxStyle.Information, "Cadastro")
             End If
         End If
 
@@ -821,7 +821,7 @@ Public Class FrmOrdemServico
             txtValorFatura.Text = cPrecoVenda
         Else
             ' On a miss the description and price are cleared, and the typed code is kept.
-            MsgBox("Nenhum Produto Encontrado", 48, "Produto")
+            MsgBox("Nenhum Produto Encontrado", MsgBoxStyle.Exclamation, "Produto")
             txtProcuraProduto.Text = ""
             txtProcuraProduto.Text = ""
             txtValorFatura.Text = ""
@@ -846,7 +846,7 @@ Public Class FrmOrdemServico
             txtcodigoBarras.Text = cCodigoBarras
             txtQuantidade.Text = "1"
         Else
-            MsgBox("Nenhum Produto Encontrado", 48, "Produto")
+            MsgBox("Nenhum Produto Encontrado", MsgBoxStyle.Exclamation, "Produto")
             txtProcuraProduto.Text = ""
 
             txtValorFatura.Text = ""
@@ -956,7 +956,7 @@ Public Class FrmOrdemServico
                 End If
 
             Catch ex As Exception
-                MsgBox("Ocorreu um Erro em Criar um Caixa,Contate o suporte", 48, "Criação Caixa")
+                MsgBox("Ocorreu um Erro em Criar um Caixa,Contate o suporte", MsgBoxStyle.Exclamation, "Criação Caixa")
             End Try
 
         End If

@@ -46,7 +46,7 @@ Public Class FrmRetirada
     ''' </summary>
     Public Function Cadastrar() As Boolean
         If lblid.Text = "" Then
-            MsgBox("Nenhum caixa aberto hoje", 48, "Caixa")
+            MsgBox("Nenhum caixa aberto hoje", MsgBoxStyle.Exclamation, "Caixa")
             Return False
         End If
         Dim Valor As Decimal
@@ -55,7 +55,7 @@ Public Class FrmRetirada
         Catch ex As Exception
         End Try
         If Valor <= 0 Or txtDespesa.Text = "" Then
-            MsgBox("Informe a despesa e o valor", 48, "Validação")
+            MsgBox("Informe a despesa e o valor", MsgBoxStyle.Exclamation, "Validação")
             Return False
         End If
         Return cr.CadastraRetirada(lblcaixa.Text, lbldata.Text, txtDespesa.Text, Valor, lblid.Text,

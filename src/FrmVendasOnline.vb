@@ -28,7 +28,7 @@ Public Class FrmVendasOnline
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         If WelroRenTbVendasAPPBindingSource.Current Is Nothing Then
-            MsgBox("Escolha um pedido", 48, "Vendas APP")
+            MsgBox("Escolha um pedido", MsgBoxStyle.Exclamation, "Vendas APP")
             Exit Sub
         End If
         Try
@@ -48,7 +48,7 @@ Public Class FrmVendasOnline
         Dim pedido As DataRowView = WelroRenTbVendasAPPBindingSource.Current
         Dim aberto As Boolean = cr.BuscaCaixaAbertoNOVO(Format(Now, "ddMMyyyy"), MDIprincipal.lblReferenciaCaixa.Text, MDIprincipal.lblIdAdmin.Text)
         If Not aberto Then
-            MsgBox("Nenhum caixa aberto hoje, inicie o caixa", 48, "Caixa")
+            MsgBox("Nenhum caixa aberto hoje, inicie o caixa", MsgBoxStyle.Exclamation, "Caixa")
             Exit Sub
         End If
         FrmBalcao.lblNomeCaixa.Text = cr.gNomeCaixa
