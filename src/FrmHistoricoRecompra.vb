@@ -1,5 +1,4 @@
 Imports System.Drawing.Printing
-Imports System.Linq
 
 Public Class FrmHistoricoRecompra
     Dim RelatorioTitulo As String
