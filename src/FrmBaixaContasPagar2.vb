@@ -70,14 +70,12 @@ Public Class FrmBaixaContasPagar2
 
     Private Sub txtvalorPago_LostFocus(sender As Object, e As EventArgs) Handles txtvalorPago.LostFocus
 
-        If txtvalorPago.Text = "" Then
-            ' An empty box stays empty, so the empty-field check still catches it.
-            txtvalorPago.Text = ""
-        ElseIf IsNumeric(txtvalorPago.Text) Then
+        If IsNumeric(txtvalorPago.Text) Then
             ' Formats to two decimals in the current culture.
             txtvalorPago.Text = FormatNumber(txtvalorPago.Text, 2)
         Else
-            ' Text that is not a number is cleared, so the empty-field check catches it.
+            ' An empty box stays empty and text that is not a number is cleared, so the
+            ' empty-field check catches both.
             txtvalorPago.Text = ""
         End If
 
