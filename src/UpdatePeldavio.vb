@@ -19,7 +19,7 @@ Module UpdatePeldavio
             IO.File.Copy("WelroRen.exe", "BackupExe.exe", True)
             IO.File.Delete("WelroRen.exe")
             Try
-                My.Computer.Network.DownloadFile("http://www.peldavio.example/Updater/WelroRen/WelroRen.zip", "WelroRen.exe")
+                My.Computer.Network.DownloadFile("https://www.peldavio.example/Updater/WelroRen/WelroRen.zip", "WelroRen.exe")
                 Console.WriteLine("*********************************************************")
                 Console.WriteLine("*********************************************************")
                 Console.WriteLine("**************** Arquivo Baixado com Sucesso  ***********")

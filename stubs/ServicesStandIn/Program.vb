@@ -1,20 +1,24 @@
 ' Stands in for the outside servers that WelroRen reaches over the network, on 127.0.0.1 only:
 ' - HTTP on --http-port (18080), also as an HTTP proxy (the start command sets http_proxy to it),
-'   answering by host and path:
+'   answering by host and path; a proxy client's https (CONNECT) gets a TLS tunnel with the
+'   certificate --cert (PEM, its key beside it as .key; stubs/services.sh makes it for
+'   www.peldavio.example and has Mono trust it) and the same answers inside:
 '     /web_cep.php?cep=...&formato=xml   the CEP look-up of cep.republicavirtual.com.br (XML)
 '     .../cep.asmx (SOAP 1.1, op "cep")  the wscep web service (setting WelroRen_wscep_wscep)
 '     any other host: files from --www DIR/<host>/<path> (the updater's
-'     www.peldavio.example/Updater/WelroRen/WelroRen.zip), and "/" of any such host answers with a
-'     small page (the internet check, GET http://www.vendor.example)
+'     https://www.peldavio.example/Updater/WelroRen/WelroRen.zip), and "/" of any such host
+'     answers with a small page (the internet check, GET http://www.vendor.example)
 '   both CEP services read the CEP table --ceps (ceps.txt: CEP|tipo|logradouro|bairro|cidade|UF).
 ' - the ticket panel on --panel-port (18081): each POST /<message> is shown on the console and
 '   appended to <--out>/panel.log.
 ' - SMTP on --smtp-port (2525): each message is stored as <--out>/mail/<time>-<n>.eml.
-' Start: dotnet ServicesStandIn.dll [--http-port N] [--panel-port N] [--smtp-port N] [--ceps FILE] [--www DIR] [--out DIR]
+' Start: dotnet ServicesStandIn.dll [--http-port N] [--panel-port N] [--smtp-port N] [--ceps FILE] [--www DIR] [--out DIR] [--cert FILE]
 Imports System.Data
 Imports System.IO
 Imports System.Net
+Imports System.Net.Security
 Imports System.Net.Sockets
+Imports System.Security.Cryptography.X509Certificates
 Imports System.Text
 Imports System.Threading
 Imports System.Xml
@@ -24,10 +28,12 @@ Module Program
     Private Ceps As New Dictionary(Of String, String())
     Private WwwDir, OutDir As String
     Private MailCount As Integer
+    Private TlsCert As X509Certificate2
 
     Function Main(args As String()) As Integer
         Dim httpPort = 18080, panelPort = 18081, smtpPort = 2525
         Dim cepFile = Path.Combine(AppContext.BaseDirectory, "ceps.txt")
+        Dim certFile = Path.Combine(AppContext.BaseDirectory, "www.peldavio.example.crt")
         WwwDir = "www" : OutDir = "."
         For i = 0 To args.Length - 2
             Select Case args(i)
@@ -37,9 +43,11 @@ Module Program
                 Case "--ceps" : cepFile = args(i + 1)
                 Case "--www" : WwwDir = args(i + 1)
                 Case "--out" : OutDir = args(i + 1)
+                Case "--cert" : certFile = args(i + 1)
             End Select
         Next
         WwwDir = Path.GetFullPath(WwwDir) : OutDir = Path.GetFullPath(OutDir)
+        If File.Exists(certFile) Then TlsCert = X509Certificate2.CreateFromPemFile(certFile, Path.ChangeExtension(certFile, ".key"))
         For Each line In File.ReadAllLines(cepFile)
             Dim f = line.Split("|"c)
             If f.Length = 6 AndAlso Not line.StartsWith("#") Then Ceps(Digits(f(0))) = f
@@ -94,7 +102,8 @@ Module Program
         Loop
     End Function
 
-    ' Reads one request; the target may be a path or, from a proxy client, an absolute URI.
+    ' Reads one request; the target may be a path or, from a proxy client, an absolute URI or the
+    ' host:port of a CONNECT.
     Private Function ReadRequest(s As Stream) As HttpRequest
         Dim first = ReadLine(s)
         If String.IsNullOrEmpty(first) Then Return Nothing
@@ -106,7 +115,7 @@ Module Program
             Dim c = h.IndexOf(":"c)
             If c > 0 Then r.Headers(h.Substring(0, c).Trim()) = h.Substring(c + 1).Trim()
         Loop
-        Dim target = parts(1)
+        Dim target = If(r.Method = "CONNECT", "https://" & parts(1), parts(1))
         Dim u = New Uri(If(target.StartsWith("/"), "http://" & If(r.Headers.GetValueOrDefault("Host"), "localhost") & target, target))
         r.Host = u.Host.ToLowerInvariant() : r.Path = Uri.UnescapeDataString(u.AbsolutePath) : r.Query = u.Query
         If r.Headers.GetValueOrDefault("Expect", "").ToLowerInvariant() = "100-continue" Then
@@ -144,8 +153,15 @@ Module Program
     End Sub
 
     Private Sub WebRequestHandler(c As TcpClient)
-        Dim s = c.GetStream()
+        Dim s As Stream = c.GetStream()
         Dim r = ReadRequest(s)
+        If r IsNot Nothing AndAlso r.Method = "CONNECT" Then
+            Dim ok = Latin1.GetBytes("HTTP/1.1 200 Connection established" & vbCrLf & vbCrLf)
+            s.Write(ok, 0, ok.Length)
+            Dim tls As New SslStream(s)
+            tls.AuthenticateAsServer(TlsCert)
+            s = tls : r = ReadRequest(s)
+        End If
         If r Is Nothing Then Return
         Console.WriteLine(r.Method & " " & r.Host & r.Path & r.Query)
         If r.Path.EndsWith("/web_cep.php", StringComparison.OrdinalIgnoreCase) Then
