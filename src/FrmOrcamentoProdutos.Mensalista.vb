@@ -498,7 +498,7 @@ Partial Public Class FrmOrcamentoProdutos
                                     XmlDoc = doc
                                     vXMLStringAssinado = XmlDoc.OuterXml
 
-                                    Dim fs As New FileStream(pArqXMLAssinar, FileMode.OpenOrCreate, FileAccess.Write)
+                                    Dim fs As New FileStream(pArqXMLAssinar, FileMode.Create, FileAccess.Write)
                                     Dim SW As New StreamWriter(fs)
                                     SW.Flush()
                                     SW.BaseStream.Seek(0, SeekOrigin.Begin)
