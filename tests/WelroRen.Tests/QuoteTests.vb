@@ -156,4 +156,19 @@ Public Class QuoteTests
                    Assert.Equal(0, Linhas("WelroRentbSessaoOrcamento", 509).Rows.Count)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub MonitorCommandsAreWellFormed()
+        Ui.Run(Sub()
+                   ShowMainWindow("511")
+                   Dim q = Forms.FrmOrcamentoProdutos
+                   q.Show()
+                   Ui.Click(q.Button18)
+                   ' The invoice command holds an INI text: on each line a [section] or one key=value.
+                   Dim linhas = IO.File.ReadAllLines("M:\Ent.txt")
+                   Assert.Equal("NFE.CriarNFe(""[Identificacao]", linhas(0))
+                   Assert.All(linhas.Skip(1), Sub(l) Assert.Matches("^(\[\w+\]|[^=]+=[^=]*)$", l))
+                   Assert.Contains("[Emitente]", linhas)
+               End Sub)
+    End Sub
 End Class
