@@ -261,7 +261,7 @@ Partial Public Class FrmOrcamentoProdutos
         _Arquivo = "C:\ACBrMonitorPLUS\Ent.txt"
         'To create a file
         Dim fcreate As FileStream = File.Create(_Arquivo)
-        Dim saidaELER_TXT = "NFe.VALIDARNFE(""c:\PeldavioXML\testeXMLNaoAssinado.xml)"
+        Dim saidaELER_TXT = "NFe.VALIDARNFE(""c:\PeldavioXML\testeXMLNaoAssinado.xml"")"
         Dim infototexto = New UTF8Encoding(True).GetBytes(saidaELER_TXT)
         fcreate.Write(infototexto, 0, infototexto.Length)
         fcreate.Close()

@@ -169,6 +169,8 @@ Public Class QuoteTests
                    Assert.Equal("NFE.CriarNFe(""[Identificacao]", linhas(0))
                    Assert.All(linhas.Skip(1), Sub(l) Assert.Matches("^(\[\w+\]|[^=]+=[^=]*)$", l))
                    Assert.Contains("[Emitente]", linhas)
+                   Ui.Click(q.Button17)
+                   Assert.Matches("^NFe\.VALIDARNFE\(""[^""]+""\)$", IO.File.ReadAllText("C:\ACBrMonitorPLUS\Ent.txt"))
                End Sub)
     End Sub
 End Class
