@@ -127,6 +127,7 @@ Partial Public Class FrmOrcamentoProdutos
         Dim igual As Decimal = 0
         Dim descontoitem As Decimal = 0
         Dim descontoitens As Decimal
+        Dim total As Decimal = valorquantidade
 
         If txtdesconto.Text = "" Then
             txtdesconto.Text = "0,00"
