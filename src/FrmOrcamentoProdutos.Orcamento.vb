@@ -367,8 +367,8 @@ Partial Public Class FrmOrcamentoProdutos
     End Sub
 
     ''' <summary>
-    ''' Sums column 3 (line total) of PDV. An empty cell counts as 0. A value that fails conversion
-    ''' lands in the Catch, which leaves both boxes unchanged.
+    ''' Sums column 3 (line total) of PDV. An empty or non-numeric cell, such as the line that
+    ''' Adicionar adds before a product is chosen, counts as 0.
     ''' </summary>
     Public Sub SomaProdução()
 
@@ -377,7 +377,7 @@ Partial Public Class FrmOrcamentoProdutos
             Dim Total As Decimal
             For Each Row As DataGridViewRow In PDV.Rows
 
-                Total += Row.Cells(3).Value
+                If IsNumeric(Row.Cells(3).Value) Then Total += Row.Cells(3).Value
             Next
             txttotal.Text = FormatNumber(Total, 2)
             ' Counts every row in PDV, including any row with an empty first cell.

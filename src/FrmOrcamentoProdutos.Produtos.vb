@@ -566,10 +566,10 @@ Partial Public Class FrmOrcamentoProdutos
         Dim wTOTALDT As Decimal
 
         Try
-            ' The total is rebuilt from column 3 of every row. If any cell fails to convert, the
-            ' Catch leaves txttotal at its previous value.
+            ' The total is rebuilt from column 3 of every row; an empty or non-numeric cell counts
+            ' as 0, as in SomaProdução.
             For Each row As DataGridViewRow In PDV.Rows
-                wTOTALDT += row.Cells(3).Value
+                If IsNumeric(row.Cells(3).Value) Then wTOTALDT += row.Cells(3).Value
 
 
             Next row

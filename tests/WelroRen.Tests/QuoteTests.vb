@@ -143,6 +143,32 @@ Public Class QuoteTests
     End Sub
 
     <Fact>
+    Public Sub QuoteTotalSkipsALineWithoutPriceAndTakesTheDiscountOnce()
+        Ui.Run(Sub()
+                   ShowMainWindow("560")
+                   RegisterProduct("560", "Caderno 560", "5600001", "12,50", 10)
+                   RegisterProduct("560", "Caneta 560", "5600002", "3,00", 20)
+                   ' Adicionar before any product is chosen adds a line with no price.
+                   Dim q = Orcamento("")
+                   Ui.Click(q.Button1)
+                   For Each p In {"Caderno 560", "Caneta 560"}
+                       q.txtProcuraProduto.Text = p
+                       Ui.Click(q.Button1)
+                   Next
+                   Assert.Equal(15.5D, CDec(q.txttotal.Text))
+                   q.txtdesconto.Text = "2,00"
+                   LostFocus(q.txtdesconto)
+                   LostFocus(q.txtdesconto)
+                   Assert.Equal(13.5D, CDec(q.txttotal.Text))
+                   ' 2 pens: 12,50 + 6,00.
+                   q.PDV.CurrentCell = q.PDV.Rows(2).Cells(0)
+                   Responde("Pre-Venda", "2")
+                   q.InserirQuantidadeToolStripMenuItem.PerformClick()
+                   Assert.Equal(18.5D, CDec(q.txttotal.Text))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub QuoteWithoutSessionOrCustomerIsRefused()
         Ui.Run(Sub()
                    ShowMainWindow("509")
