@@ -332,9 +332,10 @@ Partial Public Class FrmOrcamentoProdutos
                 Produto = Row.Cells(0).Value
                 Quantidade = Row.Cells(1).Value
                 ' CDec parses with the current culture, so these cells must hold comma-decimal
-                ' text like the rest of the form.
-                Preco = CDec(Row.Cells(2).Value)
-                Total = CDec(Row.Cells(3).Value)
+                ' text like the rest of the form. A line without a price is stored as 0, as
+                ' SomaProdução counts it.
+                Preco = If(IsNumeric(Row.Cells(2).Value), CDec(Row.Cells(2).Value), 0)
+                Total = If(IsNumeric(Row.Cells(3).Value), CDec(Row.Cells(3).Value), 0)
                 CodigoDeBarras = Row.Cells(4).Value
 
 

@@ -165,6 +165,8 @@ Public Class QuoteTests
                    Responde("Pre-Venda", "2")
                    q.InserirQuantidadeToolStripMenuItem.PerformClick()
                    Assert.Equal(18.5D, CDec(q.txttotal.Text))
+                   Ui.Click(q.Button4)
+                   Assert.Contains("Cadastro de Orçamento Relalizado com Sucesso !", Ui.Messages)
                End Sub)
     End Sub
 
