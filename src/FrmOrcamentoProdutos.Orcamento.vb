@@ -663,7 +663,7 @@ Partial Public Class FrmOrcamentoProdutos
         For Each LinhaFornecedor As DataGridViewRow In PDV.Rows
             ' Tag 0 marks a row not yet printed and is set to 1 once drawn, so this While runs at
             ' most once per row and never prints a row twice. Rows past LinhasPorPagina keep Tag
-            ' 0; HasMorePages is never set here, so the document ends after this page.
+            ' 0 for the next page.
             While LinhaAtual < LinhasPorPagina AndAlso LinhaFornecedor.Cells.Item(0).Tag = 0
                 PosicaoDaLinha = TopoDaPagina + (LinhaAtual * EspacoEntreLinhas.GetHeight(e.Graphics))
                 PosY += 20
@@ -711,6 +711,11 @@ Partial Public Class FrmOrcamentoProdutos
 
         e.Graphics.DrawString("Sistema WelroRen Modelo Software - (11)5555-0100", New Font("Arial", 8, FontStyle.Bold), Brushes.Black, PosX, PosY + 5)
 
+        ' Another page is requested only while some row is still unprinted (Tag 0).
+        e.HasMorePages = False
+        For Each LinhaFornecedor As DataGridViewRow In PDV.Rows
+            If LinhaFornecedor.Cells.Item(0).Tag = 0 Then e.HasMorePages = True
+        Next
 
     End Sub
 

@@ -91,12 +91,15 @@ Public Class DeviceTests
         Ui.Run(Sub()
                    ShowMainWindow("1")
                    RegisterProduct("1", "Caderno 603", "6030001", "12,50", 10)
-                   Dim q = QuoteTests.Orcamento("", "Caderno 603")
+                   ' More lines than one page holds.
+                   Dim q = QuoteTests.Orcamento("", Enumerable.Repeat("Caderno 603", 40).ToArray())
                    Ui.Click(q.Button6)
                    q.Dispose()
                End Sub)
-        ' The quote's line: quantity, product, value.
-        TemLinha(Printed(before, "Caderno 603"), "1,00", "Caderno 603", "12,50")
+        ' The quote's lines: quantity, product, value; each one printed.
+        Dim quote = Printed(before, "Caderno 603")
+        TemLinha(quote, "1,00", "Caderno 603", "12,50")
+        Assert.Equal(40, quote.Split(ChrW(10)).Count(Function(l) l.Contains("Caderno 603")))
         Ui.Run(Sub()
                    Call New Configuracoes().CadastraAbreCaixa("Ca" & Format(Now, "ddMMyyyy"), Format(Now, "ddMMyyyy"), Format(Now, "hhmm"), "False", "0,00", Format(Now, "dd/MM/yyyy"), 1, 1)
                    LojaTest.IniciaCaixa()
