@@ -497,7 +497,7 @@ Partial Public Class Configuracoes
             cmd.Parameters.AddWithValue("@IdAdmin", IdAdmin)
             Dim da As New SqlDataAdapter(cmd)
             da.Fill(ds.WelroRenTbTipoServico)
-
+            Return ds
         Catch ex As Exception
         Finally
             cn.Close()

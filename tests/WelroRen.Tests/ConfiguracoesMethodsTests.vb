@@ -187,4 +187,12 @@ Public Class ConfiguracoesMethodsTests
         Call New DataSet12TableAdapters.TbBancoTableAdapter().FillBy(read.TbBanco, "Banco 406")
         Assert.Equal("0406", read.TbBanco.Rows(0)("Agencia"))
     End Sub
+
+    <Fact>
+    Public Sub ServiceTypesAreReadInOrder()
+        Sql("INSERT INTO WelroRentbTipoServico (TipoServico, IdAdmin) VALUES (@p0, 407)", "Banho 407")
+        Sql("INSERT INTO WelroRentbTipoServico (TipoServico, IdAdmin) VALUES (@p0, 407)", "Tosa 407")
+        Dim tipos = New Configuracoes().BuscaTipoServiço("407").WelroRenTbTipoServico
+        Assert.Equal({"Banho 407", "Tosa 407"}, tipos.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("TipoServico"))))
+    End Sub
 End Class
