@@ -133,8 +133,8 @@ Partial Public Class Configuracoes
         End With
     End Function
     Function AtualizaMensalistaExcluir(ByVal IdNumero As String, ByVal Saldo As String, ByVal IdAdmin As String)
-        ' Any exception after Open is swallowed. The function has no return value, so callers
-        ' always receive Nothing.
+        ' True once the update has run. Any exception after Open is swallowed, and callers then
+        ' receive Nothing.
         Dim sqlConn As New SqlConnection(dados)
         sqlConn.Open()
         Try
@@ -146,6 +146,7 @@ Partial Public Class Configuracoes
             sqlcomm.Parameters.AddWithValue("@Saldo", Saldo)
             sqlcomm.Parameters.AddWithValue("@IdAdmin", IdAdmin)
             sqlcomm.ExecuteNonQuery()
+            Return True
         Catch ex As Exception
         Finally
             sqlConn.Close()
