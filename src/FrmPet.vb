@@ -51,6 +51,12 @@ Public Class FrmPet
         ' with the current culture.
         nascimento = CDate(txtnascimetno.Text)
 
+        ' The boxes show "Selecione:" until a species, breed and sex are chosen.
+        If especie = "Selecione:" Or raca = "Selecione:" Or sexo = "Selecione:" Then
+            MsgBox("Selecione a espécie, a raça e o sexo", CType(MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, MsgBoxStyle), " Validação")
+            Exit Sub
+        End If
+
         Resposta = CBool(banco.CadastraPet(nome, especie, raca, Cor, sexo, nascimento, cliente, obs, CInt(UsuarioS)))
 
         If (Resposta = True) Then

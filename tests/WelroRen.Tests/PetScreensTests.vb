@@ -18,6 +18,8 @@ Public Class PetScreensTests
                    Dim pet = Forms.FrmPet
                    Assert.Equal("Marta Lobo", pet.cbocliente.Text)
                    pet.txtnomePet.Text = "Thor"
+                   Ui.Click(pet.Button1)
+                   Assert.Contains("Selecione a espécie, a raça e o sexo", Ui.Messages)
                    pet.cboEspecie.Text = "Cães"
                    pet.cboRaca.Text = "Labrador"
                    pet.cboSexo.Text = "Macho"
