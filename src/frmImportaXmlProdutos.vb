@@ -68,14 +68,18 @@ Public Class frmImportaXmlProdutos
                             For Each noXMLSegProduto In noXMLProduto
                                 If noXMLSegProduto.Name = "ide" Then
                                     For Each noMediCorrecao In noXMLSegProduto
-                                        ' The ide fields are read by child position, not by name,
-                                        ' so they depend on the element order in the file; an ide
-                                        ' with fewer than eight children makes Item return Nothing
-                                        ' and InnerText throws. The values do not depend on the
-                                        ' loop variable, so every pass writes the same text.
-                                        txtdata.Text = noXMLSegProduto.ChildNodes.Item(7).InnerText
-                                        txtDoc.Text = noXMLSegProduto.ChildNodes.Item(6).InnerText
-                                        txtNotaFiscal.Text = noXMLSegProduto.ChildNodes.Item(5).InnerText
+                                        ' The ide fields are read by name, as their positions differ
+                                        ' between layout versions. The issue date (dhEmi, dEmi in
+                                        ' older layouts) comes first and stands as the date until
+                                        ' the optional exit date (dhSaiEnt, dSaiEnt) replaces it.
+                                        If noMediCorrecao.Name = "dhEmi" Or noMediCorrecao.Name = "dEmi" Then
+                                            txtdata.Text = noMediCorrecao.InnerText
+                                            txtDoc.Text = noMediCorrecao.InnerText
+                                        ElseIf noMediCorrecao.Name = "dhSaiEnt" Or noMediCorrecao.Name = "dSaiEnt" Then
+                                            txtdata.Text = noMediCorrecao.InnerText
+                                        ElseIf noMediCorrecao.Name = "nNF" Then
+                                            txtNotaFiscal.Text = noMediCorrecao.InnerText
+                                        End If
                                     Next
                                 ElseIf noXMLSegProduto.Name = "emit" Then
                                     For Each noMediCorrecao In noXMLSegProduto

@@ -161,6 +161,28 @@ Public Class StockScreensTests
     End Sub
 
     <Fact>
+    Public Sub InvoiceWithoutExitDateIsImported()
+        Dim xml = IO.Path.Combine(IO.Path.GetTempPath(), "welroren-nfe-416.xml")
+        IO.File.WriteAllText(xml, "<nfeProc versao=""4.00"" xmlns=""http://www.portalfiscal.inf.br/nfe""><NFe><infNFe Id=""NFe35240311222333000181550010000012341000012345"" versao=""4.00"">" &
+                             "<ide><cUF>35</cUF><cNF>00001234</cNF><natOp>Venda</natOp><mod>55</mod><serie>1</serie><nNF>1234</nNF><dhEmi>2024-03-05T10:20:00-03:00</dhEmi><tpNF>1</tpNF><idDest>1</idDest></ide>" &
+                             "<emit><CNPJ>11222333000181</CNPJ><xNome>Distribuidora 416</xNome></emit>" &
+                             "<det nItem=""1""><prod><cProd>4160001</cProd><xProd>Shampoo 416</xProd><qCom>10.0000</qCom><vProd>120.00</vProd></prod></det>" &
+                             "</infNFe></NFe></nfeProc>")
+        Ui.Run(Sub()
+                   LogIn("416", "4160")
+                   Using f As New frmImportaXmlProdutos
+                       f.Show()
+                       f.lblcaminhoXmld.Text = xml
+                       Ui.Click(f.Button1)
+                       Assert.Equal("1234", f.txtNotaFiscal.Text)
+                       Assert.Equal(#3/5/2024#, CDate(f.txtdata.Text).Date)
+                       Assert.Equal("Distribuidora 416", f.cboFornecedor.Text)
+                       Assert.Equal("Shampoo 416", f.ListBox1.Items(0))
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EmptyFieldsAreRefused()
         Ui.Run(Sub()
                    LogIn("419", "4190")
