@@ -71,14 +71,13 @@ Public Class RelatorioEstoqueInicial
     End Sub
     Public Sub somaQuantidadePrecoCusto()
         Dim MMPrecoCtItens As Decimal
-        Dim MMQtdeEstoqueItens As Integer
+        Dim MMQtdeEstoqueItens As Decimal
         Dim MMPrecoCustoItens As Decimal
         Try
             Dim row As DataGridViewRow
             For Each row In GV.Rows
-                ' The quantity is converted to Integer, so a fractional stock is rounded before
-                ' multiplying. A null cell throws, and the empty Catch ends the loop, leaving
-                ' later rows without a subtotal.
+                ' A null cell throws, and the empty Catch ends the loop, leaving later rows
+                ' without a subtotal.
                 MMQtdeEstoqueItens = row.Cells(3).Value
                 MMPrecoCustoItens = row.Cells(4).Value
                 ' Subtotal = quantity × cost, e.g. 12 × 3.50 = 42.00.

@@ -303,6 +303,9 @@ Public Class ListScreensTests
                    Assert.Equal(4D, CDec(c(3).Value))
                    Assert.Equal(6D, CDec(c(7).Value))
                    Assert.Equal("6,00", f.TextBox2.Text)
+                   Sql("UPDATE WelroRentbNomeProduto SET EstoqueInicial = 2.5 WHERE CodigoBarras = '329001'")
+                   Ui.Click(f.Button1)
+                   Assert.Equal("3,75", f.TextBox2.Text)
                    f.Dispose()
                End Sub)
     End Sub
