@@ -197,11 +197,11 @@ Public Class FrmRelatorioReposicao
         'Avanço para a próxima pagina
         PaginaActual += 1
         'Determino se existem mais ou não páginas para imprimir
-        If (LinhaAtual > LinhasPorPagina) Then
-            e.HasMorePages = True
-        Else
-            e.HasMorePages = False
-        End If
+        ' Another page is requested only while some row is still unprinted (Tag 0).
+        e.HasMorePages = False
+        For Each DataGV As DataGridViewRow In GV.Rows
+            If DataGV.Cells(0).Tag = 0 Then e.HasMorePages = True
+        Next
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Imprimir_Fornecedores()

@@ -121,6 +121,31 @@ Public Class ConfiguracoesMethodsTests
                End Sub)
     End Sub
 
+    ''' <summary>27 rows fill the first page of the test run's default paper exactly (room for 26,4).</summary>
+    <Fact>
+    Public Sub RestockListThatFillsThePagePrintsOnePage()
+        For i = 1 To 27
+            RegisterProduct("407", "Pavio " & i.ToString("00"), "40700" & i.ToString("00"), "3,00", i, "1,00")
+        Next
+        Ui.Run(Sub()
+                   LogIn("407", "4070")
+                   Using f As New FrmRelatorioReposicao
+                       f.Show()
+                       Dim paginas As Integer
+                       f.BeginInvoke(Sub()
+                                         Dim preview = Application.OpenForms.OfType(Of PrintPreviewDialog)().First()
+                                         Dim pc As New System.Drawing.Printing.PreviewPrintController
+                                         preview.Document.PrintController = pc
+                                         preview.Document.Print()
+                                         paginas = pc.GetPreviewPageInfo().Length
+                                         preview.Close()
+                                     End Sub)
+                       Ui.Click(f.Button4)
+                       Assert.Equal(1, paginas)
+                   End Using
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub VitrineSwapsTwoPositions()
         RegisterProduct("404", "Bolsa Vitrine", "4040001", "50,00", 1D, "20,00", featured:="Sim")
