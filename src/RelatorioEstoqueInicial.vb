@@ -124,6 +124,7 @@ Public Class RelatorioEstoqueInicial
             ' rows returned.
             lbltotal.Text = GV.Rows.Count.ToString
             somaQuantidadePrecoCusto()
+            Call SomaColunaCusto()
         Catch ex As Exception
         End Try
     End Sub

@@ -306,6 +306,10 @@ Public Class ListScreensTests
                    Sql("UPDATE WelroRentbNomeProduto SET EstoqueInicial = 2.5 WHERE CodigoBarras = '329001'")
                    Ui.Click(f.Button1)
                    Assert.Equal("3,75", f.TextBox2.Text)
+                   Ui.Click(f.ch2)
+                   f.TextBox1.Text = "329002"
+                   Ui.Click(f.Button3)
+                   Assert.Equal("6,00", f.TextBox2.Text)
                    f.Dispose()
                End Sub)
     End Sub
