@@ -77,6 +77,7 @@ Public Class FrmConsultaContasReceverPERIODO
 
     End Sub
     Sub deleta()
+        If gv.CurrentRow Is Nothing Then Exit Sub
         If MsgBox("Deseja Excluir este item ?", MsgBoxStyle.YesNo, "Excluir") = MsgBoxResult.Yes Then
             Dim objcfg As New Configuracoes
             Dim codigo As String = gv.CurrentRow.Cells(0).Value.ToString

@@ -350,6 +350,8 @@ Public Class ListScreensTests
                    LogIn("331")
                    Dim f As New FrmConsultaContasReceverPERIODO
                    f.Show()
+                   Ui.AnswerYes(f)
+                   Ui.Click(f.Button3)
                    Assert.Equal(2, f.cboplano.Items.Count)
                    f.cboplano.SelectedIndex = f.cboplano.FindStringExact("Escola 331")
                    f.data1.Value = #7/1/2031#
