@@ -279,12 +279,12 @@ Partial Public Class FrmOrcamentoProdutos
         'To create a file
         Dim fcreate As FileStream = File.Create(_Arquivo)
 
-        Dim saidaELER_TXT = "NFE.CriarNFe(""[Identificacao]" & vbCrLf & "NaturezaOperacao=VENDA PRODUCAO DO ESTAB." & vbCrLf & "Modelo = 55" & vbCrLf & "Serie = 1" & vbCrLf & "Codigo = 19" & vbCrLf & "Numero = 19" & vbCrLf & "Serie = 1" & vbCrLf & "Emissao = 24 / 3 / 2009" & vbCrLf & "Saida = 24 / 3 / 2009" & vbCrLf & "Tipo = 1" & vbCrLf & "FormaPag = 0" & vbCrLf &
-            "[Emitente]" & vbCrLf & "CNPJ = XXXXXXXXXXXXXX" & vbCrLf & "IE = XXXXXXXXXXXX" & vbCrLf & "Razao=RAZAO SOCIAL DO DESTINATARIO LTDA EPP" & vbCrLf & "Fantasia=NOME FANTASIA" & vbCrLf & "Fone = 1500000000" & vbCrLf & "CEP = 18270000" & vbCrLf & "Logradouro=Rua Modelo" & vbCrLf & "Numero = 1000" & vbCrLf & "Complemento =" & vbCrLf & "Bairro = Centro" & vbCrLf & "CidadeCod = 3554003" & vbCrLf & "Cidade = Tatui" & vbCrLf & "UF = SP" & vbCrLf &
-            "[Destinatario]" & vbCrLf & "CNPJ = 00000000000191" & vbCrLf & "IE = 000000000000" & vbCrLf & "ISUF=" & vbCrLf & "NomeRazao=EMPRESA EXEMPLO DE SISTEMAS LTDA - ME" & vbCrLf & "Fone = 1500000000" & vbCrLf & "CEP = 18270000" & vbCrLf & "Logradouro=Rua Exemplo" & vbCrLf & "Numero = 34" & vbCrLf & "Complemento =" & vbCrLf & "Bairro = Centro" & vbCrLf & "CidadeCod = 3554003" & vbCrLf & "Cidade = Tatui" & vbCrLf & "UF = SP" & vbCrLf &
-            "[Produto001]" & vbCrLf & "CFOP = 5101" & vbCrLf & "Codigo = 67" & vbCrLf & "Descricao=ALHO 400 G" & vbCrLf & "Unidade = KG" & vbCrLf & "Quantidade = 100" & vbCrLf & "ValorUnitario = 10" & vbCrLf & "ValorTotal = 100" & vbCrLf &
-            "[ICMS001]" & vbCrLf & "CST = 0" & vbCrLf & "ValorBase = 1000" & vbCrLf & "Aliquota = 18" & vbCrLf & "valor = 180" & vbCrLf &
-            "[total]" & vbCrLf & "BaseICMS = 1000" & vbCrLf & "ValorICMS = 180" & vbCrLf & "ValorProduto = 1000" & vbCrLf & "ValorNota=1000"")"
+        Dim saidaELER_TXT = String.Join(vbCrLf, {"NFE.CriarNFe(""[Identificacao]", "NaturezaOperacao=VENDA PRODUCAO DO ESTAB.", "Modelo = 55", "Serie = 1", "Codigo = 19", "Numero = 19", "Serie = 1", "Emissao = 24 / 3 / 2009", "Saida = 24 / 3 / 2009", "Tipo = 1", "FormaPag = 0",
+            "[Emitente]", "CNPJ = XXXXXXXXXXXXXX", "IE = XXXXXXXXXXXX", "Razao=RAZAO SOCIAL DO DESTINATARIO LTDA EPP", "Fantasia=NOME FANTASIA", "Fone = 1500000000", "CEP = 18270000", "Logradouro=Rua Modelo", "Numero = 1000", "Complemento =", "Bairro = Centro", "CidadeCod = 3554003", "Cidade = Tatui", "UF = SP",
+            "[Destinatario]", "CNPJ = 00000000000191", "IE = 000000000000", "ISUF=", "NomeRazao=EMPRESA EXEMPLO DE SISTEMAS LTDA - ME", "Fone = 1500000000", "CEP = 18270000", "Logradouro=Rua Exemplo", "Numero = 34", "Complemento =", "Bairro = Centro", "CidadeCod = 3554003", "Cidade = Tatui", "UF = SP",
+            "[Produto001]", "CFOP = 5101", "Codigo = 67", "Descricao=ALHO 400 G", "Unidade = KG", "Quantidade = 100", "ValorUnitario = 10", "ValorTotal = 100",
+            "[ICMS001]", "CST = 0", "ValorBase = 1000", "Aliquota = 18", "valor = 180",
+            "[total]", "BaseICMS = 1000", "ValorICMS = 180", "ValorProduto = 1000", "ValorNota=1000"")"})
         Dim infototexto = New UTF8Encoding(True).GetBytes(saidaELER_TXT)
         fcreate.Write(infototexto, 0, infototexto.Length)
         fcreate.Close()
