@@ -148,13 +148,8 @@ Public Class QuoteTests
                    ShowMainWindow("560")
                    RegisterProduct("560", "Caderno 560", "5600001", "12,50", 10)
                    RegisterProduct("560", "Caneta 560", "5600002", "3,00", 20)
-                   ' Adicionar before any product is chosen adds a line with no price.
-                   Dim q = Orcamento("")
-                   Ui.Click(q.Button1)
-                   For Each p In {"Caderno 560", "Caneta 560"}
-                       q.txtProcuraProduto.Text = p
-                       Ui.Click(q.Button1)
-                   Next
+                   ' Adicionar before any product is chosen ("") adds a line with no price.
+                   Dim q = Orcamento("", "", "Caderno 560", "Caneta 560")
                    Assert.Equal(15.5D, CDec(q.txttotal.Text))
                    q.txtdesconto.Text = "2,00"
                    LostFocus(q.txtdesconto)
